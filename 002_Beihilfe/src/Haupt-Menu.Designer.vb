@@ -1,0 +1,51 @@
+Partial Class frm_Hauptmenü
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tb_PLZ_Kind4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents grp_Adresse_Kind5 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Adresse_Antragsteller_Kind5 As System.Windows.Forms.Button
+    Friend WithEvents tb_Telefon_Kind5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents tb_Weg_Kind5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents tb_Ort_Kind5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents tb_PLZ_Kind5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents tb_Telefon_Kind4 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_Weg_Kind4 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_Ort_Kind4 As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Vers_Kind5 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Vers_Kind1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Vers_Kind2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Vers_Kind3 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Vers_Kind4 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Vers_Ehegatte As System.Windows.Forms.Label
+    Friend WithEvents Kind6 As System.Windows.Forms.TabPage
+    Friend WithEvents grp_Adresse_Kind6 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Adresse_Antragsteller_Kind6 As System.Windows.Forms.Button
+    Friend WithEvents tb_Telefon_Kind6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents tb_Weg_Kind6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents tb_Ort_Kind6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents tb_PLZ_Kind6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents grp_Kind6_PKV As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_Vers_Kind6 As System.Windows.Forms.Label
+    Friend WithEvents rdb_Kind6_eigene_PKV As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_INFO_KV6 As System.Windows.Forms.Label
+    Friend WithEvents rdb_Kind6_PKV_Ehegatte As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_Kind6_PKV_Antragsteller As System.Windows.Forms.RadioButton
+    Friend WithEvents tb_Kind6_Erstattung_Vers As System.Windows.Forms.TextBox
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents tb_Kind6_Erstattung_Beihilfe As System.Windows.Forms.TextBox
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents dtp_Kind6_Geburtstag As System.Windows.Forms.DateTimePicker
+    Friend WithEvents chk_Kind6_Beihilfeberechtigt As System.Windows.Forms.CheckBox
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents tb_Kind6_Vorname As System.Windows.Forms.TextBox
+    Friend WithEvents tb_Kind6_Nachname As System.Windows.Forms.TextBox
+End Class

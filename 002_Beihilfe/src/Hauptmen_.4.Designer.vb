@@ -1,0 +1,52 @@
+Partial Class frm_Hauptmenü
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tb_Antragsteller_Erstattung_Beihilfe As TextBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents btn_Restaurieren As Button
+    Friend WithEvents Grp_Restaurieren As GroupBox
+    Friend WithEvents lst_Volumes As ListBox
+    Friend WithEvents DaGr_Backup_PC As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DaGr_Backup As DataGridView
+    Friend WithEvents intDSNr As DataGridViewTextBoxColumn
+    Friend WithEvents Urkunde As DataGridViewTextBoxColumn
+    Friend WithEvents btn_Suche_beenden As Button
+    Friend WithEvents cmd_Hilfe_datenrestauration As Button
+    Friend WithEvents lb_Gefunden As Label
+    Friend WithEvents bt_PCnachSicherungen_durchsuchen As Button
+    Friend WithEvents btn_zurück_Restaurieren As Button
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents tb_Ehegatte_Anrede As TextBox
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents Label27 As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents tb_Ehegatte_PK As TextBox
+    Friend WithEvents tb_Ehegatte_Vorname As TextBox
+    Friend WithEvents tb_Ehegatte_NachName As TextBox
+    Friend WithEvents tb_Ehegatte_telefon As TextBox
+    Friend WithEvents Label30 As Label
+    Friend WithEvents tb_Ehegatte_Weg As TextBox
+    Friend WithEvents Label31 As Label
+    Friend WithEvents tb_Ehegatte_Ort As TextBox
+    Friend WithEvents Label32 As Label
+    Friend WithEvents tb_Ehegatte_PLZ As TextBox
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label34 As Label
+    Friend WithEvents tb_Ehegatte_Erstattung_Beihilfe As TextBox
+    Friend WithEvents Label29 As Label
+    Friend WithEvents btn_gleicheAdresse As Button
+    Friend WithEvents btn_Beihilfe As Button
+    Friend WithEvents Label38 As Label
+    Friend WithEvents tb_Kind1_Vorname As TextBox
+    Friend WithEvents tb_Kind1_Nachname As TextBox
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Label39 As Label
+End Class

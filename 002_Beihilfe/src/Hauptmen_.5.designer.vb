@@ -1,0 +1,51 @@
+Partial Class frm_Hauptmenü
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tb_Kind2_Vorname As TextBox
+    Friend WithEvents tb_Kind2_Nachname As TextBox
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Label41 As Label
+    Friend WithEvents Label42 As Label
+    Friend WithEvents Label43 As Label
+    Friend WithEvents tb_Kind3_Vorname As TextBox
+    Friend WithEvents tb_Kind3_Nachname As TextBox
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Label47 As Label
+    Friend WithEvents tb_Kind4_Vorname As TextBox
+    Friend WithEvents tb_Kind4_Nachname As TextBox
+    Friend WithEvents Label48 As Label
+    Friend WithEvents Label49 As Label
+    Friend WithEvents Label50 As Label
+    Friend WithEvents Label51 As Label
+    Friend WithEvents tb_Kind5_Vorname As TextBox
+    Friend WithEvents tb_Kind5_Nachname As TextBox
+    Friend WithEvents Label52 As Label
+    Friend WithEvents Label53 As Label
+    Friend WithEvents Label54 As Label
+    Friend WithEvents btn_Adressen As Button
+    Friend WithEvents btn_Arztbesuche As Button
+    Friend WithEvents lbl_letzte_Datenrestauration As Label
+    Friend WithEvents btn_Versicherung As Button
+    Friend WithEvents btn_Lizenz As Button
+    Friend WithEvents btn_Rechnungen As Button
+    Friend WithEvents grp_Versicherung As GroupBox
+    Friend WithEvents btn_Versicherung_schließen As Button
+    Friend WithEvents cbo_Versicherung As ComboBox
+    Friend WithEvents Label55 As Label
+    Friend WithEvents btn_Speichern_Versicherung As Button
+    Friend WithEvents grp_Beihilfe As GroupBox
+    Friend WithEvents Label56 As Label
+    Friend WithEvents btn_Einstellungen_Beihilfe_schließen As Button
+    Friend WithEvents tb_Beihilfe_IBAN As TextBox
+    Friend WithEvents Label58 As Label
+    Friend WithEvents tb_Beihilfe_BIC As TextBox
+    Friend WithEvents Label57 As Label
+    Friend WithEvents tb_Beihilfe_Bank As TextBox
+    Friend WithEvents btn_Einstellungen_speichern As Button
+    Friend WithEvents tb_Versicherungsnummer As TextBox
+    Friend WithEvents Label59 As Label
+    Friend WithEvents tb_Ort As TextBox
+    Friend WithEvents Label60 As Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class frm_Hauptmenü
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents rdb_VersDaten_Kind6 As System.Windows.Forms.RadioButton
+    Friend WithEvents btn_Impfstatus_Kind6 As System.Windows.Forms.Button
+    Friend WithEvents rdb_Beihilfebereich_Bremen_Performa As System.Windows.Forms.RadioButton
+    Friend WithEvents LinkLabel31 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents rdb_Beihilfebereich_BadenWürttemberg As System.Windows.Forms.RadioButton
+    Friend WithEvents chk_zuzahlungsbefreit As System.Windows.Forms.CheckBox
+    Friend WithEvents grp_Beihilfe_Einstellungen As System.Windows.Forms.GroupBox
+    Friend WithEvents rdb_Beihilfe_Abzug_Festbetrag_vorgelagert As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_Beihilfe_Prozentabzug As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_Beihilfe_Kostendämpfung As System.Windows.Forms.RadioButton
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents btn_Hilfe_Beihilfe As System.Windows.Forms.Button
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Erstattung_möglich As System.Windows.Forms.Label
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents lbl_noch_offen_Anträge As System.Windows.Forms.Label
+    Friend WithEvents lbl_Erstattung_neubrechnen As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Erstattung_möglich_Beihilfe As System.Windows.Forms.Label
+    Friend WithEvents lbl_Erstattung_möglich_Vers As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents lbl_nicht_bezahlt As System.Windows.Forms.Label
+    Friend WithEvents rdb_Beihilfebereich_BAA As System.Windows.Forms.RadioButton
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents tb_Antragsteller_Versorgungsempfänger_seit As TextBox
+    Friend WithEvents LinkLabel32 As LinkLabel
+    Friend WithEvents rdb_Beihilfebereich_NVK As RadioButton
+    Friend WithEvents rdb_Beihilfebereich_BGI As RadioButton
+    Friend WithEvents LinkLabel33 As LinkLabel
+    Friend WithEvents rdb_Beihilfebereich_NKVK As RadioButton
+    Friend WithEvents Label152 As Label
+    Friend WithEvents rdb_Beihilfebereich_KV_Westfalen As RadioButton
+    Friend WithEvents Label151 As Label
+    Friend WithEvents Label150 As Label
+    Friend WithEvents LinkLabel34 As LinkLabel
+    Friend WithEvents btn_Scanverknüpfung As Button
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents rdb_Beihilfebereich_Bayern_Beamtenkasse As RadioButton
+    Friend WithEvents chk_Vers_Zuzahlungen_frei As CheckBox
+    Friend WithEvents Label153 As Label
+    Friend WithEvents lbl_GKV As Label
+    Friend WithEvents lbl_Info_gkv As Label
+    Friend WithEvents rdb_Beihilfebereich_München As RadioButton
+    Friend WithEvents rdb_Beihilfebereich_Kreis_Minden As RadioButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class frm_Arztbesuche
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_schließen As Button
+    Friend WithEvents DaGr_Besuche As DataGridView
+    Friend WithEvents grp_Besuche As GroupBox
+    Friend WithEvents tb_Besuchs_Datum As TextBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents btn_NeuerDatensatz As Button
+    Friend WithEvents MonthCalendar1 As MonthCalendar
+    Friend WithEvents btn_Arztbesuche_schließen As Button
+    Friend WithEvents btn_Arztbesuch_speichern As Button
+    Friend WithEvents Label2 As Label
+    Friend WithEvents cbo_Bei As ComboBox
+    Friend WithEvents cbo_Patient As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents tb_Grund As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents tb_Tätigkeiten As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents btn_DatensatzLöschen As Button
+    Friend WithEvents btn_Drucke As Button
+    Friend WithEvents PrintPreviewDialog1 As PrintPreviewDialog
+    Friend WithEvents grp_Fahrtkosten As GroupBox
+    Friend WithEvents rdb_Taxi As RadioButton
+    Friend WithEvents rdb_PKW As RadioButton
+    Friend WithEvents rdb_Öffi As RadioButton
+    Friend WithEvents rdb_keineFahrtkosten As RadioButton
+    Friend WithEvents tb_Fahrtkosten As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents lbl_Entfernung As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents btn_Reset_Grid As Button
+    Friend WithEvents cmd_Hilfe As Button
+    Friend WithEvents tb_Medikamente As TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents chk_Steuerrelevant As CheckBox
+    Friend WithEvents Label34 As Label
+    Friend WithEvents btn_Scanverknüpfung As Button
+    Friend WithEvents lbl_Scanverknüpfung As Label
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents lbl_Dokument_löschen As Label
+    Friend WithEvents chk_Archiv_anzeigen As CheckBox
+    Friend WithEvents chk_im_Archiv As CheckBox
+    Friend WithEvents lbl_Besuche As Label
+    Friend WithEvents btn_Outlook As Button
+    Friend WithEvents grp_Termin As GroupBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frm_Hauptmenü
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_Ende As Button
+    Friend WithEvents btn_Grunddaten_Personen As Button
+    Friend WithEvents grp_Personendaten As GroupBox
+    Friend WithEvents btn_schließen_Persdaten As Button
+    Friend WithEvents lbl_Programm As Label
+    Friend WithEvents TabControlPersonen As TabControl
+    Friend WithEvents Antragsteller As TabPage
+    Friend WithEvents tb_Antragsteller_Anrede As TextBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Ehegatte As TabPage
+    Friend WithEvents Kind1 As TabPage
+    Friend WithEvents Kind2 As TabPage
+    Friend WithEvents Kind3 As TabPage
+    Friend WithEvents Kind4 As TabPage
+    Friend WithEvents Kind5 As TabPage
+    Friend WithEvents tb_Antragsteller_Nachname As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents tb_Antragsteller_Vorname As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents tb_Antragsteller_PK As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents tb_Antragsteller_PLZ As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents tb_Antragsteller_Ort As TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents tb_Antragsteller_Mail As TextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents tb_Antragsteller_Telefon As TextBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents tb_Antragsteller_Weg As TextBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents StatusStrip1 As StatusStrip
+    Friend WithEvents ToolStripStatusDatenweg As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusVersion As ToolStripStatusLabel
+    Friend WithEvents tb_Antragsteller_Dienst_Mail As TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents tb_Antragsteller_Dienst_Telefon As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents tb_Antragsteller_Dienst_Weg As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents tb_Antragsteller_Dienst_Ort As TextBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents tb_Antragsteller_Dienst_PLZ As TextBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents tb_Antragsteller_Dienststelle As TextBox
+    Friend WithEvents Label18 As Label
+    Friend WithEvents tb_Gehaltsgruppe As TextBox
+    Friend WithEvents Label19 As Label
+End Class

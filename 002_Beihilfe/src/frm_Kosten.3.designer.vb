@@ -1,0 +1,56 @@
+Partial Class frm_Kosten
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_Summe_zuzahlungsrelevant As System.Windows.Forms.Label
+    Friend WithEvents chk_Zuzahlungsrelevant As CheckBox
+    Friend WithEvents btn_zur_Quelle As System.Windows.Forms.Button
+    Friend WithEvents lbl_Video As System.Windows.Forms.Label
+    Friend WithEvents lbl_Summe_nichterstattet As System.Windows.Forms.Label
+    Friend WithEvents grp_Selbstbehalt As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_zumutbare_Belastung_berechnen As System.Windows.Forms.Label
+    Friend WithEvents btn_Berechnung_zumutbare_Belastung_schließen As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents tb_Einkünfte As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdb_Splittingtabelle As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_Grundtabelle As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_Kinder3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_Kinder1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_Kinder0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents grp_Stufe1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_Einkommen_Stufe1 As System.Windows.Forms.Label
+    Friend WithEvents grp_Stufe2 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_Einkommen_Stufe2 As System.Windows.Forms.Label
+    Friend WithEvents grp_Stufe3 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_Einkommen_Stufe3 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Prozent_Stufe3 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Prozent_Stufe2 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Prozent_Stufe1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Summe_zumutbare_Belastung As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents lbl_zumutbar_Stufe3 As System.Windows.Forms.Label
+    Friend WithEvents lbl_zumutbar_Stufe2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_zumutbar_Stufe1 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Summe_Selbstbehalt As System.Windows.Forms.Label
+    Friend WithEvents dtp_Datum As System.Windows.Forms.DateTimePicker
+    Friend WithEvents tb_Jahr As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As Label
+    Friend WithEvents grp_Fahrtkosten As GroupBox
+    Friend WithEvents Label18 As Label
+    Friend WithEvents rdb_Taxi As RadioButton
+    Friend WithEvents rdb_PKW As RadioButton
+    Friend WithEvents rdb_ÖPNV As RadioButton
+    Friend WithEvents btn_Fahrtkosten As Button
+    Friend WithEvents rdb_keine_Fahrtkosten As RadioButton
+    Friend WithEvents tb_Entfernung As TextBox
+    Friend WithEvents btn_Hilfe_steuer As Button
+	Friend WithEvents btn_Druck_Steuerliste As Button
+End Class

@@ -1,0 +1,52 @@
+Partial Class frm_Rechnungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_schließen As System.Windows.Forms.Button
+    Friend WithEvents DaGr_Rechnungen As System.Windows.Forms.DataGridView
+    Friend WithEvents lbl_Anzahl_Rechnungen As System.Windows.Forms.Label
+    Friend WithEvents lbl_Rechnungsdaten As System.Windows.Forms.Label
+    Friend WithEvents lbl_Summe_Rechnungen As System.Windows.Forms.Label
+    Friend WithEvents lbl_Info_Beihilfe As System.Windows.Forms.Label
+    Friend WithEvents lbl_Beihilfe_erstattet As System.Windows.Forms.Label
+    Friend WithEvents lbl_Beihilfe_Prozent As System.Windows.Forms.Label
+    Friend WithEvents lbl_Vers_Prozent As System.Windows.Forms.Label
+    Friend WithEvents lbl_Vers_erstattet As System.Windows.Forms.Label
+    Friend WithEvents lbl_Info_Versicherung As System.Windows.Forms.Label
+    Friend WithEvents lbl_Summe_Differenz As System.Windows.Forms.Label
+    Friend WithEvents btn_Drucke As System.Windows.Forms.Button
+    Friend WithEvents btn_NeuerDatensatz As System.Windows.Forms.Button
+    Friend WithEvents btn_Einreichungen As System.Windows.Forms.Button
+    Friend WithEvents grp_Einreichungen As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Druck_Einreichung As System.Windows.Forms.Button
+    Friend WithEvents btn_Einreichungen_Schließen As System.Windows.Forms.Button
+    Friend WithEvents DaGr_Einreichungen As System.Windows.Forms.DataGridView
+    Friend WithEvents btn_Einreichung_Beihilfe As System.Windows.Forms.Button
+    Friend WithEvents btn_Einreichung_Versicherung As System.Windows.Forms.Button
+    Friend WithEvents grp_Versicherungen As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_einfache_Liste As System.Windows.Forms.Button
+    Friend WithEvents btn_Formular_Versicherung As System.Windows.Forms.Button
+    Friend WithEvents btn_Reset_Grid_Rechnungen As System.Windows.Forms.Button
+    Friend WithEvents chk_Archiv As System.Windows.Forms.CheckBox
+    Friend WithEvents rdb_zwei_Seiten As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_eineSeite As System.Windows.Forms.RadioButton
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents rdb_drei_Seiten As System.Windows.Forms.RadioButton
+    Friend WithEvents btn_Druck_Vorschau As System.Windows.Forms.Button
+    Friend WithEvents lbl_Art_Hilfe As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Summe As System.Windows.Forms.Label
+    Friend WithEvents grp_Eintragungen_Formulare As GroupBox
+    Friend WithEvents chk_LeistungenAufKonto As CheckBox
+    Friend WithEvents chk_Beitragskonto As CheckBox
+    Friend WithEvents chk_Kontoinhaber_anders As CheckBox
+    Friend WithEvents chk_Kontoänderung As CheckBox
+    Friend WithEvents grp_Eintragungen_Formular_DR As GroupBox
+    Friend WithEvents chk_Einreichungen_DR_Ausland As CheckBox
+    Friend WithEvents chk_Einreichung_DR_Pflege As CheckBox
+    Friend WithEvents chk_Einreichung_DR_KV As CheckBox
+    Friend WithEvents chk_Adressenänderung As CheckBox
+    Friend WithEvents Label22 As Label
+    Friend WithEvents chk_Unfall As CheckBox
+    Friend WithEvents btn_Hilfe As Button
+    Friend WithEvents grp_Beihilfe_Berlin As GroupBox
+End Class

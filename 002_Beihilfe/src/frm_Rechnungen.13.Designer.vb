@@ -1,0 +1,56 @@
+Partial Class frm_Rechnungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grp_Beihilfe_Bayern As GroupBox
+    Friend WithEvents btn_Bayern_Unfall As Button
+    Friend WithEvents btn_Bayern_Vollmacht As Button
+    Friend WithEvents btn_Bayern_Abschlag As Button
+    Friend WithEvents btn_Bayern_Antrag As Button
+    Friend WithEvents btn_Bayern_chronisch As Button
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents btn_Berlin_Stammdaten As Button
+    Friend WithEvents btn_Berlin_Antrag_Pflege As Button
+    Friend WithEvents lbl_Info_Berlin As Label
+    Friend WithEvents chk_Berlin_Pflege_Einreichungen As CheckBox
+    Friend WithEvents grp_Beihilfe_RP As GroupBox
+    Friend WithEvents btn_RP_lang As Button
+    Friend WithEvents btn_RP_Antrag_kurz As Button
+    Friend WithEvents grp_Beihilfe_RVK As GroupBox
+    Friend WithEvents Label36 As Label
+    Friend WithEvents btn_RVK_NRW As Button
+    Friend WithEvents grp_Beihilfe_RP_PPA As GroupBox
+    Friend WithEvents btn_RP_PPA_kurz As Button
+    Friend WithEvents btn_RLP_PPA As Button
+    Friend WithEvents Label27 As Label
+    Friend WithEvents btn_RP_PPA_lang As Button
+    Friend WithEvents btn_Hilfe_Einreichungen As Button
+    Friend WithEvents chk_Fremdverschulden As CheckBox
+    Friend WithEvents grp_Beihilfe_Hessen As GroupBox
+    Friend WithEvents btn_Hessen_Internet As Button
+    Friend WithEvents btn_Hessen_Abschlag As Button
+    Friend WithEvents btn_Hessen_Pflege As Button
+    Friend WithEvents btn_Hessen_Antrag_lang As Button
+    Friend WithEvents btn_Hessen_Antrag_kurz As Button
+    Friend WithEvents chk_RepZuzahlungsbefreit3 As CheckBox
+    Friend WithEvents grp_Auswahl_Antragsteller_Versicherung As GroupBox
+    Friend WithEvents Label38 As Label
+    Friend WithEvents btn_PKV_Beihilfeberechtigter As Button
+    Friend WithEvents grp_Eintragungen_Formular_Debeka As GroupBox
+    Friend WithEvents chk_Einreichung_Debeka_andere_PKV As CheckBox
+    Friend WithEvents chk_Einreichung_Debeka_Beihilfeänderung As CheckBox
+    Friend WithEvents chk_Einreichung_Debeka_Krankenhaus As CheckBox
+    Friend WithEvents rdb_Einreichungen_Debeka_Wahlleistungen_NEIN As RadioButton
+    Friend WithEvents rdb_Einreichungen_Debeka_Wahlleistungen_JA As RadioButton
+    Friend WithEvents tb_Einreichung_Debeka_Beihilfeänderung_für As TextBox
+    Friend WithEvents tb_Einreichung_Debeka_anderePKV As TextBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents chk_Einreichung_Debeka_Auslandsbehandlung As CheckBox
+    Friend WithEvents tb_Einreichung_Debeka_Ausland_Vertrag As TextBox
+    Friend WithEvents Label42 As Label
+    Friend WithEvents tb_Einreichung_Debeka_Ausland_Person As TextBox
+    Friend WithEvents Label41 As Label
+    Friend WithEvents tb_Einreichung_Debeka_Ausland_PKV As TextBox
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Label39 As Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class frm_Rechnungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grp_Beihilfe_KVK As System.Windows.Forms.GroupBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents btn_KVK_Vollmacht As System.Windows.Forms.Button
+    Friend WithEvents btn_KVK_Abschlag As System.Windows.Forms.Button
+    Friend WithEvents btn_KVK_lang As System.Windows.Forms.Button
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents grp_Beihilfe_TH As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Antrag_TH_lang As System.Windows.Forms.Button
+    Friend WithEvents btn_Antrag_TH_Abschlag As System.Windows.Forms.Button
+    Friend WithEvents btn_TH_Formulare As System.Windows.Forms.Button
+    Friend WithEvents btn_Antrag_TH_kurz As System.Windows.Forms.Button
+    Friend WithEvents btn_Antrag_TH_Pflege As System.Windows.Forms.Button
+    Friend WithEvents rdb_Beihilfe_TH_Vollmacht_liegtbei As System.Windows.Forms.RadioButton
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents rdb_Beihilfe_TH_Vollmacht_liegtvor As System.Windows.Forms.RadioButton
+    Friend WithEvents btn_RP_PPA_Pflege As System.Windows.Forms.Button
+    Friend WithEvents grp_Eintragungen_Formular_Signal_Iduna As GroupBox
+    Friend WithEvents grp_Eintragungen_Formular_Barmenia As GroupBox
+    Friend WithEvents Label64 As Label
+    Friend WithEvents tb_Einreichung_Barmenia_Mitteilung As TextBox
+    Friend WithEvents Label65 As Label
+    Friend WithEvents grp_beihilfe_DRV_Bund As GroupBox
+    Friend WithEvents btn_DRV_Bund_Antrag As Button
+    Friend WithEvents grp_Beihilfe_BP As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_BP_Antrag_lang As System.Windows.Forms.Button
+    Friend WithEvents btn_BP_Antrag_kurz As System.Windows.Forms.Button
+    Friend WithEvents grp_Beihilfe_SL As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_SL_Anträge_Internet As System.Windows.Forms.Button
+    Friend WithEvents grp_Beihilfe_SL_normal As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_SL_Antrag_lang As System.Windows.Forms.Button
+    Friend WithEvents btn_SL_Antrag_kurz As System.Windows.Forms.Button
+    Friend WithEvents chk_beihilfe_SL_Pflege As System.Windows.Forms.CheckBox
+    Friend WithEvents grp_Beihilfe_SL_Pflege As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_beihilfe_SL_Antrag_Pflege As System.Windows.Forms.Button
+    Friend WithEvents grp_Beihilfe_MäKr As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_MäKr_Antrag As System.Windows.Forms.Button
+    Friend WithEvents btn_PKV_Ehegatte As Button
+    Friend WithEvents btn_PKV_Kind5 As Button
+    Friend WithEvents btn_PKV_Kind4 As Button
+    Friend WithEvents btn_PKV_Kind3 As Button
+    Friend WithEvents btn_PKV_Kind2 As Button
+    Friend WithEvents btn_PKV_Kind1 As Button
+    Friend WithEvents btn_PKV_Kind6 As Button
+    Friend WithEvents btn_datencheck As System.Windows.Forms.Button
+    Friend WithEvents grp_Beihilfe_Bremen_Performa As GroupBox
+    Friend WithEvents btn_Bremen_Bürger_Antrag As System.Windows.Forms.Button
+    Friend WithEvents btn_Bremen_Radio As Button
+End Class

@@ -1,0 +1,56 @@
+Partial Class frm_Rechnungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_Bremen_Pflege As System.Windows.Forms.Button
+    Friend WithEvents btn_Bremen_Performa_Antrag As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel_BADV As System.Windows.Forms.LinkLabel
+    Friend WithEvents grp_Beihilfe_BadenWürttemberg As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_BaWÜ_KTG As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_BaWü_Antrag As System.Windows.Forms.Button
+    Friend WithEvents grp_BaWü_Antragsteller As System.Windows.Forms.GroupBox
+    Friend WithEvents rdb_BaWü_Tel_Antragsteller_Nein As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_BaWü_Tel_Antragsteller_Ja As System.Windows.Forms.RadioButton
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents grp_BaWü_Angehöriger As System.Windows.Forms.GroupBox
+    Friend WithEvents rdb_BaWü_Tel_Angehörige_Nein As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_BaWü_Tel_Angehörige_Ja As System.Windows.Forms.RadioButton
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents grp_BaWü3 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdb_BaWü_Tel_Angehörige_Nein_B As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_BaWü_Tel_Angehörige_Ja_B As System.Windows.Forms.RadioButton
+    Friend WithEvents grp_BaWü2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdb_BaWü_Tel_Antragsteller_Nein_B As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_BaWü_Tel_Antragsteller_Ja_B As System.Windows.Forms.RadioButton
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents chk_BaWÜ_Kleinkind As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_BaWÜ_häuslichePflege As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_BaWÜ_Wohngruppe As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_BaWÜ_Todesfall As System.Windows.Forms.CheckBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents grp_Porto As System.Windows.Forms.GroupBox
+    Friend WithEvents rdb_Porto_Großbrief As System.Windows.Forms.RadioButton
+    Friend WithEvents btn_Porto_zur_Verwaltung As System.Windows.Forms.Button
+    Friend WithEvents rdb_Porto_Kompaktbrief As System.Windows.Forms.RadioButton
+    Friend WithEvents rdb_Porto_Standardbrief As System.Windows.Forms.RadioButton
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Summe_erwartet As System.Windows.Forms.Label
+    Friend WithEvents grp_Beihilfe_BAA As System.Windows.Forms.GroupBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents btn_BAA_Seite1 As System.Windows.Forms.Button
+    Friend WithEvents grp_Beihilfe_NRW As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_NRW_Kurzantrag As System.Windows.Forms.Button
+    Friend WithEvents btn_NRW_Unfall As System.Windows.Forms.Button
+    Friend WithEvents btn_NRW_Vollmacht As System.Windows.Forms.Button
+    Friend WithEvents btn_NRW_Pflege As System.Windows.Forms.Button
+    Friend WithEvents btn_NRW_Abschlag As System.Windows.Forms.Button
+    Friend WithEvents btn_NRW_Kind As System.Windows.Forms.Button
+    Friend WithEvents btn_NRW_Antrag As System.Windows.Forms.Button
+    Friend WithEvents btn_Bayern_Pflege As System.Windows.Forms.Button
+    Friend WithEvents btn_offene_Rechnungen As System.Windows.Forms.Button
+    Friend WithEvents grp_Beihilfe_NVK As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_NVK_Antrag As System.Windows.Forms.Button
+    Friend WithEvents dtp_Formular As System.Windows.Forms.DateTimePicker
+    Friend WithEvents grp_Beihilfe_NKVK As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_NKVK_Kurzantrag As System.Windows.Forms.Button
+    Friend WithEvents btn_NKVK_Vollantrag As System.Windows.Forms.Button
+End Class

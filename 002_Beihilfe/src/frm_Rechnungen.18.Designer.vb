@@ -1,0 +1,54 @@
+Partial Class frm_Rechnungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tb_Beihilfe_BY_Beamtenkasse_vom As TextBox
+    Friend WithEvents Label24 As Label
+    Friend WithEvents chk_Beihilfe_BY_BeamtenKK_privater_Anlass As CheckBox
+    Friend WithEvents Label84 As Label
+    Friend WithEvents chk_Beihilfe_BY_BeamtenKK_dienstlicher_Anlass As CheckBox
+    Friend WithEvents chk_Beihilfe_BY_BeamtenKK_Reise As CheckBox
+    Friend WithEvents grp_Druckkorrektur As GroupBox
+    Friend WithEvents NumericUpDown_PX As NumericUpDown
+    Friend WithEvents Label95 As Label
+    Friend WithEvents Label97 As Label
+    Friend WithEvents NumericUpDown_PY As NumericUpDown
+    Friend WithEvents Label98 As Label
+    Friend WithEvents rdb_Signal_Beitragskonto As RadioButton
+    Friend WithEvents rdb_Signal_Wunschkonto As RadioButton
+    Friend WithEvents rdb_Signal_Fremdkonto As RadioButton
+    Friend WithEvents Label99 As Label
+    Friend WithEvents tb_Signal_Rechnungsgeber As TextBox
+    Friend WithEvents Label100 As Label
+    Friend WithEvents tb_Signal_IBAN As TextBox
+    Friend WithEvents Label101 As Label
+    Friend WithEvents tb_Signal_Mitteilung As TextBox
+    Friend WithEvents lbl_Umschlagdruck_schließen As Label
+    Friend WithEvents btn_perApp_eingereicht As Button
+    Friend WithEvents grp_Eintragungen_Formular_KVB As GroupBox
+    Friend WithEvents Label103 As Label
+    Friend WithEvents LinkLabel_PKV_KVB As LinkLabel
+    Friend WithEvents grp_Eintragungen_Formular_OttoNova As GroupBox
+    Friend WithEvents LinkLabel_PKV_OttoNova As LinkLabel
+    Friend WithEvents grp_Eintragungen_Formular_Gothaer As GroupBox
+    Friend WithEvents LinkLabel_PKV_Gothaer As LinkLabel
+    Friend WithEvents btn_Gothaer_Antrag As Button
+    Friend WithEvents grp_Iduna_Adressen As GroupBox
+    Friend WithEvents rdb_Signal_Adresse_DatenVersicherung As RadioButton
+    Friend WithEvents rdb_Signal_Adresse_Süd As RadioButton
+    Friend WithEvents rdb_Signal_Adresse_Nord As RadioButton
+    Friend WithEvents grp_Eintragungen_Formular_Allianz As GroupBox
+    Friend WithEvents Label102 As Label
+    Friend WithEvents btn_AXA_Adressblatt_drucken As Button
+    Friend WithEvents grp_Beihilfe_München As GroupBox
+    Friend WithEvents btn_Antrag_München_Beamte As Button
+    Friend WithEvents LinkLabel_München As LinkLabel
+    Friend WithEvents btn_Antrag_München_Pflege As Button
+    Friend WithEvents btn_Antrag_München_Tarifbeschäftigte As Button
+    Friend WithEvents chk_München_neues_Konto As CheckBox
+    Friend WithEvents grp_Beihilfe_Sachsen As GroupBox
+    Friend WithEvents btn_Sachsen_Antrag_kurz As Button
+    Friend WithEvents btn_Antrag_Sachen_Langfassung As Button
+    Friend WithEvents LinkLabel_Sachsen As LinkLabel
+    Friend WithEvents btn_Sachsen_Pflege As Button
+    Friend WithEvents btn_NVK_kurz As Button
+End Class

@@ -1,0 +1,50 @@
+Partial Class frm_Rechnungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LinkLabel_NVK As System.Windows.Forms.LinkLabel
+    Friend WithEvents btn_BAA_pdf As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel_BAA As System.Windows.Forms.LinkLabel
+    Friend WithEvents grp_Beihilfe_BAV As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_BAV_lang As System.Windows.Forms.Button
+    Friend WithEvents btn_BAV_kurz As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents grp_Eintragungen_Formular_HUK As System.Windows.Forms.GroupBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel_PKV_HUK As System.Windows.Forms.LinkLabel
+    Friend WithEvents btn_HUK_Anschreiben_drucken As System.Windows.Forms.Button
+    Friend WithEvents btn_Hilfe_tabelle As System.Windows.Forms.Button
+    Friend WithEvents btn_SH_Beihilfeantrag_Beiblatt As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel24 As System.Windows.Forms.LinkLabel
+    Friend WithEvents grp_Beihilfe_Erlangen As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents btn_Antrag_Erlangen As System.Windows.Forms.Button
+    Friend WithEvents btn_Antrag_als_erstattet_setzen As System.Windows.Forms.Button
+    Private WithEvents ShapeContainer4 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Private WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents ShapeContainer3 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Private WithEvents LineShape5 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Private WithEvents LineShape4 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Grp_Beihilfe_Consal As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Antrag_Consal_Bayern As System.Windows.Forms.Button
+    Friend WithEvents btn_Antrag_Consal_Bund As System.Windows.Forms.Button
+    Friend WithEvents lbl_Beihilfe_Selbstbehalt As System.Windows.Forms.Label
+    Private WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Private WithEvents RectangleShape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Private WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents btn_Rechnungen_schließen As System.Windows.Forms.Button
+    Friend WithEvents btn_Rechnung_speichern As System.Windows.Forms.Button
+    Friend WithEvents cbo_von As System.Windows.Forms.ComboBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents cbo_Patient As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents tb_Re_Nummer As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents tb_ReSumme As System.Windows.Forms.TextBox
+    Friend WithEvents btn_DatensatzLöschen As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents lst_Leistungsart_Beihilfe As System.Windows.Forms.ListBox
+    Friend WithEvents lbl_Leistungsart_Beihilfe As System.Windows.Forms.Label
+    Friend WithEvents dtp_Rechnungsdatum As System.Windows.Forms.DateTimePicker
+End Class

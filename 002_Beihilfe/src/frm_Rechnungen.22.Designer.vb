@@ -1,0 +1,60 @@
+Partial Class frm_Rechnungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_Bremen_Magistrat_Antrag As Button
+    Friend WithEvents LinkLabel10 As LinkLabel
+    Friend WithEvents LinkLabel4 As LinkLabel
+    Friend WithEvents lbl_PBeak_info As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents grp_beihilfe_DRV_Nord As GroupBox
+    Friend WithEvents btn_DRV_Nord_Antrag_kurz As Button
+    Friend WithEvents btn_Bw_Antrag_Ehegatte As Button
+    Friend WithEvents lbl_Beihilfebereich As Label
+    Friend WithEvents btn_DRV_Nord_Antrag_lang As Button
+    Friend WithEvents grp_Beihilfe_VRK As GroupBox
+    Friend WithEvents btn_VRK_Antrag_S1_S3 As Button
+    Friend WithEvents btn_Google As Button
+    Friend WithEvents Label23 As Label
+    Friend WithEvents btn_alsCSV_speichern As Button
+    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+    Friend WithEvents lbl_ReGeber_anzeigen As Label
+    Friend WithEvents grp_Eintragungen_Formular_Inter As GroupBox
+    Friend WithEvents btn_Inter_Antrag As Button
+    Friend WithEvents LinkLabel_PKV_Inter As LinkLabel
+    Friend WithEvents btn_Brandenburg_Pflege As Button
+    Friend WithEvents lbl_Spalte_Sortierung As Label
+
+    Friend WithEvents tb_Suchen As TextBox
+    Friend WithEvents grp_Beihilfe_Bundesbank As GroupBox
+    Friend WithEvents btn_Bundesbank_Antrag As Button
+    Friend WithEvents xnr As DataGridViewTextBoxColumn
+    Friend WithEvents xdatum As DataGridViewTextBoxColumn
+    Friend WithEvents xRechNr As DataGridViewTextBoxColumn
+    Friend WithEvents xgeber As DataGridViewTextBoxColumn
+    Friend WithEvents xREsumme As DataGridViewTextBoxColumn
+    Friend WithEvents xfälligam As DataGridViewTextBoxColumn
+    Friend WithEvents xbezahltam As DataGridViewTextBoxColumn
+    Friend WithEvents xPatient As DataGridViewTextBoxColumn
+    Friend WithEvents xArtBeihilfe As DataGridViewTextBoxColumn
+    Friend WithEvents Beihilfebeantragt As DataGridViewCheckBoxColumn
+    Friend WithEvents beihilfebeantragtam As DataGridViewTextBoxColumn
+    Friend WithEvents xID_Beihilfe As DataGridViewTextBoxColumn
+    Friend WithEvents xbeihilfeerstattet As DataGridViewTextBoxColumn
+    Friend WithEvents xprozentbeihilfe As DataGridViewTextBoxColumn
+    Friend WithEvents xBeihilfeSelbstbehalt As DataGridViewTextBoxColumn
+    Friend WithEvents vonandererSeite As DataGridViewTextBoxColumn
+    Friend WithEvents xArtVers As DataGridViewTextBoxColumn
+    Friend WithEvents versbeantragt As DataGridViewCheckBoxColumn
+    Friend WithEvents versbeantragtam As DataGridViewTextBoxColumn
+    Friend WithEvents xID_Vers As DataGridViewTextBoxColumn
+    Friend WithEvents xverserstattet As DataGridViewTextBoxColumn
+    Friend WithEvents xprozentvers As DataGridViewTextBoxColumn
+    Friend WithEvents xplusminus As DataGridViewTextBoxColumn
+    Friend WithEvents xMarker As DataGridViewCheckBoxColumn
+    Friend WithEvents xinKosten As DataGridViewCheckBoxColumn
+    Friend WithEvents xScan As DataGridViewCheckBoxColumn
+    Friend WithEvents xBemerkung As DataGridViewTextBoxColumn
+    Friend WithEvents xJahr As DataGridViewTextBoxColumn
+    Friend WithEvents xPatNr As DataGridViewTextBoxColumn
+    Friend WithEvents btn_PBeak_Antrag As Button
+End Class
