@@ -84,7 +84,7 @@ Public Class Form
 			Rechnungen_einlesen(strReadDatei)
 
 			'---------------------------------------neue Zeile erzeugen--------------------------------
-			DaGr_Rechnungen.Rows.Add(" für", strNutzer, "", "", "", "", "")
+			DaGr_Rechnungen.Rows.Add(" für", strNutzer, "", "", "")
 
 			'-------------------------------- Rechnungen auflisten--------------------
 
@@ -116,7 +116,7 @@ Public Class Form
 			Rechnungen_einlesen(strReadDatei)
 
 			'---------------------------------------neue Zeile erzeugen--------------------------------
-			DaGr_Rechnungen.Rows.Add(" für", strNutzer, "", "", "", "", "")
+			DaGr_Rechnungen.Rows.Add(" für", strNutzer, "", "", "")
 
 			'-------------------------------- Rechnungen auflisten--------------------
 			For i = 0 To maxAlleRechnungen
@@ -141,7 +141,7 @@ Public Class Form
 			Rechnungen_einlesen(strReadDatei)
 
 			'---------------------------------------neue Zeile erzeugen--------------------------------
-			DaGr_Rechnungen.Rows.Add(" für", strNutzer, "", "", "", "", "")
+			DaGr_Rechnungen.Rows.Add(" für", strNutzer, "", "", "")
 
 			'-------------------------------- Rechnungen auflisten--------------------
 
@@ -167,7 +167,7 @@ Public Class Form
 			Rechnungen_einlesen(strReadDatei)
 
 			'---------------------------------------neue Zeile erzeugen--------------------------------
-			DaGr_Rechnungen.Rows.Add(" für", strNutzer, "", "", "", "", "")
+			DaGr_Rechnungen.Rows.Add(" für", strNutzer, "", "", "")
 
 			'-------------------------------- Rechnungen auflisten--------------------
 			For i = 0 To maxAlleRechnungen

@@ -143,6 +143,7 @@ Partial Class Form
 		Me.xDatum.HeaderText = "Datum"
 		Me.xDatum.Name = "xDatum"
 		Me.xDatum.ReadOnly = True
+		Me.xDatum.Width = 100
 		'
 		'xSumme
 		'
