@@ -94,7 +94,7 @@ Public Class frm_Fahrtkosten
                             End If
                         End If
                     End If
-                    .kostenDokument = frm_Rechnungen.lbl_Scanverknüpfung.Text
+                    .kostenScanDokument = frm_Rechnungen.lbl_Scanverknüpfung.Text
                     ' Only these two entries map to names from Kundendaten, as "Name, Vorname";
                     ' any other patient is stored as typed.
                     If frm_Rechnungen.cbo_Patient.Text = "Antragsteller" Then

@@ -118,10 +118,6 @@ Partial Public Class frm_Rechnungen
     Dim strVersicherung As String
     Dim strVersicherungWeg As String
     Dim strVersicherungort As String
-    Dim strKontoBank_Erstattung As String
-    Dim strKontoIBAN_Erstattung As String
-    Dim strKontoBIC_Erstattung As String
-    Dim strKontoInhaber_Erstattung As String
     Dim strKontoBank_Beitrag As String
     Dim strKontoIBAN_Beitrag As String
     Dim strKontoBIC_Beitrag As String
