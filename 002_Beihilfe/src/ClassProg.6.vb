@@ -8,7 +8,7 @@ Partial Public Class ClassProg
     ''' with Start.PY set for its rows. Seite counts from 0, and the printed page number is Seite +
     ''' 1. A Liste value with no matching case draws only the date and name lines.
     ''' </summary>
-    Public Sub Kopf_Drucken(e As PrintPageEventArgs, Liste As Byte, Seite As Integer, Filter As String, Zusatz As String)
+    Public Sub Kopf_Drucken(e As PrintPageEventArgs, Liste As Byte, Seite As Integer, Optional Filter As String = "", Optional Zusatz As String = "")
 
         'wird aus den Listenroutinen mit Liste als Kennzeichner in Parameter aufgerufen
 

@@ -5,7 +5,6 @@ Partial Public Class frm_Kosten
     Inherits Form
 
     Public Sub Datensatz_setzen()
-        With Start
             ' DS = -1 means no record is selected. Nothing is loaded in that case, nor while the
             ' archive box is checked.
             If DS = -1 Or chk_Archiv.Checked Then Exit Sub
@@ -16,7 +15,7 @@ Partial Public Class frm_Kosten
 
             rdb_keine_Fahrtkosten.Checked = True
 
-            With .Kosten(DS)
+            With Start.Kosten(DS)
                 If .DS_Quelle > 9990 Then
                     btn_zur_Quelle.Enabled = False
                 Else
@@ -98,7 +97,7 @@ Partial Public Class frm_Kosten
             ' DateTimePicker.Value throws when the stored date lies outside MinDate..MaxDate. The
             ' picker then falls back to today.
             Try
-                dtp_Datum.Value = .Kosten(DS).dtDatum
+                dtp_Datum.Value = Start.Kosten(DS).dtDatum
             Catch ex As Exception
                 MsgBox("Das Datum war falsch." & Start.lf2 &
                        "Bitte neu setzen.",
@@ -109,7 +108,6 @@ Partial Public Class frm_Kosten
             ' After loading, saving starts disabled and grey until a list pick turns it on.
             btn_Kosten_speichern.BackColor = Color.Gainsboro
             btn_Kosten_speichern.Enabled = False
-        End With
 
     End Sub
 
@@ -224,8 +222,7 @@ Partial Public Class frm_Kosten
                 Exit Sub
             End If
         End If
-        With Start
-            With .Kosten(DS)
+            With Start.Kosten(DS)
                 If flag_neu Then
                     ' New and unlinked entries get 99999 as their source index. That keeps them
                     ' out of the unlinking in DatensatzLöschen (< 9999) and disables the jump to
@@ -261,7 +258,6 @@ Partial Public Class frm_Kosten
             Kostengrund_speichern()
             DaGr_Kosten_füllen()
             flag_neu = False
-        End With
         btn_Kosten_speichern.BackColor = Color.Gainsboro
     End Sub
 
@@ -655,9 +651,8 @@ Partial Public Class frm_Kosten
         dbl_Zuzahlungssumme = 0
         dbl_nichterstattet = 0
 
-        With Start
-            For i As Integer = 0 To .maxKosten
-                With .Kosten(i)
+            For i As Integer = 0 To Start.maxKosten
+                With Start.Kosten(i)
                     If flag_Rechnung_berücksichtigen(i) Then
                         dbl_Gesamtsumme += .dblKosten
                         dbl_nichterstattet += .dblKosten_nichterstattet
@@ -669,7 +664,6 @@ Partial Public Class frm_Kosten
                     End If
                 End With
             Next
-        End With
         ' This yields the negative of the sum (x - x - x = -x), so a co-payment total of 45 shows
         ' as -45,00.
         dbl_Zuzahlungssumme = dbl_Zuzahlungssumme - dbl_Zuzahlungssumme - dbl_Zuzahlungssumme

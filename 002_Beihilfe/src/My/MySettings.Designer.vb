@@ -87,5 +87,17 @@ Namespace My
                 Me("Handy") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8780")>  _
+        Public Property WebSiteBeihilfe() As String
+            Get
+                Return CType(Me("WebSiteBeihilfe"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("WebSiteBeihilfe") = value
+            End Set
+        End Property
     End Class
 End Namespace
