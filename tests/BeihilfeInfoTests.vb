@@ -1,4 +1,3 @@
-Imports Beihilfe_Info
 
 ''' <summary>
 ''' The reminder's job: of the invoices in Rechnungen_Terminüberwachung1.txt it lists the
@@ -21,9 +20,9 @@ Public Class BeihilfeInfoTests
         Rechnung("R-4", Today.AddDays(-1), False)
         File.WriteAllLines(Ordner & "Rechnungen_Terminüberwachung1.txt", Zeilen, Text.Encoding.Default)
 
-        Start.ProgVariablen.PfadDaten = Ordner
-        Start.ProgVariablen.PfadFirma = Ordner & "leer/"
-        Using f As New Form()
+        Beihilfe_Info.Start.ProgVariablen.PfadDaten = Ordner
+        Beihilfe_Info.Start.ProgVariablen.PfadFirma = Ordner & "leer/"
+        Using f As New Beihilfe_Info.Form()
             f.Show()
             Dim Reihen = f.DaGr_Rechnungen.Rows
             Assert.Equal(4, Reihen.Count)

@@ -5,7 +5,6 @@ Public Class frm_Login
 
         If Einstellungen.byNutzer = 1 Then      'Nutzer darf nicht gewechselt werden, es muss Nutzer1 benutzt werden
             Close()
-            Dispose()
             byNutzer_im_Programm = 1
             With Einstellungen
                 strNutzer = .Nutzer_Name1
@@ -75,7 +74,6 @@ Public Class frm_Login
     Private Sub btn_Nutzer1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btn_Nutzer1.MouseUp
 
         Close()
-        Dispose()
         byNutzer_im_Programm = 1
         With Einstellungen
             strNutzer = .Nutzer_Name1
@@ -93,7 +91,6 @@ Public Class frm_Login
     Private Sub btn_Nutzer2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btn_Nutzer2.MouseUp
 
         Close()
-        Dispose()
         byNutzer_im_Programm = 2
         strNutzer = Einstellungen.Nutzer_Name2
         With ProgVariablen
