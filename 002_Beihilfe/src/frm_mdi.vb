@@ -3,7 +3,6 @@ Public Class frm_mdi
     Private Sub frm_mdi_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         If flag_Ende Then
-            Application.Exit()
         Else
             e.Cancel = True
             MsgBox("Bitte das Programm über ""Programm-Ende"" im Hauptmenü beenden", vbOKOnly, "Info")
