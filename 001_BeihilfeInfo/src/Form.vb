@@ -193,7 +193,7 @@ Public Class Form
 
 	Private Sub btn_Programmstart_Click(sender As System.Object, e As System.EventArgs) Handles btn_Programmstart.Click
 		' The main program is started first, then this reminder ends.
-		System.Diagnostics.Process.Start(Start.ProgVariablen.PfadProgramm & "\" & "Beihilfe" & ".exe")
+		System.Diagnostics.Process.Start(Start.ProgVariablen.PfadProgramm & IO.Path.DirectorySeparatorChar & "Beihilfe" & ".exe")
 		End
 	End Sub
 End Class
