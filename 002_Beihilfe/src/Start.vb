@@ -1,4 +1,5 @@
 Imports System.Drawing.Printing
+Imports System.IO
 
 Module Start
 
@@ -612,5 +613,71 @@ Module Start
     End Structure
 
     Public Medikamente(1000) As Medikamente1
+
+    ''' <summary>
+    ''' Die Verzeichnisse unter dem Datenverzeichnis ProgVariablen.PfadFirma.
+    ''' </summary>
+    Friend Sub Pfade_setzen()
+        With ProgVariablen
+            .PfadProgramm = My.Application.Info.DirectoryPath
+            .PfadBeihilfe = .PfadFirma & "Beihilfe\"
+            .PfadDaten = .PfadBeihilfe & "Daten\"
+            .PfadDaten_allgemein = .PfadDaten & "Daten_allgemein\"
+            .PfadFormulare = .PfadProgramm & "\Formulare\"
+            .PfadFormulare_PDF = .PfadDaten_allgemein & "Formulare_PDF\"
+            .PfadEinreichungen = .PfadDaten & "Einreichungen\"
+            .PfadRezepte = .PfadDaten & "Rezepte\"
+            .PfadHilfedatei = .PfadProgramm & "\Beihilfe.chm"
+            .PfadFernwartung = .PfadFirma & "TeamViewerQS.exe"
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Beim ersten Start: die Verzeichnisse des 1. Nutzers, leere Dateien in den aktuellen
+    ''' Versionen und die Grundeinstellungen.
+    ''' </summary>
+    Friend Sub Erstinstallation()
+        flag_ErstInstallation = True
+        With ProgVariablen
+            For Each Pfad As String In { .PfadDaten_allgemein, .PfadFormulare_PDF, .PfadEinreichungen, .PfadRezepte}
+                Directory.CreateDirectory(Pfad)
+            Next
+            File.WriteAllText(.PfadDaten_allgemein & "Adressen.txt", "")
+            File.WriteAllText(.PfadDaten_allgemein & "Kosten_neu.txt", "")
+        End With
+        With Einstellungen
+            .byNutzer = 1
+            .AnzahlVorgabeSicherung = 5
+            .AnzahlAusdrucke = 2
+            .dbl_KM_Pauschale = "0,30"
+            .PfadSicherungen = ProgVariablen.PfadFirma & strNameSicherung & "\"
+            .Ablaufdatum = "01.01.9999"
+            .byVersionDateiAdressen = 5
+            .byVersionDateiKosten = 52
+            .byVersionDateiRechnungen = 9
+            .byVersionDateiMedikamente = 5
+            .byVersionDateiArztBesuche = 1
+        End With
+        ClassProgs.Einstellungen_speichern()
+    End Sub
+
+    ''' <summary>
+    ''' Liest nach der Anmeldung alle Daten des Nutzers und setzt den Programmstatus.
+    ''' </summary>
+    Friend Sub Daten_einlesen()
+        With ClassProgs
+            .Kundendaten_einlesen()
+            .Kontodaten_einlesen()
+            .DatenVersicherung_einlesen()
+            .Adressen_einlesen()
+            .Rechnungen_einlesen()
+            .Besuche_einlesen()
+            .Kosten_einlesen()
+            .Medikamente_einlesen()
+            .CBOs_Füllen()
+            .Programmstatus_setzen()
+            If flag_Internet_ok And flag_Vollversion Then .Blacklist_prüfen()
+        End With
+    End Sub
 
 End Module
