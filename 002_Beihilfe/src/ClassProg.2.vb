@@ -121,7 +121,7 @@ Partial Public Class ClassProg
                     Dim strRechts As String = strListe(1)
                     If strLinks = "" Or strRechts = "" Then flagFehler = True
                     If Mid(strRechts, 1, 1) = "." Then flagFehler = True
-                    If Mid(strRechts, Len(strRechts), 1) = "." Then flagFehler = True
+                    If Right(strRechts, 1) = "." Then flagFehler = True
                     funcIsValidEmail = True
                 End If
             End If

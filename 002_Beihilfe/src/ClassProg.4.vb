@@ -151,8 +151,9 @@ Partial Public Class ClassProg
             For i = 0 To maxAdressen
                 ' Entries whose Name has two characters or fewer are not saved, so they are gone
                 ' after the next load; a name "Dr" is dropped. A Name of Nothing throws and ends
-                ' in the Catch.
-                If Adresse(i).Name.Length > 2 Then
+                ' in the Catch. A deleted address ("|") keeps its slot, so the indexes after it
+                ' (RTB_<n>.txt, Kosten.DS_Quelle) still name the same addresses.
+                If Adresse(i).Name.Length > 2 Or Adresse(i).Name = "|" Then
                     objWriter.WriteLine(Adresse(i).Name)
                     objWriter.WriteLine(Adresse(i).Fachrichtung)
                     objWriter.WriteLine(Adresse(i).Ort)

@@ -18,7 +18,7 @@ Partial Public Class ClassProg
         With e.Graphics()
             ' All x and y values below are millimetres from the page origin. x = 277 is the right
             ' end of the rules, and PX + 270 = 280 mm holds the page number.
-            .PageUnit = GraphicsUnit.Millimeter
+            Start.pr.Millimeter(e.Graphics)
             ' Only the first page carries the print date and the name line. Later pages start the
             ' title band higher instead.
             If Seite = 0 Then

@@ -435,10 +435,10 @@ Partial Public Class ClassProg
 
         With e.Graphics
             Dim Zustand As GraphicsState = .Save()
-            .PageUnit = GraphicsUnit.Millimeter
+            Start.pr.Millimeter(e.Graphics)
             If Querformat Then .TranslateTransform(148, 105) Else .TranslateTransform(105, 148)
             .RotateTransform(-35)
-            Using F As New Font("Arial", 60, FontStyle.Bold), Pinsel As New SolidBrush(Color.FromArgb(60, Color.Red)),
+            Using F As Font = ClassPrinting.Schrift(60, FontStyle.Bold), Pinsel As New SolidBrush(Color.FromArgb(60, Color.Red)),
                   sf As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
                 .DrawString("Demoversion", F, Pinsel, 0, 0, sf)
             End Using

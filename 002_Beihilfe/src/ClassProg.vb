@@ -506,7 +506,7 @@ Partial Public Class ClassProg
         'Copy Files
         For Each sFileName As String In Directory.GetFiles(sSrcPath)
 
-            Dim sFile As String = sFileName.Substring(sFileName.LastIndexOf("\") + 1) 'Get File name
+            Dim sFile As String = Path.GetFileName(sFileName) 'Get File name
 
             If bOverWrite Or File.Exists(sDestPath & "\" & sFile) = False Then
                 File.Copy(sFileName, sDestPath & "\" & sFile, True)
@@ -520,7 +520,7 @@ Partial Public Class ClassProg
 
 
                 If sSrcFolder <> sDestPath Then 'Ignore destination path if it's subfolder to source path
-                    Dim sFolder As String = sSrcFolder.Substring(sSrcFolder.LastIndexOf("\") + 1) 'Get Folder Name
+                    Dim sFolder As String = Path.GetFileName(sSrcFolder) 'Get Folder Name
                     Call CopyFolder(sSrcFolder, sDestPath & "\" & sFolder, True, bOverWrite)
                 End If
             Next

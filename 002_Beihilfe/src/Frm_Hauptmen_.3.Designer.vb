@@ -731,7 +731,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_Beihilfe_möglich.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_Beihilfe_möglich.Location = New System.Drawing.Point(983, 159)
         Me.lbl_Beihilfe_möglich.Name = "lbl_Beihilfe_möglich"
-        Me.lbl_Beihilfe_möglich.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_Beihilfe_möglich.Size = New System.Drawing.Size(98, 22)
         Me.lbl_Beihilfe_möglich.TabIndex = 56
         Me.lbl_Beihilfe_möglich.Text = "0,00 €"
         Me.lbl_Beihilfe_möglich.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -762,7 +762,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_Vers_möglich.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_Vers_möglich.Location = New System.Drawing.Point(983, 181)
         Me.lbl_Vers_möglich.Name = "lbl_Vers_möglich"
-        Me.lbl_Vers_möglich.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_Vers_möglich.Size = New System.Drawing.Size(98, 22)
         Me.lbl_Vers_möglich.TabIndex = 59
         Me.lbl_Vers_möglich.Text = "0,00 €"
         Me.lbl_Vers_möglich.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -14,7 +14,7 @@ Partial Public Class frm_Rechnungen
         BelegNr = 1
 
         Dim G As Graphics = e.Graphics
-        G.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(G)
 
         ' The page unit is millimetres, so this rectangle is the A4 sheet shifted 1 mm up and left
         ' to line the scan up with the printer's margins.
@@ -131,9 +131,8 @@ Partial Public Class frm_Rechnungen
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     ' Hides the first item of the preview toolbar; printing from a preview then
-                    ' happens only through PD.Print after the dialog returns OK. Controls(1) must
-                    ' be the ToolStrip, or DirectCast throws InvalidCastException.
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    ' happens only through PD.Print after the dialog returns OK.
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -186,7 +185,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -208,7 +207,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Beihilfe_DRV_Bund_S1_drucken(sender As Object, e As PrintPageEventArgs)
 
         Dim G As Graphics = e.Graphics
-        G.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(G)
 
         Dim BildRec_1 As New Rectangle(-5, -5, 211, 296)   '210/297mm
         Dim Bild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "DRV Bund Summenzusammenstellung 1354 0920_S1.jpg")
@@ -286,7 +285,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Beihilfe_DRV_Bund_S2_drucken(sender As Object, e As PrintPageEventArgs)
 
         Dim G As Graphics = e.Graphics
-        G.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(G)
 
         Dim BildRec_1 As New Rectangle(-5, -4, 211, 297)   '210/297mm
         Dim Bild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "DRV Bund Summenzusammenstellung 1354 0920_S2.jpg")
@@ -408,7 +407,7 @@ Partial Public Class frm_Rechnungen
                 ' erste Seite drucken
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -522,7 +521,7 @@ Partial Public Class frm_Rechnungen
         ' -------------------------------------------------------------------------
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             Dim BildRect_1 As New Rectangle(-4, -3, 211, 297)   '210/297mm
             Dim Bild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "DRV Nord Summenzusammenstellung 1003 1220.jpg")
             .DrawImage(Bild, BildRect_1)
@@ -758,8 +757,8 @@ Partial Public Class frm_Rechnungen
     End Sub
 
     ''' <summary>
-    ''' Prints the KV BW summary. The second page is printed only when BelegNr is 18 after the first
-    ''' page has been rendered.
+    ''' Prints the KV BW summary. The second page is printed only when positions are left after the
+    ''' first page has been rendered.
     ''' </summary>
     Private Sub Druck_einleiten_KVBW()
         flag_FormularFehler = False
@@ -791,7 +790,7 @@ Partial Public Class frm_Rechnungen
                 ' ---------------------------------------------------------------------
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -799,9 +798,9 @@ Partial Public Class frm_Rechnungen
                     .Document = PD
                     If .ShowDialog() = DialogResult.OK Then PD.Print()
 
-                    ' BelegNr is read after the first page has been rendered, so its value here
-                    ' comes from that rendering.
-                    If BelegNr = 18 Then
+                    ' alle_Pos_gedruckt is read after the first page has been rendered, so its
+                    ' value here comes from that rendering.
+                    If alle_Pos_gedruckt < alle_zudruckende_Positionen Then
                         ' zurücksetzen
                         Druckhandler_löschen()
 
@@ -834,7 +833,7 @@ Partial Public Class frm_Rechnungen
                     PD.Print()
                     PD.Dispose()
 
-                    If BelegNr = 18 Then
+                    If alle_Pos_gedruckt < alle_zudruckende_Positionen Then
                         ' zurücksetzen
                         Druckhandler_löschen()
 

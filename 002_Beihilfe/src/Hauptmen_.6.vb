@@ -16,7 +16,7 @@ Partial Public Class frm_Hauptmenü
     Private Sub pd_PrintPage(sender As Object, e As PrintPageEventArgs)
         ClassProgs.Kopf_Drucken(e, 7, Seite_Anträge_drucken, "", "")
         ClassProgs.DemoDruck(e, True, False)
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Seite_Anträge_drucken += 1
         With DaGr_Anträge
             For Zeile_Anträge_drucken = Zeile_Anträge_drucken To .RowCount

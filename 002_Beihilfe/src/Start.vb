@@ -165,7 +165,15 @@ Module Start
         Friend Antragesteller_dtGeburt As Date
         Friend Antragsteller_Anrede As String
         Friend Antragsteller_Besoldungsgruppe As String
+        Friend Antragsteller_Dienststelle As String
+        Friend Antragsteller_Dienststelle_BwWahl As String
+        Friend Antragsteller_Dienststelle_EMail As String
+        Friend Antragsteller_Dienststelle_Hausruf As String
+        Friend Antragsteller_Dienststelle_Nr As String
+        Friend Antragsteller_Dienststelle_Ort As String
+        Friend Antragsteller_Dienststelle_PLZ As String
         Friend Antragsteller_Dienststelle_Telefon As String
+        Friend Antragsteller_Dienststelle_Weg As String
         Friend Antragsteller_EMail As String
         Friend Antragsteller_Erst_Prozent_Beihilfe As Integer
         Friend Antragsteller_Erst_Prozent_Vers As Integer
@@ -186,7 +194,19 @@ Module Start
         Friend Antragsteller_dbl_Selbstbehalt1 As Double
         Friend Antragsteller_dbl_Selbstbehalt2 As Double
         Friend Antragsteller_dbl_Selbstbehalt3 As Double
+        Friend Beihilfe_Adresse1 As String
+        Friend Beihilfe_Adresse_EMail As String
+        Friend Beihilfe_Adresse_Fax As String
+        Friend Beihilfe_Adresse_Ort As String
+        Friend Beihilfe_Adresse_Sachbearbeiter As String
+        Friend Beihilfe_Adresse_Telefon As String
         Friend Beihilfe_Adresse_Weg As String
+        Friend Beihilfe_Adresse_Zusatz As String
+        Friend Beihilfe_BIC As String
+        Friend Beihilfe_Bank As String
+        Friend Beihilfe_Gehalt_von_Stelle As String
+        Friend Beihilfe_IBAN As String
+        Friend Beihilfe_Kontoinhaber As String
         Friend Beihilfebereich As Byte
         Friend Ehegatte_Anrede As String
         Friend Ehegatte_BH_Berechtigt As Boolean
@@ -195,6 +215,7 @@ Module Start
         Friend Ehegatte_Lebenspartner As Boolean
         Friend Ehegatte_Name As String
         Friend Ehegatte_Ort As String
+        Friend Ehegatte_PK As String
         Friend Ehegatte_PKV As Byte
         Friend Ehegatte_PLZ As String
         Friend Ehegatte_Telefon As String
@@ -312,6 +333,8 @@ Module Start
         Friend Kind6_dbl_Selbstbehalt3 As Double
         Friend Kind6_dtGeburt As Date
         Friend Steuer_Selbstbehalt As Double
+        Friend dblBeihilfe_Mindestsumme As Double
+        Friend dblBeihilfe_hohe_Aufwendungen As Double
         Friend dblFestbetrag_Abschlag_Beihilfe As Double
         Friend dblSelbstbehalt_Beihilfe As Double
         Friend flag_Beihilfe_Prozenzabzug As Boolean
@@ -319,6 +342,7 @@ Module Start
         Friend flag_Festbetrag_Abschlag_Beihilfe_nachgelagert As Boolean
         Friend flag_Festbetrag_Abschlag_Beihilfe_vorgelagert As Boolean
         Friend flag_Kostendämpfung_Beihilfe As Boolean
+        Friend flag_SH_Konto_nicht_Gehaltskonto As Boolean
         Friend flag_Zuzahlungsbefreit As Boolean
     End Structure
 
@@ -398,35 +422,59 @@ Module Start
     <Serializable()>
     Public Structure DatenVersicherung1
 
+        Friend Ehegatte_VersicherungEMail As String
+        Friend Ehegatte_VersicherungFax As String
         Friend Ehegatte_VersicherungName As String
+        Friend Ehegatte_VersicherungTelefon As String
         Friend Ehegatte_VersicherungWeg As String
         Friend Ehegatte_Versicherungort As String
         Friend Ehegatte_Versicherungsnummer As String
+        Friend Kind1_VersicherungEMail As String
+        Friend Kind1_VersicherungFax As String
         Friend Kind1_VersicherungName As String
+        Friend Kind1_VersicherungTelefon As String
         Friend Kind1_VersicherungWeg As String
         Friend Kind1_Versicherungort As String
         Friend Kind1_Versicherungsnummer As String
+        Friend Kind2_VersicherungEMail As String
+        Friend Kind2_VersicherungFax As String
         Friend Kind2_VersicherungName As String
+        Friend Kind2_VersicherungTelefon As String
         Friend Kind2_VersicherungWeg As String
         Friend Kind2_Versicherungort As String
         Friend Kind2_Versicherungsnummer As String
+        Friend Kind3_VersicherungEMail As String
+        Friend Kind3_VersicherungFax As String
         Friend Kind3_VersicherungName As String
+        Friend Kind3_VersicherungTelefon As String
         Friend Kind3_VersicherungWeg As String
         Friend Kind3_Versicherungort As String
         Friend Kind3_Versicherungsnummer As String
+        Friend Kind4_VersicherungEMail As String
+        Friend Kind4_VersicherungFax As String
         Friend Kind4_VersicherungName As String
+        Friend Kind4_VersicherungTelefon As String
         Friend Kind4_VersicherungWeg As String
         Friend Kind4_Versicherungort As String
         Friend Kind4_Versicherungsnummer As String
+        Friend Kind5_VersicherungEMail As String
+        Friend Kind5_VersicherungFax As String
         Friend Kind5_VersicherungName As String
+        Friend Kind5_VersicherungTelefon As String
         Friend Kind5_VersicherungWeg As String
         Friend Kind5_Versicherungort As String
         Friend Kind5_Versicherungsnummer As String
+        Friend Kind6_VersicherungEMail As String
+        Friend Kind6_VersicherungFax As String
         Friend Kind6_VersicherungName As String
+        Friend Kind6_VersicherungTelefon As String
         Friend Kind6_VersicherungWeg As String
         Friend Kind6_Versicherungort As String
         Friend Kind6_Versicherungsnummer As String
+        Friend VersicherungEMail As String
+        Friend VersicherungFax As String
         Friend VersicherungName As String
+        Friend VersicherungTelefon As String
         Friend VersicherungWeg As String
         Friend Versicherungort As String
         Friend Versicherungsnummer As String
@@ -623,7 +671,7 @@ Module Start
             .PfadBeihilfe = .PfadFirma & "Beihilfe\"
             .PfadDaten = .PfadBeihilfe & "Daten\"
             .PfadDaten_allgemein = .PfadDaten & "Daten_allgemein\"
-            .PfadFormulare = .PfadProgramm & "\Formulare\"
+            .PfadFormulare = .PfadProgramm & IO.Path.DirectorySeparatorChar & "Formulare" & IO.Path.DirectorySeparatorChar
             .PfadFormulare_PDF = .PfadDaten_allgemein & "Formulare_PDF\"
             .PfadEinreichungen = .PfadDaten & "Einreichungen\"
             .PfadRezepte = .PfadDaten & "Rezepte\"
@@ -644,6 +692,7 @@ Module Start
             Next
             File.WriteAllText(.PfadDaten_allgemein & "Adressen.txt", "")
             File.WriteAllText(.PfadDaten_allgemein & "Kosten_neu.txt", "")
+            File.Copy(.PfadProgramm & "\Leistungsart_allgemein.txt", .PfadDaten_allgemein & "Leistungsart_allgemein.txt")
         End With
         With Einstellungen
             .byNutzer = 1

@@ -83,8 +83,9 @@ Public Class frm_Adressen
 		bx = ActiveControl
 		If TypeOf bx Is TextBox Then
 			bx.BackColor = Color.Yellow
+			' No DoEvents here: under Mono it swallows the next mouse click, so every second box
+			' clicked would not take the focus.
 			bx.Focus()
-			Application.DoEvents()
 		End If
 	End Sub
 
@@ -345,9 +346,9 @@ Public Class frm_Adressen
 					dtBesuch(i) = Besuche(i).Besuchsdatum
 				Next
 				Array.Sort(dtBesuch)
-				' Walks Besuche from the highest index down to 1. It takes the first visit to this
+				' Walks Besuche from the highest index down to 0. It takes the first visit to this
 				' name dated before today.
-				For i = maxBesuche To 1 Step -1
+				For i = maxBesuche To 0 Step -1
 					If Besuche(i).Besuchbei = Adresse(ds).Name Then
 						If Besuche(i).Besuchsdatum.Date < Date.Today Then
 							lbl_letzter_Besuch_Datum.Text = CStr(Besuche(i).Besuchsdatum)
@@ -442,6 +443,7 @@ Public Class frm_Adressen
 			.Text = PD.DocumentName
 			.MinimumSize = New Size(375, 250)
 			.Document = PD
+			pr.Druckknopf(PrintPreviewDialog1, True)
 			If .ShowDialog() = DialogResult.OK Then PD.Print()
 		End With
 
@@ -456,7 +458,7 @@ Public Class frm_Adressen
 		ClassProgs.Kopf_Drucken(e, 1, page, "", "")
 		ClassProgs.DemoDruck(e, True, False)
 		PX = 15
-		e.Graphics.PageUnit = Drawing.GraphicsUnit.Millimeter
+		pr.Millimeter(e.Graphics)
 		page += 1
 		With DaGr_Adressen
 			' Runs one past the last row on purpose: i = RowCount is the end marker that writes
@@ -464,7 +466,7 @@ Public Class frm_Adressen
 			For i = i To .RowCount
 				If i = .RowCount Then
 					e.HasMorePages = False
-					e.Graphics.DrawString(strWerbung, pr.Font8, Brushes.Black, PX, 285)
+					e.Graphics.DrawString(strWerbung, pr.Font8, Brushes.Black, PX, 200)
 					i = 0
 					page = 0
 					Exit Sub
@@ -593,6 +595,9 @@ Public Class frm_Adressen
 			Exit Sub
 		Else
 			If flag_neu = True Then
+				' The km and fare boxes wrote into the record shown before "neu" (Adresse(DS)); it gets
+				' back the copy taken then. The new address takes these values from the boxes below.
+				Adresse(DS) = Adresse_Neueingabe
 				Dim varResult As MsgBoxResult
 				varResult = MsgBox("Soll die Adresse " & tb_Adresse_Name.Text & " neu aufgenommen werden?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, strPA)
 				If varResult = MsgBoxResult.Yes Then
@@ -970,7 +975,7 @@ Public Class frm_Adressen
 
 		PX = 40
 		PY = 50
-		e.Graphics.PageUnit = GraphicsUnit.Millimeter
+		pr.Millimeter(e.Graphics)
 		Dim rRechnungsDaten As New System.Drawing.Font("Comics Sans MS", 8, Drawing.FontStyle.Bold)
 		Dim stringformat1 As New StringFormat()
 		' Vertical text: sender line at x 40 mm, name at 35 and street at 30, side by side for the

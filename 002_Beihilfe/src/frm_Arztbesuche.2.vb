@@ -42,7 +42,7 @@ Partial Public Class frm_Arztbesuche
     End Sub
 #End Region
 
-    Private Sub frm_Arztbesuche_Load(sender As Object, e As EventArgs)
+    Private Sub frm_Arztbesuche_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' The grid is set up before it is filled, so the Date column type and styles apply to the
         ' loaded rows.
         SetupDataGridView()

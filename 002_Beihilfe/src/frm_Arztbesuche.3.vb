@@ -62,14 +62,14 @@ Partial Public Class frm_Arztbesuche
                     ' The visit day is compared with today's date at midnight, so visits dated
                     ' today or later turn red.
                     If CDate(Besuche(DS).Besuchsdatum.ToShortDateString) >= Date.Now.ToShortDateString Then
-                        .Rows(Zeile).Cells("xDatum").Style.ForeColor = Color.Red
+                        .Rows(Zeile).Cells("xdatum").Style.ForeColor = Color.Red
                     End If
                 Next
             End With
             If Termine = False Then
-                .Columns("xTermin").Visible = False
+                .Columns("xtermin").Visible = False
             Else
-                .Columns("xTermin").Visible = True
+                .Columns("xtermin").Visible = True
             End If
 
             .Sort(DaGr_Besuche.Columns(Spalte_Grid_erwerber), System.ComponentModel.ListSortDirection.Descending)
@@ -176,6 +176,10 @@ Partial Public Class frm_Arztbesuche
                 ' value without a colon makes Termin(1) out of range.
                 Dim Termin() As String = Split(.Termin, ":")
                 tb_Minute.Text = Termin(1)
+                ' The stored time is the one Outlook, the hour buttons and the save use.
+                strUhrzeitTermin = .Termin
+                strStunde = Termin(0)
+                strMinute = Termin(1)
 
             Else
                 btn_Termin_löschen.Visible = False
@@ -184,6 +188,9 @@ Partial Public Class frm_Arztbesuche
                 ' This turns a Termin of Nothing into an empty string.
                 .Termin = ""
                 tb_Minute.Text = ""
+                strUhrzeitTermin = ""
+                strStunde = ""
+                strMinute = ""
                 grp_Termin.Text = "Termin wählen"
             End If
         End With
@@ -302,9 +309,10 @@ Partial Public Class frm_Arztbesuche
             End If
             ClassProgs.Besuche_speichern()
 
-            ' The linked cost record is rewritten only while it still carries this visit's index
-            ' as BelegNr. Otherwise the visit is saved and the cost records stay untouched.
-            If DSKosten > -1 AndAlso Kosten(DSKosten).BelegNr = DS Then
+            ' The linked cost record (source 2, this visit as DS_Quelle) is rewritten with the visit.
+            ' BelegNr is no proof: an own receipt in slot n also carries n, and frm_Kosten sets it to
+            ' the slot on save. Otherwise the visit is saved and the cost records stay untouched.
+            If DSKosten > -1 AndAlso Kosten(DSKosten).byQuelle = 2 AndAlso Kosten(DSKosten).DS_Quelle = DS Then
                 With Kosten(DSKosten)
                     .DS_Quelle = DS
                     .BelegNr = DS
@@ -550,6 +558,9 @@ Partial Public Class frm_Arztbesuche
             chk_Steuerrelevant.Checked = False
             btn_Beleg_Fahrtkosten_drucken.Enabled = False
             flag_Neu = True
+            ' Until it is saved the new visit has no slot. cbo_Bei and the calendar write into
+            ' Besuche(DS), so DS points past the used slots rather than at the visit shown last.
+            DS = maxBesuche + 1
             btn_Arztbesuch_speichern.BackColor = Color.Tomato
             btn_DatensatzLöschen.Visible = False
         End With
@@ -574,6 +585,7 @@ Partial Public Class frm_Arztbesuche
                 .Text = PD.DocumentName
                 .MinimumSize = New Size(375, 250)
                 .Document = PD
+                pr.Druckknopf(PrintPreviewDialog1, True)
                 ' Printing starts only if the preview dialog returns OK.
                 If .ShowDialog() = DialogResult.OK Then
                     PD.Print()

@@ -31,8 +31,9 @@ Partial Public Class frm_Arztbesuche
             appointmentItem.ReminderMinutesBeforeStart = 180
             appointmentItem.ReminderPlaySound = True
             appointmentItem.ReminderSet = False  'ist mir zu nervig
-            appointmentItem.Save()        'vorher speichern um an die Dauer ran zukommen
+            ' Die Dauer vor dem Speichern setzen: was nach Save geändert wird, speichert Outlook nicht.
             appointmentItem.Duration = 60       'für 60 Minuten
+            appointmentItem.Save()
             MsgBox("Outlook-Kalender aktualisiert." & Start.lf2 & appointmentItem.Subject & Start.lf2 & "für den " & appointmentItem.Start & Start.lf2 & "eingetragen", MsgBoxStyle.Information, Start.strPI)
             ' For a newly entered visit, the entry group is hidden after the calendar entry is
             ' made.
@@ -201,6 +202,7 @@ Partial Public Class frm_Arztbesuche
             .Text = PD.DocumentName
             .MinimumSize = New Drawing.Size(375, 250)
             .Document = PD
+            pr.Druckknopf(PrintPreviewDialog1, True)
             If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 PD.Print()
             End If
@@ -209,7 +211,7 @@ Partial Public Class frm_Arztbesuche
     Sub Fahrtkosten_drucken(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
         ' All positions below are in millimetres. For example, PX + 126 puts the address column
         ' 141 mm from the left edge.
-        e.Graphics.PageUnit = Drawing.GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Start.PX = 15
         Start.PY = 10
         Start.ClassProgs.DemoDruck(e, False, False)
@@ -342,7 +344,7 @@ weiter:
                             DS = DaGr_Besuche.Item(0, i).Value
                             ' A permanent delete only clears the visit date. The record stays in
                             ' the list until it is saved and read in again.
-                            Start.Besuche(DS).Besuchsdatum = vbNullString
+                            Start.Besuche(DS).Besuchsdatum = Nothing
                         End If
                     Next
                 End With
@@ -417,8 +419,8 @@ weiter:
                         Try
                             ' Enter opens the record in the first displayed row, which is the
                             ' latest match. Errors such as an empty grid are ignored.
-                            DS = DaGr_Besuche.Item("xDsNr", DaGr_Besuche.FirstDisplayedScrollingRowIndex).Value
-                            DaGr_Besuche.Item("xDsNr", DaGr_Besuche.FirstDisplayedScrollingRowIndex).Selected = True
+                            DS = DaGr_Besuche.Item("xnr", DaGr_Besuche.FirstDisplayedScrollingRowIndex).Value
+                            DaGr_Besuche.Item("xnr", DaGr_Besuche.FirstDisplayedScrollingRowIndex).Selected = True
                             Datensatz_setzen(DS)
                         Catch ex As Exception
                         End Try

@@ -18,7 +18,7 @@ Partial Public Class frm_Arztbesuche
         ClassProgs.Kopf_Drucken(e, 2, Druckseite, "", "")
         ClassProgs.DemoDruck(e, True, False)
         PX = 15
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Druckseite += 1
         With DaGr_Besuche
             ' Läuft bis RowCount: das ist die Endmarke, die die Fußzeile schreibt und den Druck beendet.

@@ -88,11 +88,7 @@ Partial Public Class frm_Arztbesuche
     Dim flag_Archiv_aktiv As Boolean
     Dim flag_Datensatz_setzen As Boolean
 
-    ''' <summary>
-    ''' PD is Nothing until a PrintDocument is assigned, so it must be created before any printing
-    ''' code uses it.
-    ''' </summary>
-    Dim PD As Printing.PrintDocument
+    Dim PD As New Printing.PrintDocument
 
     Dim strSuchbegriff As String
 

@@ -167,7 +167,7 @@ Public Class frm_Einstellungen
     End Sub
     Function AutostartAdd(ByVal AppName As String, ByVal AppPath As String) As Boolean
         ' Registry Schlüssel öffnen
-        Dim regKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run\", True)
+        Dim regKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run\")
         Try
             ' Registry Wert auf App setzen
             regKey.SetValue(AppName, AppPath)
@@ -182,7 +182,7 @@ Public Class frm_Einstellungen
     End Function
 
     Function AutostartDelete(ByVal AppName As String) As Boolean
-        Dim regKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run\", True)
+        Dim regKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run\")
         Try
             ' Pfad zur App abfragen
             Dim regValue As String = regKey.GetValue(AppName)
@@ -258,7 +258,7 @@ Public Class frm_Einstellungen
             Me.Cursor = Cursors.Default
             ClassProgs.Einstellungen_speichern()
             MsgBox("Das Programm wird beendet und neu gestartet." & lf2 & "Der neue Datenpfad steht dann zur Verfügung", vbInformation, strPI)
-            System.Diagnostics.Process.Start(ProgVariablen.PfadProgramm & "\Beihilfe.exe")
+            System.Diagnostics.Process.Start(ProgVariablen.PfadProgramm & IO.Path.DirectorySeparatorChar & "Beihilfe.exe")
             End    'Das Programm wird neu gestartet
         End With
     End Sub

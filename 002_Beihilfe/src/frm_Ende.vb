@@ -8,6 +8,11 @@ Public Class frm_Ende
     ''' </summary>
     Friend btnArray_Geräte(25) As System.Windows.Forms.Button
 
+    ''' <summary>
+    ''' Statt eines Laufwerks ein beliebiges Verzeichnis für die zusätzliche Sicherung wählen.
+    ''' </summary>
+    Private btn_Verzeichnis As System.Windows.Forms.Button
+
     Private Sub frm_Ende_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then Exit Sub
 
@@ -23,6 +28,10 @@ Public Class frm_Ende
                 grp_Laufwerke.Controls.Add(btnArray_Geräte(i))
                 AddHandler btnArray_Geräte(i).Click, AddressOf Laufwerk_Click
             Next
+            btn_Verzeichnis = New System.Windows.Forms.Button With {.Text = "Verzeichnis wählen ...", .Location = New Point(10 + 2 * 155, 25 + 6 * 45),
+                                                                     .Size = New Size(305, 40), .FlatStyle = FlatStyle.Flat, .Cursor = Cursors.Hand}
+            grp_Laufwerke.Controls.Add(btn_Verzeichnis)
+            AddHandler btn_Verzeichnis.Click, AddressOf Verzeichnis_Click
         End If
 
         ' Laufwerke können seit dem letzten Aufruf gewechselt haben.
@@ -39,10 +48,23 @@ Public Class frm_Ende
     ''' </summary>
     Private Sub Laufwerk_Click(sender As Object, e As EventArgs)
         Dim strLaufwerk As String = CType(sender, Button).Text.Substring(0, 3)
-        Dim strZiel As String = strLaufwerk & strNameSicherung & "\"
+        Sicherung_anlegen(strLaufwerk & strNameSicherung & "\", CType(sender, Button).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Die Sicherung in ein gewähltes Verzeichnis; btn_Selber_Suchen im Hauptmenü findet sie dort.
+    ''' </summary>
+    Private Sub Verzeichnis_Click(sender As Object, e As EventArgs)
+        Using Dialog As New FolderBrowserDialog With {.Description = "Verzeichnis für die zusätzliche Datensicherung wählen"}
+            If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+            Sicherung_anlegen(Dialog.SelectedPath & "\", Dialog.SelectedPath)
+        End Using
+    End Sub
+
+    Private Sub Sicherung_anlegen(strZiel As String, strAnzeige As String)
         Dim strZipDatei As String = strZiel & strNameSicherung & "_" & Format(Now, "yyyy-MM-dd_HH-mm-ss") & ".zip"
 
-        If MsgBox("Datensicherung auf " & CType(sender, Button).Text & " anlegen?" & lf2 & strZipDatei, MsgBoxStyle.Question + MsgBoxStyle.YesNo, strPA) = MsgBoxResult.No Then Exit Sub
+        If MsgBox("Datensicherung auf " & strAnzeige & " anlegen?" & lf2 & strZipDatei, MsgBoxStyle.Question + MsgBoxStyle.YesNo, strPA) = MsgBoxResult.No Then Exit Sub
 
         Try
             Directory.CreateDirectory(strZiel)

@@ -43,7 +43,7 @@ Public Class frm_Fahrtkosten
                 If Adresse(intA).Name = frm_Rechnungen.cbo_von.Text Then
                     With Kosten(DSKosten)
                         .strBelegNr = byNutzer_im_Programm & "-F-" & DS
-                        .KostenArt = "Fahrkosten"
+                        .KostenArt = "Fahrtkosten"
                         .dblFK_Taxi = Adresse(intA).dblTaxi
                         .dblFK_ÖPNV = Adresse(intA).dblÖPNV
                         .Entfernung = Adresse(intA).intKM
@@ -59,6 +59,8 @@ Public Class frm_Fahrtkosten
             If frm_Rechnungen.funcRechnung_prüfen = True Then
                 With Kosten(DSKosten)
                     .BelegNr = DS ' enthält Nr des ausgewählten Eintrags, ggf. für Löschvorgang
+                    .byQuelle = 1
+                    .DS_Quelle = DS
 
                     .Beihilfeberechtigter = strNutzer
                     .Rechnungsgeber = Rechnungen(DS).ReGeber

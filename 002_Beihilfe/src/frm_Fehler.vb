@@ -153,6 +153,7 @@ Public Class frm_Fehler
             .Text = pr.DocumentName
             .MinimumSize = New Size(375, 250)
             .Document = pr
+            Start.pr.Druckknopf(PrintPreviewDialog1, True)
             ' pr.Print sends the page to the printer only when the preview returns OK.
             If .ShowDialog() = DialogResult.OK Then pr.Print()
         End With
@@ -167,7 +168,7 @@ Public Class frm_Fehler
         With e.Graphics
             ' From here on, all coordinates are millimetres. Text starts 10 mm from the top left,
             ' the system block at 190 mm and the footer at 270 mm.
-            .PageUnit = (GraphicsUnit.Millimeter)
+            pr.Millimeter(e.Graphics)
             .DrawString("-------------------------------------------------------", pr.Font12, pr.FColor, PX, PY)
             .DrawString("F E H L E R P R O T O K O L L", pr.Font14B, pr.FColor, PX, PY + 6)
             .DrawString(Now.ToString, pr.Font12, pr.FColor, PX + 130, PY + 6)

@@ -52,6 +52,7 @@ Public Class frm_Freischaltung
             .Text = PD.DocumentName
             .MinimumSize = New Size(375, 250)
             .Document = PD
+            pr.Druckknopf(PrintPreviewDialog1, True)
             If .ShowDialog() = DialogResult.OK Then PD.Print()
         End With
     End Sub
@@ -72,7 +73,7 @@ Public Class frm_Freischaltung
     End Sub
 
     Private Sub PD_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PD.PrintPage
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         PX = 25
         PY = 20
 

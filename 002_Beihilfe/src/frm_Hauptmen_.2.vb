@@ -492,6 +492,8 @@ Partial Public Class frm_Hauptmenü
 				chk_Ehegatte_andere_Versicherung.Checked = False
 
 				Kundendaten.Ehegatte_PKV = 0
+				DatenVersicherung.Ehegatte_VersicherungName = ""
+				lbl_Vers_Ehegatte.Text = ""
 
 			Case 1
 				tb_Kind1_Erstattung_Vers.Text = 0
@@ -509,6 +511,7 @@ Partial Public Class frm_Hauptmenü
 				tb_Telefon_Kind1.Text = ""
 
 				lbl_Vers_Kind1.Text = ""
+				DatenVersicherung.Kind1_VersicherungName = ""
 				' Setting Checked in code does not raise the Click event, so the child's PKV
 				' handler does not run here. The next line resets Kind1_PKV explicitly for that
 				' reason. The same applies to the other children below.
@@ -532,6 +535,7 @@ Partial Public Class frm_Hauptmenü
 				tb_Telefon_Kind2.Text = ""
 
 				lbl_Vers_Kind2.Text = ""
+				DatenVersicherung.Kind2_VersicherungName = ""
 				rdb_Kind2_PKV_Antragsteller.Checked = True
 
 				Kundendaten.Kind2_PKV = 0
@@ -552,6 +556,7 @@ Partial Public Class frm_Hauptmenü
 				tb_Telefon_Kind3.Text = ""
 
 				lbl_Vers_Kind3.Text = ""
+				DatenVersicherung.Kind3_VersicherungName = ""
 				rdb_Kind3_PKV_Antragsteller.Checked = True
 
 				Kundendaten.Kind3_PKV = 0
@@ -572,6 +577,7 @@ Partial Public Class frm_Hauptmenü
 				tb_Telefon_Kind4.Text = ""
 
 				lbl_Vers_Kind4.Text = ""
+				DatenVersicherung.Kind4_VersicherungName = ""
 				rdb_Kind4_PKV_Antragsteller.Checked = True
 
 				Kundendaten.Kind4_PKV = 0
@@ -592,6 +598,7 @@ Partial Public Class frm_Hauptmenü
 				tb_Telefon_Kind5.Text = ""
 
 				lbl_Vers_Kind5.Text = ""
+				DatenVersicherung.Kind5_VersicherungName = ""
 				rdb_Kind5_PKV_Antragsteller.Checked = True
 
 				Kundendaten.Kind5_PKV = 0
@@ -612,6 +619,7 @@ Partial Public Class frm_Hauptmenü
 				tb_Telefon_Kind6.Text = ""
 
 				lbl_Vers_Kind6.Text = ""
+				DatenVersicherung.Kind6_VersicherungName = ""
 				rdb_Kind6_PKV_Antragsteller.Checked = True
 
 				Kundendaten.Kind6_PKV = 0
@@ -619,9 +627,9 @@ Partial Public Class frm_Hauptmenü
 		End Select
 
 		' This deletes only the vaccination file for this person. File.Delete does not throw when
-		' the file does not exist. For byKind 0 the name becomes "Impfdaten_Kind0.txt". PfadDaten
+		' the file does not exist. For byKind 0 it is "Impfdaten_Ehegatte.txt". PfadDaten
 		' must end with a path separator, because the name is appended directly.
-		File.Delete(ProgVariablen.PfadDaten & "Impfdaten_Kind" & byKind & ".txt")
+		File.Delete(ProgVariablen.PfadDaten & "Impfdaten_" & If(byKind = 0, "Ehegatte", "Kind" & byKind) & ".txt")
 
 		' Only personal data is cleared. Doctor visits and receipt submissions for this person
 		' stay stored and must be deleted separately.

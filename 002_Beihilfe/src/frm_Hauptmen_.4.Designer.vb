@@ -450,7 +450,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_Vers_offen.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_Vers_offen.Location = New System.Drawing.Point(678, 185)
         Me.lbl_Vers_offen.Name = "lbl_Vers_offen"
-        Me.lbl_Vers_offen.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_Vers_offen.Size = New System.Drawing.Size(98, 22)
         Me.lbl_Vers_offen.TabIndex = 125
         Me.lbl_Vers_offen.Text = "0,00 €"
         Me.lbl_Vers_offen.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -471,7 +471,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_Beihilfe_offen.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_Beihilfe_offen.Location = New System.Drawing.Point(678, 165)
         Me.lbl_Beihilfe_offen.Name = "lbl_Beihilfe_offen"
-        Me.lbl_Beihilfe_offen.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_Beihilfe_offen.Size = New System.Drawing.Size(98, 22)
         Me.lbl_Beihilfe_offen.TabIndex = 123
         Me.lbl_Beihilfe_offen.Text = "0,00 €"
         Me.lbl_Beihilfe_offen.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -511,7 +511,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_Erstattung_möglich.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_Erstattung_möglich.Location = New System.Drawing.Point(1095, 201)
         Me.lbl_Erstattung_möglich.Name = "lbl_Erstattung_möglich"
-        Me.lbl_Erstattung_möglich.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_Erstattung_möglich.Size = New System.Drawing.Size(98, 22)
         Me.lbl_Erstattung_möglich.TabIndex = 129
         Me.lbl_Erstattung_möglich.Text = "0,00 €"
         Me.lbl_Erstattung_möglich.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -531,7 +531,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_noch_offen_Anträge.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_noch_offen_Anträge.Location = New System.Drawing.Point(678, 207)
         Me.lbl_noch_offen_Anträge.Name = "lbl_noch_offen_Anträge"
-        Me.lbl_noch_offen_Anträge.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_noch_offen_Anträge.Size = New System.Drawing.Size(98, 22)
         Me.lbl_noch_offen_Anträge.TabIndex = 133
         Me.lbl_noch_offen_Anträge.Text = "0,00 €"
         Me.lbl_noch_offen_Anträge.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -552,7 +552,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_Erstattung_möglich_Beihilfe.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_Erstattung_möglich_Beihilfe.Location = New System.Drawing.Point(1095, 159)
         Me.lbl_Erstattung_möglich_Beihilfe.Name = "lbl_Erstattung_möglich_Beihilfe"
-        Me.lbl_Erstattung_möglich_Beihilfe.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_Erstattung_möglich_Beihilfe.Size = New System.Drawing.Size(98, 22)
         Me.lbl_Erstattung_möglich_Beihilfe.TabIndex = 137
         Me.lbl_Erstattung_möglich_Beihilfe.Text = "0,00 €"
         Me.lbl_Erstattung_möglich_Beihilfe.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -563,7 +563,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_Erstattung_möglich_Vers.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_Erstattung_möglich_Vers.Location = New System.Drawing.Point(1095, 180)
         Me.lbl_Erstattung_möglich_Vers.Name = "lbl_Erstattung_möglich_Vers"
-        Me.lbl_Erstattung_möglich_Vers.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_Erstattung_möglich_Vers.Size = New System.Drawing.Size(98, 22)
         Me.lbl_Erstattung_möglich_Vers.TabIndex = 138
         Me.lbl_Erstattung_möglich_Vers.Text = "0,00 €"
         Me.lbl_Erstattung_möglich_Vers.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -603,7 +603,7 @@ Partial Class frm_Hauptmenü
         Me.lbl_nicht_bezahlt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lbl_nicht_bezahlt.Location = New System.Drawing.Point(892, 132)
         Me.lbl_nicht_bezahlt.Name = "lbl_nicht_bezahlt"
-        Me.lbl_nicht_bezahlt.Size = New System.Drawing.Size(98, 18)
+        Me.lbl_nicht_bezahlt.Size = New System.Drawing.Size(98, 22)
         Me.lbl_nicht_bezahlt.TabIndex = 142
         Me.lbl_nicht_bezahlt.Text = "0,00 €"
         Me.lbl_nicht_bezahlt.TextAlign = System.Drawing.ContentAlignment.MiddleRight

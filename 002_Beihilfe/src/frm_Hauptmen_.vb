@@ -83,7 +83,7 @@ Partial Public Class frm_Hauptmenü
         Help.ShowHelp(Me, ProgVariablen.PfadHilfedatei, HelpNavigator.TopicId, "53")
     End Sub
 
-    Private Sub btn_Prognose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Prognose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Prognose.Click
 
         Me.Enabled = False
         With frm_Prognose

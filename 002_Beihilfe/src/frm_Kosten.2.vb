@@ -5,12 +5,15 @@ Partial Public Class frm_Kosten
     Inherits Form
 
     Public Sub Datensatz_setzen()
-            ' DS = -1 means no record is selected. Nothing is loaded in that case, nor while the
-            ' archive box is checked.
-            If DS = -1 Or chk_Archiv.Checked Then Exit Sub
+            ' DS = -1 means no record is selected. Nothing is loaded in that case. (The archive box
+            ' is the shown record's own flag, set below, and must not keep the next one from loading.)
+            If DS = -1 Then Exit Sub
             ' This stays True only while the controls are filled from the record. It is cleared
             ' before the date is set.
             flag_Datensatz_setzen = True
+            ' The prices are looked up by the issuer in the combo, which still shows the entry
+            ' before; they belong to this entry's issuer.
+            cbo_Rechnungsgeber.Text = Start.Kosten(DS).Rechnungsgeber
             Fahrtkosten_Preise_setzen()
 
             rdb_keine_Fahrtkosten.Checked = True
@@ -278,6 +281,9 @@ Partial Public Class frm_Kosten
         ' Validation and slot allocation in btn_Kosten_speichern_Click only run while this flag is
         ' set.
         flag_neu = True
+        ' Until it is saved the new entry has no slot. The travel cost parts write into Kosten(DS),
+        ' so DS points past the used slots rather than at the entry shown last.
+        DS = maxKosten + 1
         rdb_keine_Fahrtkosten.Checked = True
         flag_Fahrtkosteneingabe = False
 
@@ -290,6 +296,7 @@ Partial Public Class frm_Kosten
         cbo_Rechnungsgeber.Text = ""
         tb_Bemerkung.Text = ""
         tb_Summe.Text = "0"
+        tb_Entfernung.Text = "0"
         tb_BelegNr.Text = "0"
         tb_Summe_nicht_erstattet.Text = "0"
         lbl_Scanverknüpfung.Text = ""

@@ -14,12 +14,12 @@ Partial Public Class frm_Kosten
             .Item("xBeihilfeberechtigter", zeile).Value = Kosten(DS).Beihilfeberechtigter
             .Item("xDatum", zeile).Value = Kosten(DS).dtDatum
             .Item("xBeleg", zeile).Value = Kosten(DS).strBelegNr
-            .Item("xbelegart", zeile).Value = Kosten(DS).Belegart
-            .Item("xSteuerrelevant", zeile).Value = Kosten(DS).flag_Steuerrelevant
+            .Item("xBelegart", zeile).Value = Kosten(DS).Belegart
+            .Item("xsteuerrelevant", zeile).Value = Kosten(DS).flag_Steuerrelevant
             .Item("xZuzahlungrelevant", zeile).Value = Kosten(DS).flag_Zuzahlungsrelevant
             .Item("xSumme", zeile).Value = Kosten(DS).dblKosten
             .Item("xoffen", zeile).Value = Kosten(DS).dblKosten_nichterstattet
-            .Item("Xkosten", zeile).Value = Kosten(DS).KostenArt
+            .Item("xKosten", zeile).Value = Kosten(DS).KostenArt
             .Item("xGrund", zeile).Value = Kosten(DS).KostenGrund
             .Item("xPatient", zeile).Value = Kosten(DS).Patient
             .Item("xRechnungsgeber", zeile).Value = Kosten(DS).Rechnungsgeber
@@ -297,6 +297,7 @@ Partial Public Class frm_Kosten
             .Text = PD.DocumentName
             .MinimumSize = New Drawing.Size(375, 250)
             .Document = PD
+            pr.Druckknopf(PrintPreviewDialog1, True)
             If .ShowDialog() = DialogResult.OK Then PD.Print()
         End With
         btn_Reset_Grid.Enabled = True
@@ -320,6 +321,7 @@ Partial Public Class frm_Kosten
             .Text = PD.DocumentName
             .MinimumSize = New Drawing.Size(375, 250)
             .Document = PD
+            pr.Druckknopf(PrintPreviewDialog1, True)
             If .ShowDialog() = DialogResult.OK Then PD.Print()
         End With
         btn_Reset_Grid.Enabled = True
@@ -333,7 +335,7 @@ Partial Public Class frm_Kosten
         ClassProgs.DemoDruck(e, True, False)
         PX = 15
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             v += 1
             ' The totals line appears only on the first page.
             If v = 1 Then
@@ -351,7 +353,7 @@ Partial Public Class frm_Kosten
             For u = u To DaGr_Kosten.RowCount
                 If u = DaGr_Kosten.RowCount Then
                     e.HasMorePages = False
-                    e.Graphics.DrawString(strWerbung, pr.Font8, Brushes.Black, PX, 285)
+                    e.Graphics.DrawString(strWerbung, pr.Font8, Brushes.Black, PX, 200)
                     u = 0
                     v = 0
                     w = 0
@@ -379,7 +381,7 @@ Partial Public Class frm_Kosten
                             .DrawString("Ja", pr.Font8, pr.FColor, PX + Verschiebewert + 79, PY)
                         End If
                         .DrawString(DaGr_Kosten.Item("xGrund", u).Value.ToString, pr.Font8, pr.FColor, PX + Verschiebewert + 120, PY)
-                        .DrawString(DaGr_Kosten.Item("xkosten", u).Value, pr.Font8, pr.FColor, PX + Verschiebewert + 93, PY)
+                        .DrawString(DaGr_Kosten.Item("xKosten", u).Value, pr.Font8, pr.FColor, PX + Verschiebewert + 93, PY)
                         .DrawString(DaGr_Kosten.Item("xPatient", u).Value, pr.Font8, pr.FColor, PX + Verschiebewert + 173, PY - 0.5)
                         .DrawString(DaGr_Kosten.Item("xRechnungsgeber", u).Value, pr.Font8, pr.FColor, PX + Verschiebewert + 173, PY + 2.8)
                         .DrawString(DaGr_Kosten.Item("xBemerkung", u).Value, pr.Font8, pr.FColor, PX + Verschiebewert + 218, PY)
@@ -570,7 +572,7 @@ Partial Public Class frm_Kosten
         tb_Einkünfte.BackColor = Color.Yellow
     End Sub
 
-    Private Sub chk_Archiv_anzeigen_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_Archiv_anzeigen_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Archiv_anzeigen.CheckedChanged
         ' Switching modes drops any filter and refills the grid.
         strSuchbegriff = ""
         If chk_Archiv_anzeigen.Checked Then
@@ -587,7 +589,7 @@ Partial Public Class frm_Kosten
         DaGr_Kosten_füllen()
     End Sub
 
-    Private Sub btn_für_Archiv_auswählen_Click(sender As Object, e As EventArgs)
+    Private Sub btn_für_Archiv_auswählen_Click(sender As Object, e As EventArgs) Handles btn_für_Archiv_auswählen.Click
         With btn_für_Archiv_auswählen
             ' The button colour serves as the mode flag: Coral means selection mode is on, with
             ' MultiSelect enabled.

@@ -23,7 +23,7 @@ Partial Public Class frm_Kosten
         ClassProgs.Kopf_Drucken(e, 11, v, "", "")
         ClassProgs.DemoDruck(e, False, False)
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             v += 1
             For u = u To DaGr_Kosten.RowCount
                 If u = DaGr_Kosten.RowCount Then
@@ -70,7 +70,7 @@ Partial Public Class frm_Kosten
         ClassProgs.Kopf_Drucken(e, 12, v, "", "")
         ClassProgs.DemoDruck(e, True, False)
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             v += 1
             For u = u To DaGr_Kosten.RowCount
                 If u = DaGr_Kosten.RowCount Then

@@ -216,6 +216,7 @@ Public Class frm_Medikamente
             .Text = PD.DocumentName
             .MinimumSize = New Size(375, 250)
             .Document = PD
+            pr.Druckknopf(PrintPreviewDialog1, True)
             If .ShowDialog() = DialogResult.OK Then PD.Print()
         End With
     End Sub
@@ -226,7 +227,7 @@ Public Class frm_Medikamente
     Private Sub PD_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PD.PrintPage
         ClassProgs.Kopf_Drucken(e, 6, page, "", "")
         ClassProgs.DemoDruck(e, True, False)
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         page += 1
 
         With DaGr_Medikamente

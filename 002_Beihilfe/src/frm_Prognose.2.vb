@@ -151,7 +151,7 @@ Partial Public Class frm_Prognose
 
     End Sub
 
-    Private Sub btn_alle_Jahre_Click(sender As Object, e As EventArgs)
+    Private Sub btn_alle_Jahre_Click(sender As Object, e As EventArgs) Handles btn_alle_Jahre.Click
 
         btn_aktuelles_Jahr.BackColor = Color.PeachPuff
         btn_alle_Jahre.BackColor = Color.LightGreen
@@ -163,7 +163,7 @@ Partial Public Class frm_Prognose
 
     End Sub
 
-    Private Sub btn_aktuelles_Jahr_Click(sender As Object, e As EventArgs)
+    Private Sub btn_aktuelles_Jahr_Click(sender As Object, e As EventArgs) Handles btn_aktuelles_Jahr.Click
 
         btn_aktuelles_Jahr.BackColor = Color.LightGreen
         btn_alle_Jahre.BackColor = Color.PeachPuff
@@ -179,7 +179,8 @@ Partial Public Class frm_Prognose
     ''' A single handler rebuilds the chart for whichever person button is checked. When several
     ''' tests match, the last one wins.
     ''' </summary>
-    Private Sub rdb_Antragsteller_CheckedChanged(sender As Object, e As EventArgs) Handles rdb_Kind6.CheckedChanged
+    Private Sub rdb_Antragsteller_CheckedChanged(sender As Object, e As EventArgs) Handles rdb_Kind6.CheckedChanged, rdb_alle.CheckedChanged, rdb_Antragsteller.CheckedChanged,
+        rdb_Ehegatte.CheckedChanged, rdb_Kind1.CheckedChanged, rdb_Kind2.CheckedChanged, rdb_Kind3.CheckedChanged, rdb_Kind4.CheckedChanged, rdb_Kind5.CheckedChanged
         ' An empty strGrafikart means no chart kind has been chosen yet, so a button change alone
         ' draws nothing.
         If strGrafikart <> "" Then
@@ -229,7 +230,7 @@ Partial Public Class frm_Prognose
     ''' is set from code. It copies the chosen person's thresholds and deductibles into the form
     ''' fields. With no person checked, the fields keep their previous values.
     ''' </summary>
-    Private Sub rdb_BRE_CheckedChanged(sender As Object, e As EventArgs) Handles rdb_BRE_Kind3.Click, rdb_BRE_Kind2.Click, rdb_BRE_Kind1.Click, rdb_BRE_Ehegatte.Click, rdb_BRE_Antragsteller.Click, rdb_BRE_Kind6.Click
+    Private Sub rdb_BRE_CheckedChanged(sender As Object, e As EventArgs) Handles rdb_BRE_Kind3.Click, rdb_BRE_Kind2.Click, rdb_BRE_Kind1.Click, rdb_BRE_Ehegatte.Click, rdb_BRE_Antragsteller.Click, rdb_BRE_Kind6.Click, rdb_BRE_Kind4.Click, rdb_BRE_Kind5.Click
 
         With Kundendaten
             If rdb_BRE_Antragsteller.Checked Then
@@ -427,7 +428,7 @@ Partial Public Class frm_Prognose
 
     End Sub
 
-    Private Sub btn_Auswertung_Versicherung_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Auswertung_Versicherung_Click(sender As Object, e As EventArgs) Handles btn_Auswertung_Versicherung.Click
 
         btn_Grafik.Visible = True
         btn_Auswertung_Versicherung.BackColor = Color.LightGreen
@@ -454,7 +455,7 @@ Partial Public Class frm_Prognose
 
     End Sub
 
-    Private Sub chk_mit_BRE_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_mit_BRE_CheckedChanged(sender As Object, e As EventArgs) Handles chk_mit_BRE.CheckedChanged
 
         Grid_BRE_füllen()
 
@@ -596,7 +597,7 @@ Partial Public Class frm_Prognose
         Hilfe_anzeigen("20")
     End Sub
 
-    Private Sub DaGr_Beihilfe_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub DaGr_Beihilfe_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DaGr_Beihilfe.CellMouseClick
 
         ' RowIndex is -1 for the header row, which is ignored.
         If e.RowIndex <> -1 Then
@@ -622,7 +623,7 @@ Partial Public Class frm_Prognose
 
     End Sub
 
-    Private Sub DaGr_Beihilfe_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub DaGr_Beihilfe_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DaGr_Beihilfe.CellMouseDoubleClick
 
         ' This form is closed before the invoice form is opened through the main menu button.
         btn_schließen.PerformClick()

@@ -2,9 +2,9 @@ Partial Public Class frm_Prognose
     Inherits System.Windows.Forms.Form
 
     Sub GridBeihilfe_Filtern()
-        ' Totals start from zero on each run. dbl_Beihilfe_erwartet is not reset here, yet it is
-        ' still shown.
+        ' Totals start from zero on each run.
         dblSumme_Rechnungen_Beihilfe = 0
+        dbl_Beihilfe_erwartet = 0
         dblBeihilfe_Abzug = 0
         dbl_Beihilfe_beihilfefähig = 0
         dbl_Beihilfe_erstattet = 0
@@ -31,10 +31,11 @@ Partial Public Class frm_Prognose
                         ' amount (column 8). For example, 120.00 − 100.00 = 20.00.
                         dblBeihilfe_Abzug += (CDbl(DaGr_Beihilfe(6, i).Value) - CDbl(DaGr_Beihilfe(8, i).Value))
                         dbl_Beihilfe_beihilfefähig += CDbl(DaGr_Beihilfe(8, i).Value)
-                        dbl_Beihilfe_erstattet += CDbl(DaGr_Beihilfe(9, i).Value)
+                        dbl_Beihilfe_erwartet += CDbl(DaGr_Beihilfe(9, i).Value)
+                        dbl_Beihilfe_erstattet += CDbl(DaGr_Beihilfe(10, i).Value)
                         ' CInt rounds each row's percentage to an integer before it is added to
                         ' the total.
-                        intBeihilfe_erstattet_Prozent += CInt(DaGr_Beihilfe(11, i).Value)
+                        intBeihilfe_erstattet_Prozent += CInt(DaGr_Beihilfe(12, i).Value)
                     End If
                 Next
             End If
@@ -64,7 +65,7 @@ Partial Public Class frm_Prognose
         Hilfe_anzeigen("22")
     End Sub
 
-    Private Sub DaGr_Vers_CellMouseDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DaGr_Vers_CellMouseDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DaGr_Vers.CellMouseDoubleClick
 
         ' This window closes and the invoice window opens before the record is selected in it.
         ' Column 0 supplies the value passed to Datensatz_setzen.
@@ -74,7 +75,7 @@ Partial Public Class frm_Prognose
         DS = DaGr_Vers(0, e.RowIndex).Value
         frm_Rechnungen.Datensatz_setzen(DS)
     End Sub
-    Private Sub DaGr_Vers_CellMouseClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DaGr_Vers_CellMouseClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DaGr_Vers.CellMouseClick
 
         ' A header click has RowIndex -1 and no cell value to filter on.
         If e.RowIndex = -1 Then Exit Sub
@@ -102,6 +103,7 @@ Partial Public Class frm_Prognose
         dblSumme_Rechnungen_Vers = 0
         dbl_Vers_erstattet = 0
         dbl_Vers_erwartet_Summe = 0
+        dbl_Vers_Diff = 0
         ' Anzahl_Positionen is shared with the medical-aid grid, so each filter run overwrites the
         ' count the other one used.
         Anzahl_Positionen = 0
@@ -120,6 +122,7 @@ Partial Public Class frm_Prognose
                         dbl_Vers_erwartet_Summe += CDbl(DaGr_Vers("xxVers_erwartet", i).Value)
                         dblSumme_Rechnungen_Vers += CDbl(DaGr_Vers(6, i).Value)
                         dbl_Vers_erstattet += CDbl(DaGr_Vers("xxVers_Erstattet", i).Value)
+                        dbl_Vers_Diff += CDbl(DaGr_Vers("xxDiff", i).Value)
                         intVers_erstattet_Prozent += CInt(DaGr_Vers("xxVers_erstattet_Prozent", i).Value)
                     End If
                 Next
@@ -145,7 +148,7 @@ Partial Public Class frm_Prognose
         lbl_Vers_Diff.Text = dbl_Vers_Diff.ToString("C")
     End Sub
 
-    Private Sub chk_mit_SB_Click(sender As Object, e As EventArgs)
+    Private Sub chk_mit_SB_Click(sender As Object, e As EventArgs) Handles chk_mit_SB.Click
         Grid_BRE_füllen()
     End Sub
 

@@ -166,11 +166,8 @@ Partial Public Class frm_Prognose
             For i As Integer = 0 To maxAlleRechnungen
                 With Rechnungen(i)
                     If .dtVers_beantragt_am <> Nothing Then
-                        intProzent = .intProzentVers
-                        If intProzent = 0 Then
-                            ClassProgs.Einzel_Einstellung_Person_laden(i)
-                            intProzent = Prozentsatz_Vers
-                        End If
+                        ClassProgs.Einzel_Einstellung_Person_laden(i)
+                        intProzent = Prozentsatz_Vers
                         dblErwartet = .dblReSumme * intProzent / 100
                         intErst_Prozent = 0
                         If .dblReSumme <> 0 Then intErst_Prozent = CInt(.dblVers_erst_Summe * 100 / .dblReSumme)

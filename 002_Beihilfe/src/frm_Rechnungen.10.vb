@@ -13,7 +13,7 @@ Partial Public Class frm_Rechnungen
         Dim g As Graphics = e.Graphics
         ' From here on, every coordinate is in millimetres, including the integer rectangles for
         ' the template image and the white boxes.
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         PX = 25.0
         PY = 35.0
 
@@ -149,10 +149,8 @@ Partial Public Class frm_Rechnungen
             ' als PrintpreviewDialog - sichtbar
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
-                ' Hides the first item of the dialog's tool strip. This relies on Controls(1)
-                ' being a ToolStrip; any other control there makes DirectCast throw
-                ' InvalidCastException.
-                If flag_Druckvorschau Then DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                ' Hides the print button of the dialog's tool strip.
+                If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
                 .Size = New Size(PrintviewWidth, printviewHeight)
                 .Text = PD.DocumentName
                 .MinimumSize = New Size(375, 250)
@@ -202,7 +200,7 @@ Partial Public Class frm_Rechnungen
         Summe_Einreichungen_Kinder = 0.0
 
         Dim g As Graphics = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
 
         Dim zielRechteck As New Rectangle(17, 10, 167, 270)
         Dim meinbild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BNA_Zusammenstellung.jpg")
@@ -361,7 +359,7 @@ Partial Public Class frm_Rechnungen
             ' als PrintpreviewDialog - sichtbar
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
-                If flag_Druckvorschau Then DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
                 .Size = New Size(PrintviewWidth, printviewHeight)
                 .Text = PD.DocumentName
                 .MinimumSize = New Size(375, 250)
@@ -387,7 +385,7 @@ Partial Public Class frm_Rechnungen
         Dim Summe_Erstattung_von_Andere_Seite_Total As Double = 0.0
         BelegNr = 1
         Dim g As Graphics = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         PX = 15
         PY = 21
 
@@ -516,7 +514,7 @@ Partial Public Class frm_Rechnungen
             ' als PrintpreviewDialog - sichtbar
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
-                DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                pr.Druckknopf(PrintPreviewDialog1, False)
                 .Size = New Size(PrintviewWidth, printviewHeight)
                 .Text = PD.DocumentName
                 .MinimumSize = New Size(375, 250)

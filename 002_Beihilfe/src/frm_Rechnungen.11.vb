@@ -28,7 +28,7 @@ Partial Public Class frm_Rechnungen
         Dim sz As System.Drawing.Graphics = e.Graphics
         ' The page unit must be set before anything is drawn, so that all following coordinates
         ' and rectangles are read as millimetres.
-        sz.PageUnit = System.Drawing.GraphicsUnit.Millimeter
+        pr.Millimeter(sz)
 
         Start.PX = 20
         Start.PY = 65
@@ -173,7 +173,7 @@ Partial Public Class frm_Rechnungen
         ' preview or copy would add onto the last total.
         dbl_SH_ZwS1 = 0
         Dim sz As System.Drawing.Graphics = e.Graphics
-        sz.PageUnit = System.Drawing.GraphicsUnit.Millimeter
+        pr.Millimeter(sz)
 
         Dim Summe_Beleg As Double
         Dim Name() As String
@@ -286,9 +286,7 @@ Partial Public Class frm_Rechnungen
                 PrintPreviewDialog1 = New PrintPreviewDialog
 
                 With PrintPreviewDialog1
-                    ' This relies on the preview dialog's control order. Controls(1) must be its
-                    ' ToolStrip, or DirectCast throws.
-                    If flag_Druckvorschau Then DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New System.Drawing.Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New System.Drawing.Size(375, 250)
@@ -336,7 +334,7 @@ Partial Public Class frm_Rechnungen
         BelegNr = 1
 
         Dim sz As System.Drawing.Graphics = e.Graphics
-        sz.PageUnit = System.Drawing.GraphicsUnit.Millimeter
+        pr.Millimeter(sz)
 
         Dim imageRectangle As New Rectangle(-4, -3, 217, 295)
         Dim imageToPrint As Image = Image.FromFile(ProgVariablen.PfadFormulare & "SL_Summen.jpg")
@@ -450,7 +448,7 @@ Partial Public Class frm_Rechnungen
         Dim Pflege_vP As Single = 225
 
         Dim sz As System.Drawing.Graphics = e.Graphics
-        sz.PageUnit = System.Drawing.GraphicsUnit.Millimeter
+        pr.Millimeter(sz)
 
         Dim imageRectangle As New Rectangle(-4, -3, 213, 295)
         Dim imageToPrint As Image = Image.FromFile(ProgVariablen.PfadFormulare & "SL_Summen_Pflege.jpg")
@@ -608,7 +606,7 @@ Partial Public Class frm_Rechnungen
                 PrintPreviewDialog1 = New PrintPreviewDialog
 
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New System.Drawing.Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New System.Drawing.Size(375, 250)

@@ -19,7 +19,7 @@ Partial Public Class frm_Rechnungen
         Dim Preis As String()
         i = 1
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             ' Sizes are in millimetres from here on; the form image is drawn over 300 × 210 mm,
             ' starting slightly outside the top-left corner.
             Dim rectDest As New Rectangle(-4, -2, 300, 210)
@@ -152,7 +152,7 @@ Partial Public Class frm_Rechnungen
                     If flag_Druckvorschau Then
                         ' Hides the first button of the preview toolbar, so printing from the
                         ' preview goes through the OK result below.
-                        CType(.Controls.Item(1), System.Windows.Forms.ToolStrip).Items(0).Visible = False
+                        pr.Druckknopf(PrintPreviewDialog1, False)
                     End If
                     .Size = New System.Drawing.Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
@@ -222,7 +222,7 @@ Partial Public Class frm_Rechnungen
         ' Belegdruck
         Seite += 1
         PX = 15
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         PX = 10
         PY = 10
         ClassProgs.DemoDruck(e, False, False)
@@ -391,7 +391,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Anscheiben_drucken(sender As Object, e As PrintPageEventArgs)
         ' Anschreiben zum Beihilfeantrag drucken
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
         End With
         PX = 15
         PY = 10

@@ -13,7 +13,7 @@ Partial Public Class frm_Rechnungen
 
         flag_FormularFehler = False
         ' All coordinates in these methods are millimetres from the top left corner of the page.
-        Gr = e.Graphics : Gr.PageUnit = GraphicsUnit.Millimeter
+        Gr = e.Graphics : pr.Millimeter(Gr)
         ' The offset of -3/-2 mm and the size of 211 x 296 mm place the form scan. Every field
         ' coordinate below is relative to this placement, so changing it moves all fields.
         BildRect = New Rectangle(-3, -2, 211, 296)
@@ -93,7 +93,7 @@ Partial Public Class frm_Rechnungen
         ' Ausdruck des AXA-Formular 
         Dim Bild As System.Drawing.Image, BildRect As Rectangle
         Dim gr As Graphics
-        gr = e.Graphics : gr.PageUnit = GraphicsUnit.Millimeter
+        gr = e.Graphics : pr.Millimeter(gr)
         BildRect = New Rectangle(-3, -2, 211, 296)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "AXA_S2.jpg")
         gr.DrawImage(Bild, BildRect)
@@ -157,7 +157,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Formular_Allianz_drucken(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         ' Ausdruck des Allianz-Formulars 
         Dim Bild As System.Drawing.Image, BildRect As Rectangle
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Allianz.jpg")
         BildRect = New Rectangle(-2, -2, 210, 295)
         e.Graphics.DrawImage(Bild, BildRect)
@@ -187,7 +187,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Formular_UKV_drucken(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         ' Ausdruck des UKV-Formules
         Dim Bild As System.Drawing.Image, BildRect As Rectangle
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         BildRect = New Rectangle(-2, -2, 208, 295)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "UKV.jpg")
         e.Graphics.DrawImage(Bild, BildRect)
@@ -268,7 +268,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Formular_BayernBKK_drucken(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         ' Ausdruck des Bayern-BKK-Formules
         Dim Bild As System.Drawing.Image, BildRect As Rectangle
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         BildRect = New Rectangle(-2, -2, 208, 295)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_BayernBKK.jpg")
         e.Graphics.DrawImage(Bild, BildRect)

@@ -36,7 +36,7 @@ Partial Public Class frm_Rechnungen
 
         With e.Graphics					  'e = Drucker
 
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             PX = 15
             PY = 10
             ClassProgs.DemoDruck(e, False, False)
@@ -319,7 +319,7 @@ Partial Public Class frm_Rechnungen
         With e.Graphics
 
             'Graphics Objekt übernehmen
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             Dim rect5 As New Rectangle(-2, -3, 210, 295)
             ' The scan must exist under PfadFormulare, or Image.FromFile throws
             ' FileNotFoundException. It is stretched to 210 x 295 mm from -2, -3, and every fixed

@@ -5,7 +5,7 @@ Partial Public Class frm_Rechnungen
         flag_FormularFehler = False
         Dim g As Graphics = e.Graphics
         ' From here on every coordinate is in millimetres, matching the scanned A4 form image.
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim rec As New Rectangle(0, 0, 215, 290)
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Central_XY042.jpg")
         g.DrawImage(myImage, rec)
@@ -136,7 +136,7 @@ Partial Public Class frm_Rechnungen
         flag_FormularFehler = False
 
         Dim g As Graphics = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim rec As New Rectangle(-6, -2, 212, 297)
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Inter_Summenzusammenstellung.jpg")
         g.DrawImage(myImage, rec)
@@ -188,7 +188,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Drucken_Inter_Antrag_drucken(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
         Dim g As Graphics = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
 
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Inter_Antrag.jpg")
         Dim rec As New Rectangle(-3, -2, 211, 295)
@@ -377,7 +377,7 @@ Partial Public Class frm_Rechnungen
 
     Private Sub Formular_LKH_drucken(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim rec As New Rectangle(-2, -2, 208, 295)
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "LKH.jpg")
         e.Graphics.DrawImage(myImage, rec)
@@ -410,6 +410,7 @@ Partial Public Class frm_Rechnungen
         End If
 
         'Betrag:
+        dblVers_GesamtSumme_Einreichungen = CDbl(lbl_Summe.Text)
         Dim Betrag As String = dblVers_GesamtSumme_Einreichungen.ToString("C")
         ' Strips the currency suffix and thousands separators. For "1.234,56 €" the result is
         ' "1234,56".
@@ -440,7 +441,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Drucken_Deutscher_Ring_drucken(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
         Dim g As Graphics = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim rec As New Rectangle(-1, 0, 205, 287)
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Deutscher_Ring.bmp")
         g.DrawImage(myImage, rec)

@@ -8,7 +8,7 @@ Partial Public Class frm_Rechnungen
         Dim g As Graphics : g = e.Graphics 'Umrandung zum Testen
         ' All coordinates below are in millimetres. The scan is stretched into this rectangle, so
         ' changing its offset or size moves every printed field against the form.
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim rec As New Rectangle(-1, 0, 205, 287)
         ' The form image is loaded from disk on every printed page. If the file is missing,
         ' FromFile throws FileNotFoundException and nothing is printed.
@@ -80,7 +80,7 @@ Partial Public Class frm_Rechnungen
         ' before the columns are checked again.
         flag_FormularFehler = False ' damit alles vollständig gedruckt wird, wird diese Variable auf FALSE gesetzt und überprüft, ob auf dem Formular eingetragen werden kann
         Dim g As Graphics : g = e.Graphics 'Umrandung zum Testen
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim rec As New Rectangle(-2, -2, 212, 296)
         Dim img As Image = img.FromFile(ProgVariablen.PfadFormulare & "Antrag_Nürnberger_201605.jpg")
         g.DrawImage(img, rec)
@@ -308,7 +308,7 @@ Partial Public Class frm_Rechnungen
         flag_FormularFehler = False ' damit alles vollständig gedruckt wird, wird diese Variable auf FALSE gesetzt und überprüft, ob auf dem Formular eingetragen werden kann
         PX = 15
         Dim g As Graphics : g = e.Graphics 'Umrandung zum Testen
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim rec As New Rectangle(-3, -3, 209, 289)
         Dim img As Image = img.FromFile(ProgVariablen.PfadFormulare & "Antrag_DBV.jpg")
         g.DrawImage(img, rec)
@@ -380,9 +380,9 @@ Partial Public Class frm_Rechnungen
         For a = 0 To DaGr.Rows.Count - 1
 
             ' The printed amount comes from Rechnungen(DS), while the sum adds grid column 7. Both
-            ' must agree for the total to match the listed lines. The "xbeleg" value is converted
+            ' must agree for the total to match the listed lines. The "xBeleg" value is converted
             ' for every row, so a non-numeric value in any row throws.
-            DS = CInt(DaGr_Einreichungen.Item("xbeleg", a).Value)
+            DS = CInt(DaGr_Einreichungen.Item("xBeleg", a).Value)
             If DaGr_Einreichungen.Item(4, a).Value.ToString = Patient Then
                 art = DaGr_Einreichungen.Item(5, a).Value.ToString
 

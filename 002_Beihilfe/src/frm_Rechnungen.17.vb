@@ -149,7 +149,7 @@ Partial Public Class frm_Rechnungen
         Dim g = e.Graphics
 
         ' From here on, all coordinates and rectangle sizes are in millimetres.
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
 
         ' Image.FromFile throws FileNotFoundException if the template is not in the forms folder.
         Dim strVorlage As Image = Image.FromFile(Start.ProgVariablen.PfadFormulare & "HUK_Anschreiben.jpg")
@@ -174,13 +174,13 @@ Partial Public Class frm_Rechnungen
         Start.PY = 35
 
         Dim g = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
-
-        Start.ClassProgs.DemoDruck(e, False, False)
+        pr.Millimeter(g)
 
         Dim rect As Rectangle = New Rectangle(-3, -3, 210, 297)
         Dim strVorlage As Image = Image.FromFile(Start.ProgVariablen.PfadFormulare & "HUK_KP21001.jpg")
         g.DrawImage(strVorlage, rect)
+
+        Start.ClassProgs.DemoDruck(e, False, False)
 
         ' Blanks out part of the template before the text is drawn over it.
         e.Graphics.FillRectangle(System.Drawing.Brushes.White, New System.Drawing.Rectangle(40, 147, 48, 5))
@@ -544,7 +544,7 @@ Partial Public Class frm_Rechnungen
     End Sub
 
 
-    Private Sub btn_Hilfe_Einzelrechnung_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Hilfe_Einzelrechnung_Click(sender As Object, e As EventArgs) Handles btn_Hilfe_Einzelrechnung.Click
         frm_Hauptmenü.Hilfe_anzeigen("36")
     End Sub
 

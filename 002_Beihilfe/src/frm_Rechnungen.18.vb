@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class frm_Rechnungen
     Inherits System.Windows.Forms.Form
 
-    Private Sub btn_Summe_Erst_Vers_setzen_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Summe_Erst_Vers_setzen_Click(sender As Object, e As EventArgs) Handles btn_Summe_Erst_Vers_setzen.Click
         Dim intAnteil As Integer = Val(btn_Summe_Erst_Vers_setzen.Text)
         ' Val takes the leading number from the button text, and non-numeric text gives 0.
         ' Example: a bill of 250.00 with "80" gives 200.00.
@@ -20,14 +20,14 @@ Partial Public Class frm_Rechnungen
         ' In refund mode the grid cell is cleared and the record is saved at once. Otherwise the
         ' coral save button marks unsaved changes.
         If flag_Erstattungsmodus Then
-            dagr_Rechnungenauswahl.Item("xantragvers", Zeile_Dagr_Erstattung).Value = ""
+            dagr_Rechnungenauswahl.Item("xAntragVers", Zeile_Dagr_Erstattung).Value = ""
             Datensatz_speichern(DS)
         Else
             btn_Rechnung_speichern.BackColor = Color.Coral
         End If
     End Sub
 
-    Private Sub btn_Summe_Erst_Beihilfe_setzen_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Summe_Erst_Beihilfe_setzen_Click(sender As Object, e As EventArgs) Handles btn_Summe_Erst_Beihilfe_setzen.Click
         Dim intAnteil As Integer = Val(btn_Summe_Erst_Beihilfe_setzen.Text)
         With Rechnungen(DS)
             ' When the eligible sum is 0, rebuild it from the prescriptions first. If it is still
@@ -47,7 +47,7 @@ Partial Public Class frm_Rechnungen
                 ' This reads back the text that Beihilfe_erstattung_berechnen just wrote. The
                 ' stored sum is therefore the value as displayed, rounded to currency decimals.
                 .dblBeihilfe_erst_Summe = CDbl(tb_von_Beihilfe_erstattet.Text)
-                dagr_Rechnungenauswahl.Item("xantragbeihilfe", Zeile_Dagr_Erstattung).Value = ""
+                dagr_Rechnungenauswahl.Item("xAntragBeihilfe", Zeile_Dagr_Erstattung).Value = ""
                 Datensatz_speichern(DS)
             Else
                 btn_Rechnung_speichern.BackColor = Color.Coral
@@ -244,6 +244,7 @@ Partial Public Class frm_Rechnungen
                     .Text = PD.DocumentName
                     .MinimumSize = New System.Drawing.Size(375, 250)
                     .Document = PD
+                    pr.Druckknopf(PrintPreviewDialog1, True)
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         PD.Print()
                     End If
@@ -268,7 +269,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Beihilfe_BAA_S1_drucken(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
         ' All coordinates below are in millimetres, and the form image fills about an A4 page of
         ' 210 mm width.
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim rectDraw As New Rectangle(-2, -1, 210, 295)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S1_0418.jpg")
         e.Graphics.DrawImage(img, rectDraw)
@@ -307,7 +308,7 @@ Partial Public Class frm_Rechnungen
     End Sub
 
     Private Sub Beihilfe_BAA_S2_drucken(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim rectDraw As New Rectangle(-2, -2, 210, 294)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S2_0418.jpg")
         e.Graphics.DrawImage(img, rectDraw)
@@ -315,7 +316,7 @@ Partial Public Class frm_Rechnungen
     End Sub
 
     Private Sub Beihilfe_BAA_S3_drucken(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim rectDraw As New Rectangle(-2, -2, 210, 295)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S3_0418.jpg")
         e.Graphics.DrawImage(img, rectDraw)
@@ -333,7 +334,7 @@ Partial Public Class frm_Rechnungen
     End Sub
 
     Private Sub LinkLabel_BADV_Beihilfe(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel_BADV.LinkClicked, _
-        LinkLabel_Zoll.LinkClicked
+        LinkLabel_Zoll.LinkClicked, LinkLabel3.LinkClicked
 
         ' Shared by both link labels, which open the same page.
         LinkLabel_BADV.LinkVisited = True
@@ -617,7 +618,7 @@ Partial Public Class frm_Rechnungen
     End Sub
 
 
-    Private Sub chk_nicht_erstattungsfähig_Beihilfe_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_nicht_erstattungsfähig_Beihilfe_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Beihilfe_nicht_erstattungsfähig.CheckedChanged, chk_Vers_nicht_erstattungsfähig.CheckedChanged
         With Rechnungen(DS)
             If chk_Beihilfe_nicht_erstattungsfähig.Checked Then
                 grp_Beihilfe.Visible = False

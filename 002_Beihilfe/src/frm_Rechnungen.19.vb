@@ -111,11 +111,13 @@ Partial Public Class frm_Rechnungen
                     ' Column 0 of the grid holds the record number.
                     DS = DaGr_Rechnungen.Item(0, j).Value
                     ClassProgs.Einzel_Einstellung_Person_laden(DS)
-                    If DaGr_Rechnungen.Item("xpatient", j).Value.ToString = "Ehegatte" Then strPatient = " (Ehegatte)"
-                    ' A child number takes priority over the spouse suffix set on the line above.
-                    If lfdNrKind > 0 Then strPatient = " (" & lfdNrKind & ".Kind)"
+                    ' The insurer's file name carries the insured person, as Vers_eingereicht_setzen names
+                    ' it; the Beihilfe file name carries no person.
+                    strPatient = ""
+                    If (Rechnungen(DS).byPatientengruppe = 1 And by_PKV_bei <> 0) Or (Rechnungen(DS).byPatientengruppe = 2 And by_PKV_bei = 1) Then strPatient = " (Ehegatte)"
+                    If Rechnungen(DS).byPatientengruppe = 2 And by_PKV_bei = 2 Then strPatient = " (" & lfdNrKind & ".Kind)"
                     If Spalte_Grid_erwerber = 10 Then '     Beihilfe
-                        strEinrichpfad = "Beihilfe" & strPatient
+                        strEinrichpfad = "Beihilfe"
                         ' The submitted date is read before it is cleared because it becomes part
                         ' of the submission file name checked below.
                         strDatum = Rechnungen(DS).dtBeihilfe_beantragt_am.ToString("d")
@@ -141,8 +143,8 @@ Partial Public Class frm_Rechnungen
         ' The possible submissions are checked again after the flags change and before the file is
         ' removed and the records are saved.
         ClassProgs.mögliche_Einreichungen_prüfen()
-        ' Only one file is deleted, named after the patient suffix and date of the last visible
-        ' row handled in the loop. An example name is "Beihilfe (Ehegatte) " followed by that date
+        ' Only one file is deleted, named after the insured person and date of the last visible
+        ' row handled in the loop. An example name is "Vers. (Ehegatte) " followed by that date
         ' and ".txt". If no visible row matched column 10 or 18, the name has no prefix and no
         ' date.
         If File.Exists(ProgVariablen.PfadEinreichungen & strEinrichpfad & " " & strDatum & ".txt") Then

@@ -97,7 +97,6 @@ Partial Public Class frm_Rechnungen
                     strBeihilfe_erstattungsfähig = ""
                     If .dblBeihilfe_erst_Summe > 0 Then
                         strBeihilfe_erstattungsfähig = .dblBeihilfe_erst_Summe.ToString("C")
-                        strBeihilfe_erstattungsfähig = .dblBeihilfe_erstattungsfähig.ToString("C")
                     End If
 
                     strBeihilfe_Selbstbehalt = ""
@@ -217,7 +216,7 @@ Partial Public Class frm_Rechnungen
                     If CStr(DaGr_Rechnungen.Item("xbezahltam", Zeile).Value).Contains("00:00:00") Then
 
                         DS = DaGr_Rechnungen.Item("xnr", Zeile).Value
-                        StrGeber = DaGr_Rechnungen.Item("xGeber", Zeile).Value.ToString
+                        StrGeber = DaGr_Rechnungen.Item("xgeber", Zeile).Value.ToString
 
                         ' Invoices are matched to the address book by issuer name. The first
                         ' address whose Name equals the grid's xGeber text decides, and the loop
@@ -351,6 +350,7 @@ Partial Public Class frm_Rechnungen
             .Text = PD.DocumentName
             .MinimumSize = New Size(375, 250)
             .Document = PD
+            pr.Druckknopf(PrintPreviewDialog1, True)
             If .ShowDialog = DialogResult.OK Then
                 PD.Print()
             End If
@@ -436,7 +436,7 @@ Partial Public Class frm_Rechnungen
         G = e.Graphics
         With G
             ' All coordinates below are millimetres from the page origin.
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(G)
         End With
 
         Dim objImage As Image = Image.FromFile(ProgVariablen.PfadFormulare + "Antrag_Münchner_Verein.jpg")
@@ -583,7 +583,7 @@ Partial Public Class frm_Rechnungen
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
                 ' Hides the first item of the standard preview toolbar, which is its print button.
-                If flag_Druckvorschau Then CType(.Controls.Item(1), ToolStrip).Items(0).Visible = False
+                If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
                 .Size = New Size(PrintviewWidth, printviewHeight)
                 .Text = PD.DocumentName
                 .MinimumSize = New Size(375, 250)
@@ -625,7 +625,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    If flag_Druckvorschau Then CType(.Controls.Item(1), ToolStrip).Items(0).Visible = False
+                    If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)

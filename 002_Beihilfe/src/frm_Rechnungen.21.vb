@@ -260,9 +260,9 @@ Partial Public Class frm_Rechnungen
                 Case Keys.Enter
                     If Len(tb_Suchen.Text) > 0 Then
                         ' Enter loads the record in the first displayed row, taken from its
-                        ' "xDsNr" cell, and makes it current.
-                        DS = DaGr_Rechnungen("xDsNr", DaGr_Rechnungen.FirstDisplayedScrollingRowIndex).Value
-                        DaGr_Rechnungen("xDsNr", DaGr_Rechnungen.FirstDisplayedScrollingRowIndex).Selected = True
+                        ' "xnr" cell, and makes it current.
+                        DS = DaGr_Rechnungen("xnr", DaGr_Rechnungen.FirstDisplayedScrollingRowIndex).Value
+                        DaGr_Rechnungen("xnr", DaGr_Rechnungen.FirstDisplayedScrollingRowIndex).Selected = True
                         Datensatz_setzen(DS)
                         tb_Suchen.Focus()
                     End If
@@ -333,9 +333,7 @@ Partial Public Class frm_Rechnungen
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     If flag_Druckvorschau Then
-                        ' Relies on the dialog's internal layout, with control 1 being its
-                        ' ToolStrip.
-                        CType(.Controls(1), ToolStrip).Items(0).Visible = False
+                        pr.Druckknopf(PrintPreviewDialog1, False)
                     End If
                     .Size = New System.Drawing.Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
@@ -360,7 +358,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Druck_Tabelle_Einreichungen_nach_Ordnung(ByVal sender As Object, ByVal e As PrintPageEventArgs)
 
         ' All positions below are in millimetres.
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         ClassProgs.DemoDruck(e, False, False)
 
         Dim x As Single = 5

@@ -430,7 +430,7 @@ Partial Public Class frm_Rechnungen
                     If flag_anzeigen Then
                         strBezahlt = ""
                         If .dtReBezahltam <> Nothing Then strBezahlt = .dtReBezahltam.ToShortDateString
-                        DaGr_Einreichungen.Rows.Add(i, .dtReDatum, .ReNummer, .ReGeber, .RePatient, .ReTypBeihilfe, strBezahlt, .dblReSumme, intProzent)
+                        DaGr_Einreichungen.Rows.Add(i, .dtReDatum, .ReNummer, .ReGeber, .RePatient, .ReTypBeihilfe, strBezahlt, .dblReSumme.ToString("C"), intProzent)
                         Select Case .byPatientengruppe
                             Case 0
                                 listPosAntragsteller.Add(i)

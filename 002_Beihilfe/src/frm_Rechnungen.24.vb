@@ -30,7 +30,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -89,7 +89,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -146,7 +146,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -203,7 +203,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -260,7 +260,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -332,7 +332,7 @@ Partial Public Class frm_Rechnungen
                 End If
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -413,7 +413,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -469,7 +469,7 @@ Partial Public Class frm_Rechnungen
         Dim Kind_Nr As Byte
         Dim g As Graphics = e.Graphics
 
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim Rect_Grundformular As New Rectangle(-2, -2, 210, 295)
         Dim Img_Grundbild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "MVP_Summen.jpg")
         g.DrawImage(Img_Grundbild, Rect_Grundformular)
@@ -576,7 +576,7 @@ Partial Public Class frm_Rechnungen
         Dim Vorname As String = ""
         Dim g As Graphics = e.Graphics
 
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim Rect_Grundformular As New Rectangle(-2, -2, 210, 295)
         Dim Img_Grundbild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Bayern_Summen.jpg")
         g.DrawImage(Img_Grundbild, Rect_Grundformular)
@@ -684,7 +684,7 @@ Partial Public Class frm_Rechnungen
         Dim Kind_Nr As Byte
         Dim g As Graphics = e.Graphics
 
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim Rect_Grundformular As New Rectangle(-2, -2, 210, 295)
         Dim Img_Grundbild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "RVK_Bund_Summen.jpg")
         g.DrawImage(Img_Grundbild, Rect_Grundformular)
@@ -802,7 +802,7 @@ Partial Public Class frm_Rechnungen
         Dim Vorname As String = ""
         Dim g As Graphics = e.Graphics
 
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim Rect_Grundformular As New Rectangle(-2, -2, 210, 295)
         Dim Img_Grundbild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Bremen_Performa_Summen.jpg")
         g.DrawImage(Img_Grundbild, Rect_Grundformular)

@@ -30,7 +30,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -76,9 +76,10 @@ Partial Public Class frm_Rechnungen
     ''' <summary>
     ''' Startet ein Formular mit einem Blatt (wie Druck_einleiten_Zoll). Setzt der Seitenhandler
     ''' flag_FormularFehler (zu viele Positionen), folgt Antrag_überladen und nichts wird als
-    ''' eingereicht gesetzt.
+    ''' eingereicht gesetzt. Druckknopf: Formulare, die nur die Vorschau haben (Knöpfe wie
+    ''' btn_BAA_Seite1), werden aus ihr gedruckt.
     ''' </summary>
-    Private Sub Druck_einleiten_ein_Blatt(Seitenhandler As PrintPageEventHandler, Dokumentname As String, Querformat As Boolean)
+    Private Sub Druck_einleiten_ein_Blatt(Seitenhandler As PrintPageEventHandler, Dokumentname As String, Querformat As Boolean, Optional Druckknopf As Boolean = False)
 
         AddHandler PD.PrintPage, Seitenhandler
 
@@ -90,7 +91,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, Druckknopf)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -204,7 +205,7 @@ Partial Public Class frm_Rechnungen
         Dim gezaehlte_Pos As Integer = 0
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-2, -2, 210, 295)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BaWü_Summenzusammenstellung.jpg")
@@ -307,7 +308,7 @@ Partial Public Class frm_Rechnungen
 
         With e.Graphics
 
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-4, -4, 210, 295)
 
@@ -373,7 +374,7 @@ Partial Public Class frm_Rechnungen
         Dim gezaehlte_Pos As Integer = 0
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-2, -2, 208, 295)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BY_Beamtenkasse_S3.jpg")
@@ -507,7 +508,7 @@ Partial Public Class frm_Rechnungen
         Dim offset As Single = 0
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-4, -2, 296, 210)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Bundesbank_Summen_neu.jpg")
@@ -572,7 +573,7 @@ Partial Public Class frm_Rechnungen
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "NRW_Kurzantrag.jpg")
         If flag_Formular_Vorhanden = False Then Exit Sub
 
-        Druck_einleiten_ein_Blatt(AddressOf Beihilfe_NRW_drucken, "Kurzantrag NRW", False)
+        Druck_einleiten_ein_Blatt(AddressOf Beihilfe_NRW_drucken, "Kurzantrag NRW", False, True)
     End Sub
 
     Private Sub Beihilfe_NRW_drucken(sender As Object, e As PrintPageEventArgs)
@@ -580,7 +581,7 @@ Partial Public Class frm_Rechnungen
 
         BelegNr = 1
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim rectDraw As New Rectangle(-2, -1, 210, 295)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "NRW_Kurzantrag.jpg")
         e.Graphics.DrawImage(img, rectDraw)
@@ -647,7 +648,7 @@ Partial Public Class frm_Rechnungen
         BelegNr = 1
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-2, -2, 210, 296)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & Formular)
@@ -696,7 +697,7 @@ Partial Public Class frm_Rechnungen
         BelegNr = listPosAntragsteller.Count + listPosEhegatte.Count + 1
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-2, -2, 210, 296)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & Formular)

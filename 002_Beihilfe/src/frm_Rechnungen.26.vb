@@ -7,7 +7,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Drucken_Debeka_drucken(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         ' Ausdruck des Debeka-Formulars: eine Seite mit Kopfdaten, Fragen und Belegsumme
         Dim Bild As System.Drawing.Image, BildRect As Rectangle
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         BildRect = New Rectangle(-2, -2, 210, 295)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Debeka_01092016.jpg")
         e.Graphics.DrawImage(Bild, BildRect)
@@ -83,7 +83,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Formular_Debeka_Anschreiben_drucken(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Dim mypen As New System.Drawing.Pen(Color.Black, 0.1)
         Dim g = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
 
         Dim strVorlage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Debeka_Anschreiben_01092016.jpg")
         Dim rect As Rectangle = New Rectangle(-4, -3, 211, 295)
@@ -106,7 +106,7 @@ Partial Public Class frm_Rechnungen
     Private Sub Drucken_DKV(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         ' Ausdruck des DKV-Formulars 3151: Kopfdaten, Belegsumme, Konto und Mitteilung
         Dim g As Graphics : g = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim rec As New Rectangle(-2, -2, 210, 295)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_DKV_3151.jpg")
         g.DrawImage(img, rec)
@@ -158,7 +158,7 @@ Partial Public Class frm_Rechnungen
         ' Wie bei Nürnberger: erst löschen, dann prüft Formular_universa_drucken, ob alles auf das Formular passt
         flag_FormularFehler = False
         Dim g As Graphics : g = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Dim rec As New Rectangle(-2, -2, 212, 296)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "universa_0114.jpg")
         g.DrawImage(img, rec)
@@ -214,7 +214,7 @@ Partial Public Class frm_Rechnungen
         Summe_Einreichungen_Gesamt = 0
 
         Dim g = e.Graphics
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
 
         Start.ClassProgs.DemoDruck(e, False, False)
 

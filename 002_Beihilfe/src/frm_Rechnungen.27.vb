@@ -22,7 +22,7 @@ Partial Public Class frm_Rechnungen
         Dim PY_K As Single = 180
         Dim p As Integer
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         'Formular einfügen
         Dim Rect As New Rectangle(-2, -2, 210, 296)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Bw_Kurzantrag_0121.jpg")
@@ -138,7 +138,7 @@ Partial Public Class frm_Rechnungen
         Dim gezaehlte_Pos As Integer = 0
         Dim Kind_Nr As Byte
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim Rect As New Rectangle(-2, -2, 210, 296)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Bw_Summen_0121.jpg")
         e.Graphics.DrawImage(img, Rect)
@@ -247,7 +247,7 @@ Partial Public Class frm_Rechnungen
         Summe_Einreichungen_Ehegatte = 0
         Summe_Einreichungen_Kinder = 0
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim Rect As New Rectangle(-2, -2, 210, 295)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Brandenburg_Antrag_kurz_2024.jpg")
         e.Graphics.DrawImage(img, Rect)
@@ -305,7 +305,7 @@ Partial Public Class frm_Rechnungen
         Dim gezaehlte_Pos As Integer = 0
         Dim Vorname As String = ""
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim Rect As New Rectangle(-2, -2, 210, 295)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Brandenburg_Summen_2024.jpg")
         e.Graphics.DrawImage(img, Rect)
@@ -407,7 +407,7 @@ Partial Public Class frm_Rechnungen
 
     ''' <summary>
     ''' KV BW page 1 (page 4 of the application): starts the count anew and takes 17 rows; the
-    ''' starter prints page 2 when BelegNr has reached 18.
+    ''' starter prints page 2 when positions are left.
     ''' </summary>
     Private Sub Beihilfe_KVBW_drucken(sender As Object, e As PrintPageEventArgs)
         Dim Kind_Nr As Byte
@@ -420,7 +420,7 @@ Partial Public Class frm_Rechnungen
         allePosKinder_gedruckt = 0
         alle_Pos_gedruckt = 0
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim BildRect_1 As New Rectangle(-2, -2, 211, 296)   '210/297mm
         Dim Bild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "KVBW_S4_01_2017.jpg")
         e.Graphics.DrawImage(Bild, BildRect_1)
@@ -519,7 +519,7 @@ Partial Public Class frm_Rechnungen
         Dim gezaehlte_Pos As Integer = 0
         Dim Kind_Nr As Byte
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
         Dim BildRect_1 As New Rectangle(-2, -2, 211, 296)   '210/297mm
         Dim Bild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "KVBW_Summen_01_2017.jpg")
         e.Graphics.DrawImage(Bild, BildRect_1)
@@ -639,7 +639,7 @@ Partial Public Class frm_Rechnungen
         Dim p As Integer
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
         End With
         'Formular einfügen
         Dim Rect As New Rectangle(-2, -2, 210, 296)

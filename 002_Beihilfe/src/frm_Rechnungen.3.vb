@@ -22,7 +22,7 @@ Partial Public Class frm_Rechnungen
         ' Vertical rules use fixed y 34 to 175, so the columns line up with the header drawn by
         ' Kopf_Drucken.
         PX = 10
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
 
         ' Seite is raised after Kopf_Drucken, so the header gets the count from before this page.
         ' Starting from 0, the totals row prints on page 1 only.
@@ -44,7 +44,7 @@ Partial Public Class frm_Rechnungen
                 ' start at row 0.
                 e.HasMorePages = False
 
-                e.Graphics.DrawString(strWerbung, pr.Font8, Brushes.Black, PX, 285)
+                e.Graphics.DrawString(strWerbung, pr.Font8, Brushes.Black, PX, 200)
 
                 Zeile = 0
                 Seite = 0
@@ -109,8 +109,8 @@ Partial Public Class frm_Rechnungen
                 pr.LineV(PX + 191, 34, 175, e)   ' VERTICAL
                 .DrawString(DaGr_Rechnungen.Item("xArtVers", Zeile).Value.ToString, pr.Font9, pr.FColor, PX + 191, PY + 1)
                 pr.LineV(PX + 198, 34, 175, e)   ' VERTICAL
-                If CDate(DaGr_Rechnungen.Item("Versbeantragtam", Zeile).Value) <> Date.MinValue Then
-                    .DrawString(DaGr_Rechnungen.Item("Versbeantragtam", Zeile).Value.ToString.Substring(0, 10), pr.Font8, pr.FColor, PX + 199, PY + 2)
+                If CDate(DaGr_Rechnungen.Item("versbeantragtam", Zeile).Value) <> Date.MinValue Then
+                    .DrawString(DaGr_Rechnungen.Item("versbeantragtam", Zeile).Value.ToString.Substring(0, 10), pr.Font8, pr.FColor, PX + 199, PY + 2)
                 End If
                 pr.LineV(PX + 215, 34, 175, e)   ' VERTICAL
                 If CDbl(DaGr_Rechnungen.Item("xverserstattet", Zeile).Value) > 0 Then
@@ -157,7 +157,7 @@ Partial Public Class frm_Rechnungen
         ClassProgs.DemoDruck(e)
 
         PX = 10
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
 
         SeiteS += 1
 
@@ -165,7 +165,7 @@ Partial Public Class frm_Rechnungen
             If ZeileS = DaGr_Rechnungen.RowCount Then
                 e.HasMorePages = False
 
-                e.Graphics.DrawString(strWerbung, pr.Font8, Brushes.Black, PX, 285)
+                e.Graphics.DrawString(strWerbung, pr.Font8, Brushes.Black, PX, 200)
 
                 ZeileS = 0
                 SeiteS = 0
@@ -278,6 +278,7 @@ Partial Public Class frm_Rechnungen
             .Text = PD.DocumentName
             .MinimumSize = New Size(375, 250)
             .Document = PD
+            pr.Druckknopf(PrintPreviewDialog1, True)
             ' The preview has already paged through once and reset the counters at the end, so
             ' Print starts again at row 0.
             If .ShowDialog() = DialogResult.OK Then
@@ -301,7 +302,7 @@ Partial Public Class frm_Rechnungen
 
         ClassProgs.DemoDruck(e)
 
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(e.Graphics)
 
         SeiteR += 1
         ' The grid is sorted again on every page. Row indices stay valid between pages only while
@@ -334,15 +335,15 @@ Partial Public Class frm_Rechnungen
                     pr.Right(DaGr_Rechnungen.Item(0, ZeileR).Value.ToString, PX + 4, PY, pr.Font8, e)      ' "lfd Nr"
                     pr.LineV(PX + 5, 21, 260, e)   ' VERTICAL
                     pr.LineV(PX + 46, 21, 260, e)   ' VERTICAL
-                    strName = DaGr_Rechnungen.Item("xGeber", ZeileR).Value.ToString
+                    strName = DaGr_Rechnungen.Item("xgeber", ZeileR).Value.ToString
                     .DrawString(strName, pr.Font8, pr.FColor, PX + 47, PY)
                     .DrawString(DaGr_Rechnungen.Item("xRechNr", ZeileR).Value.ToString, pr.Font8, pr.FColor, PX + 47, PY + 5)
                     pr.LineV(PX + 88, 21, 260, e)   ' VERTICAL
                     .DrawString(DaGr_Rechnungen.Item("xPatient", ZeileR).Value.ToString, pr.Font8, pr.FColor, PX + 89, PY)
                     .DrawString(DaGr_Rechnungen.Item("xPatNr", ZeileR).Value.ToString, pr.Font8, pr.FColor, PX + 89, PY + 5)
                     pr.LineV(PX + 130, 21, 260, e)   ' VERTICAL
-                    pr.Right(CDbl(DaGr_Rechnungen.Item("xRESumme", ZeileR).Value).ToString("C"), PX + 148, PY, pr.Font8, e)  ' "Summe"
-                    SummeREch = SummeREch + CDbl(DaGr_Rechnungen.Item("xRESumme", ZeileR).Value)
+                    pr.Right(CDbl(DaGr_Rechnungen.Item("xREsumme", ZeileR).Value).ToString("C"), PX + 148, PY, pr.Font8, e)  ' "Summe"
+                    SummeREch = SummeREch + CDbl(DaGr_Rechnungen.Item("xREsumme", ZeileR).Value)
                     pr.LineV(PX + 150, 21, 260, e)   ' VERTICAL
                     ' Datum
                     If Not CDate(DaGr_Rechnungen.Item("xfälligam", ZeileR).Value).ToShortDateString.Contains("0001") Then .DrawString(CDate(DaGr_Rechnungen.Item("xfälligam", ZeileR).Value).ToShortDateString, pr.Font9, pr.FColor, PX + 152, PY)
@@ -526,6 +527,7 @@ Partial Public Class frm_Rechnungen
         RemoveHandler PD.PrintPage, AddressOf Beihilfe_Sachsen_drucken
         RemoveHandler PD.PrintPage, AddressOf Beihilfe_Erlangen_drucken
         RemoveHandler PD.PrintPage, AddressOf Anscheiben_drucken
+        RemoveHandler PD.PrintPage, AddressOf Formular_LKH_drucken
 
     End Sub
 

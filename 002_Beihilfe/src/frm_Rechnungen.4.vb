@@ -58,6 +58,7 @@ Partial Public Class frm_Rechnungen
             .dtErhalten = #12:00:00 AM#
             .flag_Beihilfe_eingereicht = False
             .dblErhalten = 0
+            .dblSummeBeihilfefähig = 0
             .intDauer = 0
             .Prozent = 0
             ' The label text is converted implicitly using the current culture. A non-numeric text
@@ -371,9 +372,9 @@ Partial Public Class frm_Rechnungen
                     PrintPreviewDialog1 = New PrintPreviewDialog
                     With PrintPreviewDialog1
                         If flag_Druckvorschau = True Then
-                            ' Controls(1) is the preview toolbar, and its first item is the print
-                            ' button. Hiding it keeps the preview from printing directly.
-                            CType(.Controls(1), ToolStrip).Items(0).Visible = False ' Print - Button disablen !!!
+                            ' Hiding the preview's print button keeps the preview from printing
+                            ' directly.
+                            pr.Druckknopf(PrintPreviewDialog1, False) ' Print - Button disablen !!!
                         End If
                         .Size = New Size(PrintviewWidth, printviewHeight)
                         .Text = PD.DocumentName
@@ -490,7 +491,7 @@ Partial Public Class frm_Rechnungen
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
                 If flag_Druckvorschau = True Then
-                    CType(.Controls(1), ToolStrip).Items(0).Visible = False ' Print - Button disablen !!!
+                    pr.Druckknopf(PrintPreviewDialog1, False) ' Print - Button disablen !!!
                 End If
                 .Size = New Size(PrintviewWidth, printviewHeight)
                 .Text = PD.DocumentName

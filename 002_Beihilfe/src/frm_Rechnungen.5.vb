@@ -13,7 +13,7 @@ Partial Public Class frm_Rechnungen
 
         With e.Graphics
             ' All coordinates below are in millimetres.
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
         End With
 
         'Formular einfügen
@@ -233,7 +233,7 @@ Partial Public Class frm_Rechnungen
                 With PrintPreviewDialog1
                     ' Hides the first item of the preview's tool strip; printing happens only
                     ' through PD.Print after the dialog returns OK.
-                    DirectCast(.Controls(1), ToolStrip).Items(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -331,7 +331,7 @@ Partial Public Class frm_Rechnungen
 
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
         End With
         'Formular einfügen
         Dim Rect As New Rectangle(-2, -2, 210, 296)

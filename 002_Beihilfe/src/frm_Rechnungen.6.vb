@@ -42,7 +42,7 @@ Partial Public Class frm_Rechnungen
                 With PrintPreviewDialog1
                     ' Hides the preview toolbar's own print button, so printing only happens
                     ' through the dialog result below.
-                    CType(.Controls(1), ToolStrip).Items(0).Visible = False 'this is the Printbutton
+                    pr.Druckknopf(PrintPreviewDialog1, False) 'this is the Printbutton
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -94,7 +94,7 @@ Partial Public Class frm_Rechnungen
         PX = 15
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             PX = 16
             PY = 16.5
             Dim bild As Image 'Bild erstellen
@@ -255,7 +255,7 @@ Partial Public Class frm_Rechnungen
         PDF_anzeigen("Berlin_Stammdatenblatt_0515.pdf")
     End Sub
 
-    Private Sub chk_Berlin_Pflege_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_Berlin_Pflege_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Berlin_Pflege_Rechnungen.CheckedChanged
         Dim Dateiname As String
         If chk_Berlin_Pflege_Rechnungen.Checked = True Then
             Dateiname = "Leistungsart_Berlin_Pflege.txt"
@@ -326,7 +326,7 @@ Partial Public Class frm_Rechnungen
                     PrintPreviewDialog1 = New PrintPreviewDialog
                     With PrintPreviewDialog1
                         If flag_Druckvorschau = True Then
-                            CType(.Controls(1), ToolStrip).Items(0).Visible = False 'this is the Printbutton
+                            pr.Druckknopf(PrintPreviewDialog1, False) 'this is the Printbutton
                         End If
                         .Size = New Size(PrintviewWidth, printviewHeight)
                         .Text = PD.DocumentName
@@ -370,7 +370,7 @@ Partial Public Class frm_Rechnungen
         PosKinder_gedruckt = 0
 
         With e.Graphics
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             PX = 15
             PY = 22
@@ -507,7 +507,7 @@ Partial Public Class frm_Rechnungen
                     PrintPreviewDialog1 = New PrintPreviewDialog
                     With PrintPreviewDialog1
                         If flag_Druckvorschau = True Then
-                            CType(.Controls(1), ToolStrip).Items(0).Visible = False 'this is the Printbutton
+                            pr.Druckknopf(PrintPreviewDialog1, False) 'this is the Printbutton
                         End If
                         .Size = New Size(PrintviewWidth, printviewHeight)
                         .Text = PD.DocumentName

@@ -31,7 +31,7 @@ Partial Public Class frm_Rechnungen
         With e.Graphics
             ' PageUnit must be set before any drawing, so that the rectangle and all coordinates
             ' below are in millimetres.
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
             PX = 15 : PY = 34
 
             ' This is A4 landscape in millimetres; the negative origin shifts the scan slightly up
@@ -216,7 +216,7 @@ Partial Public Class frm_Rechnungen
                     With PrintPreviewDialog1
                         ' The first button of the preview toolbar is hidden, so printing from the
                         ' preview goes through the ShowDialog result below.
-                        DirectCast(.Controls(1), ToolStrip).Items.Item(0).Visible = False
+                        pr.Druckknopf(PrintPreviewDialog1, False)
                         .Size = New Size(PrintviewWidth, printviewHeight)
                         .Text = PD.DocumentName
                         .MinimumSize = New Size(375, 250)
@@ -263,7 +263,7 @@ Partial Public Class frm_Rechnungen
 
         With e.Graphics
 
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-4, -2, 296, 210)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BADV_Summen_041001-1.jpg")
@@ -405,7 +405,7 @@ Partial Public Class frm_Rechnungen
                 PrintPreviewDialog1 = New PrintPreviewDialog
 
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items.Item(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -436,7 +436,7 @@ Partial Public Class frm_Rechnungen
 
         With e.Graphics
 
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-3, -2, 212, 296)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Kreis_Minden_Summen.jpg")
@@ -584,7 +584,7 @@ Partial Public Class frm_Rechnungen
                 PrintPreviewDialog1 = New PrintPreviewDialog
 
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items.Item(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -619,7 +619,7 @@ Partial Public Class frm_Rechnungen
 
         With e.Graphics
 
-            .PageUnit = GraphicsUnit.Millimeter
+            pr.Millimeter(e.Graphics)
 
             Dim rec As New Rectangle(-4, -4, 210, 295)
 
@@ -752,7 +752,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    DirectCast(.Controls(1), ToolStrip).Items.Item(0).Visible = False
+                    pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -768,6 +768,7 @@ Partial Public Class frm_Rechnungen
 
                 'ohne Druckvorschau gleich drucken
                 For i = 1 To (Einstellungen.AnzahlAusdrucke)
+                    Summe_Übertrag = 0.0
                     ' Handlers are removed and re-added for every copy, so exactly one
                     ' subscription exists. With more than one, each page would be drawn once per
                     ' subscription.

@@ -20,7 +20,7 @@ Partial Public Class frm_Rechnungen
         Dim g As Graphics = e.Graphics
         ' All coordinates below are millimetres. The background image is stretched to about the
         ' size of an A4 sheet.
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
 
         Dim RBK_Zusammenstellung_Rect As New Rectangle(-2, -2, 210, 295)
         Dim ForGrundbild As Image = Image.FromFile(ProgVariablen.PfadFormulare + "RBK_Zusammenstellung_2015.jpg")
@@ -175,7 +175,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    If flag_Druckvorschau Then DirectCast((.Controls(1)), ToolStrip).Items(0).Visible = False
+                    If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
@@ -234,7 +234,7 @@ Partial Public Class frm_Rechnungen
         Dim gezaehlte_Pos As Integer = 0
         Dim g As Graphics = e.Graphics
 
-        g.PageUnit = GraphicsUnit.Millimeter
+        pr.Millimeter(g)
         Start.PX = 20 : Start.PY = 25
         Dim Rect_Grundformular As New Rectangle(14, 11, 184, 275)
         Dim Img_Grundbild As Image = Image.FromFile(ProgVariablen.PfadFormulare + "SA_Zusammenstellung.jpg")
@@ -364,7 +364,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
-                    If flag_Druckvorschau Then DirectCast((.Controls(1)), ToolStrip).Items(0).Visible = False
+                    If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
                     .Size = New Size(PrintviewWidth, printviewHeight)
                     .Text = PD.DocumentName
                     .MinimumSize = New Size(375, 250)
