@@ -173,6 +173,7 @@ Public Class HauptmenüTests
             .flag_Beihilfe_einreichen = True
         End With
         maxAlleRechnungen = 1
+        Antrag = New Antrag1
         With Antrag
             .dtEingereicht = dtAntrag : .dblSummebeantragt = 100 : .dblSumme_erwartet = 70 : .flag_Beihilfe_eingereicht = True
         End With

@@ -40,6 +40,7 @@ Partial Public Class frm_Hauptmenü
         btn_Adressen.BackColor = Color.LightGreen
         Me.Enabled = False
         With frm_Adressen
+            Patienten_und_Rechnungsgeber_füllen(.cbo_Patient)
             .BringToFront()
             .Show()
             .GridAdressen_füllen()
@@ -49,11 +50,13 @@ Partial Public Class frm_Hauptmenü
     ''' <summary>
     ''' Die Personen und die Rechnungsgeber (Adressen) für die Auswahllisten, wie bei btn_Kosten.
     ''' </summary>
-    Private Sub Patienten_und_Rechnungsgeber_füllen(cboPatient As ComboBox, cboRechnungsgeber As ComboBox)
-        cboRechnungsgeber.Items.Clear()
-        For x As Integer = 0 To maxAdressen
-            If Adresse(x).Name <> "|" Then cboRechnungsgeber.Items.Add(Adresse(x).Name)
-        Next
+    Private Sub Patienten_und_Rechnungsgeber_füllen(cboPatient As ComboBox, Optional cboRechnungsgeber As ComboBox = Nothing)
+        If cboRechnungsgeber IsNot Nothing Then
+            cboRechnungsgeber.Items.Clear()
+            For x As Integer = 0 To maxAdressen
+                If Adresse(x).Name <> "|" Then cboRechnungsgeber.Items.Add(Adresse(x).Name)
+            Next
+        End If
 
         With Kundendaten
             cboPatient.Items.Clear()

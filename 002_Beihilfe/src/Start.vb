@@ -692,6 +692,8 @@ Module Start
             Next
             File.WriteAllText(.PfadDaten_allgemein & "Adressen.txt", "")
             File.WriteAllText(.PfadDaten_allgemein & "Kosten_neu.txt", "")
+            File.WriteAllText(.PfadDaten_allgemein & "Kostenart.txt", "")
+            File.WriteAllText(.PfadDaten_allgemein & "Kostengrund.txt", "")
             File.Copy(.PfadProgramm & "\Leistungsart_allgemein.txt", .PfadDaten_allgemein & "Leistungsart_allgemein.txt")
         End With
         With Einstellungen

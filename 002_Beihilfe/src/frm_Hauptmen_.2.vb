@@ -433,13 +433,12 @@ Partial Public Class frm_Hauptmenü
 
 			'*************************************************************************************
 			'Mit dieser Schleife wird alle Arztbesuche steuerrelevant gemacht, die Kosten enthalten,
-			'welche aus dem Online-Banking importiert worden sind
-			'(durfte wegen DFüV nicht offiziell gemacht werden)
+			'welche aus dem Arztbesuch übernommen worden sind
 			'*************************************************************************************
 
 			flag_Korrektur_DSQuelle = True
 			For idxKosten As Integer = 0 To maxKosten
-				If Kosten(idxKosten).strBelegNr <> "|" And Kosten(idxKosten).byQuelle = 3 Then
+				If Kosten(idxKosten).strBelegNr <> "|" And Kosten(idxKosten).byQuelle = 2 Then
 					Besuche(Kosten(idxKosten).DS_Quelle).flag_Steuerrelevant = True
 				End If
 			Next

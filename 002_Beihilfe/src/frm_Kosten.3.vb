@@ -300,6 +300,8 @@ Partial Public Class frm_Kosten
             pr.Druckknopf(PrintPreviewDialog1, True)
             If .ShowDialog() = DialogResult.OK Then PD.Print()
         End With
+        ' the tax heading belongs to this list only, not to the lists printed after it
+        flag_Überschrift_Steuer = False
         btn_Reset_Grid.Enabled = True
         btn_Reset_Grid.BackColor = Color.LightGreen
     End Sub

@@ -200,7 +200,7 @@ Partial Public Class frm_Prognose
         End If
     End Sub
 
-    Private Sub btn_Grafik_drucken_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Grafik_drucken_Click(sender As Object, e As EventArgs) Handles btn_Grafik_drucken.Click
 
         With Chart
 

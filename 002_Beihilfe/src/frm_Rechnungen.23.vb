@@ -204,7 +204,7 @@ Partial Public Class frm_Rechnungen
             If .flag_inKosten Then
                 For iZ = 0 To maxKosten
                     If Kosten(iZ).strBelegNr <> "|" AndAlso ((Kosten(iZ).byQuelle = 1 AndAlso Kosten(iZ).DS_Quelle = DS) OrElse
-                        Kosten(iZ).strBelegNr = byNutzer_im_Programm & "-F-" & DS OrElse Kosten(iZ).strBelegNr = byNutzer_im_Programm & "-R-" & DS) Then
+                        (Kosten(iZ).byQuelle = 0 AndAlso (Kosten(iZ).strBelegNr = byNutzer_im_Programm & "-F-" & DS OrElse Kosten(iZ).strBelegNr = byNutzer_im_Programm & "-R-" & DS))) Then
                         DSKosten = iZ
                         btn_zur_Verwaltung.Image = My.Resources.löschen48
                         btn_zur_Verwaltung.Text = "Beleg " & vbLf & Kosten(iZ).strBelegNr & vbLf & " aus der Verwaltung löschen"

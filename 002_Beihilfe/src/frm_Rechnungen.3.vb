@@ -201,7 +201,7 @@ Partial Public Class frm_Rechnungen
                 If Rechnungen(DS).ReScanLink <> "" Then
                     ' The configured scan folder is replaced by ".../", so only the part below
                     ' that folder is printed and long paths stay shorter.
-                    If Rechnungen(DS).ReScanLink.Contains(ProgVariablen.PfadScans) Then
+                    If ProgVariablen.PfadScans <> "" AndAlso Rechnungen(DS).ReScanLink.Contains(ProgVariablen.PfadScans) Then
                         strREc = Rechnungen(DS).ReScanLink.Replace(ProgVariablen.PfadScans, ".../")
                         .DrawString(strREc, pr.Font9, pr.FColor, PX + 148, PY)
                     Else
@@ -452,6 +452,8 @@ Partial Public Class frm_Rechnungen
     ''' </summary>
     Private Sub Druckhandler_löschen()
         ' Lösche alle Druckhandler
+        ' Rechnungen_drucken resumes at the shared Zeile, which the form's other loops leave at their end
+        Zeile = 0
         RemoveHandler PD.PrintPage, AddressOf Druck_Tabelle_Einreichungen_nach_Ordnung
         RemoveHandler PD.PrintPage, AddressOf Beihilfe_Brandenburg_Antrag_drucken
         RemoveHandler PD.PrintPage, AddressOf Beihilfe_Bundesbank_drucken_neu
