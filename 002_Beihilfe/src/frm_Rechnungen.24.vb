@@ -6,294 +6,42 @@ Partial Public Class frm_Rechnungen
 #Region "Druck einleiten RBK, MVP, Bayern, RVK, Bremen"
 
     ''' <summary>
-    ''' Prints the RBK summary one page per PD.Print() through Beihilfe_RBK_drucken, like
+    ''' Each summary prints one page per PD.Print() through its page handler, like
     ''' Druck_einleiten_SA.
     ''' </summary>
     Private Sub Druck_einleiten_RBK()
         flag_FormularFehler = False
         Druckhandler_löschen()
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "RBK_Zusammenstellung_2015.jpg")
-
-        alle_zudruckende_Positionen = listPosAntragsteller.Count + listPosEhegatte.Count + listPosKinder.Count
-        allePosAntragsteller_gedruckt = 0 : allePosEhegatte_gedruckt = 0 : allePosKinder_gedruckt = 0
-        alle_Pos_gedruckt = 0
-        BelegNr = 1
-        Seite = 1
-        Summe_Übertrag = 0
-
-        AddHandler PD.PrintPage, AddressOf Beihilfe_RBK_drucken
-        With PD
-            .DocumentName = "Beihilfeantrag RBK"
-            .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
-            .DefaultPageSettings.Landscape = False
-
-            If flag_Druckvorschau = True Then
-                PrintPreviewDialog1 = New PrintPreviewDialog
-                With PrintPreviewDialog1
-                    pr.Druckknopf(PrintPreviewDialog1, False)
-                    .Size = New Size(PrintviewWidth, printviewHeight)
-                    .Text = PD.DocumentName
-                    .MinimumSize = New Size(375, 250)
-
-                    .Document = PD
-                    If .ShowDialog = DialogResult.OK Then PD.Print()
-                    ' weitere Seiten, bis alle Positionen gedruckt sind
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_RBK_drucken
-                        .Document = PD
-                        If .ShowDialog = DialogResult.OK Then PD.Print()
-                    End While
-                End With
-            Else
-                For i As Integer = 1 To Einstellungen.AnzahlAusdrucke
-                    ' jede Kopie beginnt wieder mit Beleg 1, Seite 1
-                    alle_Pos_gedruckt = 0
-                    allePosAntragsteller_gedruckt = 0
-                    allePosEhegatte_gedruckt = 0
-                    allePosKinder_gedruckt = 0
-                    BelegNr = 1
-                    Seite = 1
-                    Summe_Übertrag = 0
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_RBK_drucken
-                        PD.Print()
-                        PD.Dispose()
-                    End While
-                Next i
-
-                Beihilfe_eingereicht_setzen()
-            End If
-        End With
+        Druck_einleiten_Seite_für_Seite(AddressOf Beihilfe_RBK_drucken, "Beihilfeantrag RBK", False)
     End Sub
 
     Private Sub Druck_einleiten_MVP()
         flag_FormularFehler = False
         Druckhandler_löschen()
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "MVP_Summen.jpg")
-
-        alle_zudruckende_Positionen = listPosAntragsteller.Count + listPosEhegatte.Count + listPosKinder.Count
-        allePosAntragsteller_gedruckt = 0 : allePosEhegatte_gedruckt = 0 : allePosKinder_gedruckt = 0
-        alle_Pos_gedruckt = 0
-        BelegNr = 1
-        Seite = 1
-        Summe_Übertrag = 0
-
-        AddHandler PD.PrintPage, AddressOf Beihilfe_MVP_drucken
-        With PD
-            .DocumentName = "Beihilfeantrag MVP"
-            .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
-            .DefaultPageSettings.Landscape = False
-
-            If flag_Druckvorschau = True Then
-                PrintPreviewDialog1 = New PrintPreviewDialog
-                With PrintPreviewDialog1
-                    pr.Druckknopf(PrintPreviewDialog1, False)
-                    .Size = New Size(PrintviewWidth, printviewHeight)
-                    .Text = PD.DocumentName
-                    .MinimumSize = New Size(375, 250)
-
-                    .Document = PD
-                    If .ShowDialog = DialogResult.OK Then PD.Print()
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_MVP_drucken
-                        .Document = PD
-                        If .ShowDialog = DialogResult.OK Then PD.Print()
-                    End While
-                End With
-            Else
-                For i As Integer = 1 To Einstellungen.AnzahlAusdrucke
-                    alle_Pos_gedruckt = 0
-                    allePosAntragsteller_gedruckt = 0
-                    allePosEhegatte_gedruckt = 0
-                    allePosKinder_gedruckt = 0
-                    BelegNr = 1
-                    Seite = 1
-                    Summe_Übertrag = 0
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_MVP_drucken
-                        PD.Print()
-                        PD.Dispose()
-                    End While
-                Next i
-
-                Beihilfe_eingereicht_setzen()
-            End If
-        End With
+        Druck_einleiten_Seite_für_Seite(AddressOf Beihilfe_MVP_drucken, "Beihilfeantrag MVP", False)
     End Sub
 
     Private Sub Druck_einleiten_Bayern()
         flag_FormularFehler = False
         Druckhandler_löschen()
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "Bayern_Summen.jpg")
-
-        alle_zudruckende_Positionen = listPosAntragsteller.Count + listPosEhegatte.Count + listPosKinder.Count
-        allePosAntragsteller_gedruckt = 0 : allePosEhegatte_gedruckt = 0 : allePosKinder_gedruckt = 0
-        alle_Pos_gedruckt = 0
-        BelegNr = 1
-        Seite = 1
-        Summe_Übertrag = 0
-
-        AddHandler PD.PrintPage, AddressOf Beihilfe_Bayern_drucken
-        With PD
-            .DocumentName = "Beihilfeantrag Bayern"
-            .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
-            .DefaultPageSettings.Landscape = False
-
-            If flag_Druckvorschau = True Then
-                PrintPreviewDialog1 = New PrintPreviewDialog
-                With PrintPreviewDialog1
-                    pr.Druckknopf(PrintPreviewDialog1, False)
-                    .Size = New Size(PrintviewWidth, printviewHeight)
-                    .Text = PD.DocumentName
-                    .MinimumSize = New Size(375, 250)
-
-                    .Document = PD
-                    If .ShowDialog = DialogResult.OK Then PD.Print()
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_Bayern_drucken
-                        .Document = PD
-                        If .ShowDialog = DialogResult.OK Then PD.Print()
-                    End While
-                End With
-            Else
-                For i As Integer = 1 To Einstellungen.AnzahlAusdrucke
-                    alle_Pos_gedruckt = 0
-                    allePosAntragsteller_gedruckt = 0
-                    allePosEhegatte_gedruckt = 0
-                    allePosKinder_gedruckt = 0
-                    BelegNr = 1
-                    Seite = 1
-                    Summe_Übertrag = 0
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_Bayern_drucken
-                        PD.Print()
-                        PD.Dispose()
-                    End While
-                Next i
-
-                Beihilfe_eingereicht_setzen()
-            End If
-        End With
+        Druck_einleiten_Seite_für_Seite(AddressOf Beihilfe_Bayern_drucken, "Beihilfeantrag Bayern", False)
     End Sub
 
     Private Sub Druck_einleiten_RVK()
         flag_FormularFehler = False
         Druckhandler_löschen()
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "RVK_Bund_Summen.jpg")
-
-        alle_zudruckende_Positionen = listPosAntragsteller.Count + listPosEhegatte.Count + listPosKinder.Count
-        allePosAntragsteller_gedruckt = 0 : allePosEhegatte_gedruckt = 0 : allePosKinder_gedruckt = 0
-        alle_Pos_gedruckt = 0
-        BelegNr = 1
-        Seite = 1
-        Summe_Übertrag = 0
-
-        AddHandler PD.PrintPage, AddressOf Beihilfe_RVK_Bund_drucken
-        With PD
-            .DocumentName = "Beihilfeantrag RVK"
-            .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
-            .DefaultPageSettings.Landscape = False
-
-            If flag_Druckvorschau = True Then
-                PrintPreviewDialog1 = New PrintPreviewDialog
-                With PrintPreviewDialog1
-                    pr.Druckknopf(PrintPreviewDialog1, False)
-                    .Size = New Size(PrintviewWidth, printviewHeight)
-                    .Text = PD.DocumentName
-                    .MinimumSize = New Size(375, 250)
-
-                    .Document = PD
-                    If .ShowDialog = DialogResult.OK Then PD.Print()
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_RVK_Bund_drucken
-                        .Document = PD
-                        If .ShowDialog = DialogResult.OK Then PD.Print()
-                    End While
-                End With
-            Else
-                For i As Integer = 1 To Einstellungen.AnzahlAusdrucke
-                    alle_Pos_gedruckt = 0
-                    allePosAntragsteller_gedruckt = 0
-                    allePosEhegatte_gedruckt = 0
-                    allePosKinder_gedruckt = 0
-                    BelegNr = 1
-                    Seite = 1
-                    Summe_Übertrag = 0
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_RVK_Bund_drucken
-                        PD.Print()
-                        PD.Dispose()
-                    End While
-                Next i
-
-                Beihilfe_eingereicht_setzen()
-            End If
-        End With
+        Druck_einleiten_Seite_für_Seite(AddressOf Beihilfe_RVK_Bund_drucken, "Beihilfeantrag RVK", False)
     End Sub
 
     Private Sub Druck_einleiten_Bremen_Performa()
         flag_FormularFehler = False
         Druckhandler_löschen()
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "Bremen_Performa_Summen.jpg")
-
-        alle_zudruckende_Positionen = listPosAntragsteller.Count + listPosEhegatte.Count + listPosKinder.Count
-        allePosAntragsteller_gedruckt = 0 : allePosEhegatte_gedruckt = 0 : allePosKinder_gedruckt = 0
-        alle_Pos_gedruckt = 0
-        BelegNr = 1
-        Seite = 1
-        Summe_Übertrag = 0
-
-        AddHandler PD.PrintPage, AddressOf Beihilfe_Bremen_performa_drucken
-        With PD
-            .DocumentName = "Beihilfeantrag Bremen"
-            .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
-            .DefaultPageSettings.Landscape = False
-
-            If flag_Druckvorschau = True Then
-                PrintPreviewDialog1 = New PrintPreviewDialog
-                With PrintPreviewDialog1
-                    pr.Druckknopf(PrintPreviewDialog1, False)
-                    .Size = New Size(PrintviewWidth, printviewHeight)
-                    .Text = PD.DocumentName
-                    .MinimumSize = New Size(375, 250)
-
-                    .Document = PD
-                    If .ShowDialog = DialogResult.OK Then PD.Print()
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_Bremen_performa_drucken
-                        .Document = PD
-                        If .ShowDialog = DialogResult.OK Then PD.Print()
-                    End While
-                End With
-            Else
-                For i As Integer = 1 To Einstellungen.AnzahlAusdrucke
-                    alle_Pos_gedruckt = 0
-                    allePosAntragsteller_gedruckt = 0
-                    allePosEhegatte_gedruckt = 0
-                    allePosKinder_gedruckt = 0
-                    BelegNr = 1
-                    Seite = 1
-                    Summe_Übertrag = 0
-                    While alle_Pos_gedruckt < alle_zudruckende_Positionen
-                        Druckhandler_löschen()
-                        AddHandler PD.PrintPage, AddressOf Beihilfe_Bremen_performa_drucken
-                        PD.Print()
-                        PD.Dispose()
-                    End While
-                Next i
-
-                Beihilfe_eingereicht_setzen()
-            End If
-        End With
+        Druck_einleiten_Seite_für_Seite(AddressOf Beihilfe_Bremen_performa_drucken, "Beihilfeantrag Bremen", False)
     End Sub
 
 #End Region

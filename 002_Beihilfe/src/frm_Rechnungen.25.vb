@@ -17,6 +17,7 @@ Partial Public Class frm_Rechnungen
         ' Zählsystem, Belegnummer, Seite und Übertrag für das erste Blatt
         alle_zudruckende_Positionen = listPosAntragsteller.Count + listPosEhegatte.Count + listPosKinder.Count
         alle_Pos_gedruckt = 0
+        allePosAntragsteller_gedruckt = 0 : allePosEhegatte_gedruckt = 0 : allePosKinder_gedruckt = 0
         BelegNr = 1
         Seite = 1
         Summe_Übertrag = 0
@@ -55,6 +56,7 @@ Partial Public Class frm_Rechnungen
                 For i As Integer = 1 To Einstellungen.AnzahlAusdrucke
                     ' jedes Exemplar beginnt wieder mit Beleg 1, Seite 1 und ohne Übertrag
                     alle_Pos_gedruckt = 0
+                    allePosAntragsteller_gedruckt = 0 : allePosEhegatte_gedruckt = 0 : allePosKinder_gedruckt = 0
                     BelegNr = 1
                     Seite = 1
                     Summe_Übertrag = 0
