@@ -32,11 +32,6 @@ Public Class EinstellungenSicherungTests
         maxAdressen = 0
     End Sub
 
-    ''' <summary>Raises a form's private handler as the user's action does.</summary>
-    Private Shared Sub Auslösen(f As Form, Handler As String, sender As Object, e As EventArgs)
-        f.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {sender, e})
-    End Sub
-
     <Fact>
     Public Sub Einstellungen_werden_angezeigt_und_gespeichert()
         Neuer_Datenordner()

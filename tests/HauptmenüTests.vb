@@ -13,11 +13,6 @@ Public Class HauptmenüTests
         End Get
     End Property
 
-    ''' <summary>Raises a form's private handler as the user's action does.</summary>
-    Private Shared Sub Auslösen(f As Form, Handler As String, sender As Object, Optional e As EventArgs = Nothing)
-        f.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {sender, If(e, EventArgs.Empty)})
-    End Sub
-
     Private Shared ReadOnly Maus As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
 
     ''' <summary>

@@ -32,11 +32,6 @@ Public Class KostenBesucheAdressenTests
         End Get
     End Property
 
-    ''' <summary>Raises a form's private handler as the user's action does.</summary>
-    Private Shared Sub Auslösen(f As Form, Handler As String, sender As Object, Optional e As EventArgs = Nothing)
-        f.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {sender, If(e, EventArgs.Empty)})
-    End Sub
-
     Private Shared Function Mausklick(Spalte As Integer, Reihe As Integer, Taste As MouseButtons) As DataGridViewCellMouseEventArgs
         Return New DataGridViewCellMouseEventArgs(Spalte, Reihe, 0, 0, New MouseEventArgs(Taste, 1, 0, 0, 0))
     End Function

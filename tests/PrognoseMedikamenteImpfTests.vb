@@ -19,11 +19,6 @@ Public Class PrognoseMedikamenteImpfTests
         End Get
     End Property
 
-    ''' <summary>Raises a form's private handler as the user's action does.</summary>
-    Private Shared Sub Auslösen(f As Form, Handler As String, sender As Object, Optional e As EventArgs = Nothing)
-        f.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {sender, If(e, EventArgs.Empty)})
-    End Sub
-
     Private Shared Sub Rechnung(n As Integer, Datum As Date, Patient As String, Summe As Double, beihilfefähig As Double,
                                 Beihilfe_erstattet As Double, Vers_erstattet As Double)
         With Rechnungen(n)

@@ -19,11 +19,6 @@ Public Class RechnungenTests
         End Get
     End Property
 
-    ''' <summary>Raises a form's private handler as the user's action does.</summary>
-    Private Shared Sub Auslösen(f As Form, Handler As String, sender As Object, Optional e As EventArgs = Nothing)
-        f.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {sender, If(e, EventArgs.Empty)})
-    End Sub
-
     ''' <summary>
     ''' Antragsteller 50/50 %, Ehegatte 70/30 %, Kind Paul 80/20 % with an own insurer; two issuers,
     ''' the types of service; the invoices opened from the main menu.

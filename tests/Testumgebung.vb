@@ -53,6 +53,11 @@ Friend Module Testumgebung
         Uhr.Start()
     End Sub
 
+    ''' <summary>Raises the form's handler by its name, as the event would (sender: the form).</summary>
+    Friend Sub Auslösen(f As Form, Handler As String, Optional sender As Object = Nothing, Optional e As EventArgs = Nothing)
+        f.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {If(sender, f), If(e, EventArgs.Empty)})
+    End Sub
+
     Private Sub Uhr_Tick(sender As Object, e As EventArgs) Handles Uhr.Tick
         For Each f As Form In Application.OpenForms
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
