@@ -32,10 +32,6 @@ Public Class DruckTests
         End Get
     End Property
 
-    Private Shared Sub Auslösen(f As Form, Handler As String)
-        f.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
-    End Sub
-
     ''' <summary>
     ''' Max (50/50 %) with nA invoices and Erika (70/30 %) with nE, all to be submitted, at the
     ''' authority Bereich; the form's print document renders into the Seitensammler.
@@ -221,6 +217,135 @@ Public Class DruckTests
                 Exit For
             End If
         Next
+    End Sub
+
+    Private ReadOnly Property Hauptmenü As frm_Hauptmenü
+        Get
+            Return Beihilfe.My.MyProject.Forms.frm_Hauptmenü
+        End Get
+    End Property
+
+    ''' <summary>Runs a list starter and collects the pages its preview shows.</summary>
+    Private Sub Seiten_sammeln(f As Form, Handler As String)
+        Hauptmenü.cbo_Drucker.Text = New PrinterSettings().PrinterName
+        Sammler = New Seitensammler
+        Uhr.Start()
+        Auslösen(f, Handler)
+        Uhr.Stop()
+    End Sub
+
+    ''' <summary>Bounds of the dark (text) pixels of a page, in pixels.</summary>
+    Private Shared Function Schwarz(Seite As Bitmap) As Rectangle
+        Dim x1 As Integer = Seite.Width, y1 As Integer = Seite.Height, x2 As Integer = -1, y2 As Integer = -1
+        For y As Integer = 0 To Seite.Height - 1
+            For x As Integer = 0 To Seite.Width - 1
+                Dim c As Color = Seite.GetPixel(x, y)
+                If c.R < 90 AndAlso c.G < 90 AndAlso c.B < 90 Then
+                    x1 = Math.Min(x1, x) : y1 = Math.Min(y1, y) : x2 = Math.Max(x2, x) : y2 = Math.Max(y2, y)
+                End If
+            Next
+        Next
+        Return Rectangle.FromLTRB(x1, y1, x2 + 1, y2 + 1)
+    End Function
+
+    ''' <summary>
+    ''' The forecast prints the evaluation shown (Beihilfe on opening): 40 applied invoices fill page
+    ''' 1 and go on on page 2; a second print starts again at the first row.
+    ''' </summary>
+    <Fact>
+    Public Sub Prognose_gedruckt()
+        Neuer_Datenordner()
+        For i As Integer = 0 To 39
+            With Rechnungen(i)
+                .dtReDatum = New Date(2026, 1, 1).AddDays(i) : .ReGeber = "Dr. Zahn" : .RePatient = "Antragsteller" : .ReTypBeihilfe = "A"
+                .dblReSumme = 100 : .dblBeihilfe_erstattungsfähig = 100 : .dtBeihilfe_beantragt_am = .dtReDatum.AddDays(3)
+            End With
+        Next
+        maxAlleRechnungen = 39
+        Dim Prognose As frm_Prognose = Beihilfe.My.MyProject.Forms.frm_Prognose
+        Auslösen(Hauptmenü, "btn_Prognose_Click")
+        Try
+            Seiten_sammeln(Prognose, "btn_Drucke_Click")
+            Uhr.Start()
+            Auslösen(Prognose, "btn_Drucke_Click")
+            Uhr.Stop()
+        Finally
+            Prognose.Hide()
+            Hauptmenü.Enabled = True
+        End Try
+        Seiten_prüfen(4)
+        Assert.True(Tiefster_Text(Sammler.Seiten(0)) > 0.6)
+        Assert.False(Gleich(Sammler.Seiten(0), Sammler.Seiten(1)))
+        Assert.True(Gleich(Sammler.Seiten(0), Sammler.Seiten(2)))
+    End Sub
+
+    ''' <summary>
+    ''' With an address shown, the print button prints its C4 envelope: sender, name and street as
+    ''' vertical text in a narrow column 30-45 mm from the left, from 50 mm down; with the address
+    ''' closed it prints the list again, whose text runs across the page.
+    ''' </summary>
+    <Fact>
+    Public Sub Umschlag_der_gezeigten_Adresse()
+        Neuer_Datenordner()
+        Kundendaten.Antragsteller_Name = "Muster" : Kundendaten.Antragsteller_Vorname = "Max" : Kundendaten.Antragsteller_Ort = "Bonn"
+        Adresse(0).Name = "Dr. Zahn" : Adresse(0).Weg = "Hauptstrasse 5" : Adresse(0).Fachrichtung = "Zahnarzt"
+        maxAdressen = 0
+        Dim Adressen As frm_Adressen = Beihilfe.My.MyProject.Forms.frm_Adressen
+        Auslösen(Hauptmenü, "btn_Adressen_Click")
+        Dim Umschlag, Liste As Rectangle
+        Try
+            Testumgebung.Auslösen(Adressen, "DaGr_Adressen_CellClick", Adressen.DaGr_Adressen, New DataGridViewCellEventArgs(1, 0))
+            Seiten_sammeln(Adressen, "btn_Drucke_Click")
+            Umschlag = Schwarz(Sammler.Seiten.Single())
+            Adressen.btn_Adresse_schließen.PerformClick()
+            Seiten_sammeln(Adressen, "btn_Drucke_Click")
+            Liste = Schwarz(Sammler.Seiten.Single())
+        Finally
+            Adressen.Hide()
+            Hauptmenü.Enabled = True
+        End Try
+        Dim mm As Double = Sammler.Seiten(0).Width / 210
+        Assert.InRange(Umschlag.Left / mm, 28, 36)
+        Assert.InRange(Umschlag.Right / mm, 38, 46)
+        Assert.InRange(Umschlag.Top / mm, 46, 52)
+        Assert.True(Umschlag.Height > 3 * Umschlag.Width)
+        Assert.True(Liste.Width > Liste.Height)
+    End Sub
+
+    ''' <summary>
+    ''' An invoice taken into the costs as a general voucher on a new place prints in the cost list
+    ''' at once (its texts are empty, as read from the file).
+    ''' </summary>
+    <Fact>
+    Public Sub Kostenliste_nach_Rechnung_in_die_Kosten()
+        Neuer_Datenordner()
+        With Rechnungen(0)
+            .dtReDatum = New Date(Today.Year, 3, 4) : .ReGeber = "Dr. Zahn" : .RePatient = "Antragsteller" : .ReTypBeihilfe = "A" : .dblReSumme = 120
+        End With
+        maxAlleRechnungen = 0
+        Dim Fahrtkosten As frm_Fahrtkosten = Beihilfe.My.MyProject.Forms.frm_Fahrtkosten
+        Auslösen(Hauptmenü, "btn_Rechnungen_Click")
+        Try
+            DS = 0
+            Form.Datensatz_setzen(0)
+            Auslösen(Form, "btn_zur_Verwaltung_Click")
+            Meldungen_beantworten()
+            Fahrtkosten.btn_zur_Verwaltung.PerformClick()
+        Finally
+            Fahrtkosten.Hide()
+            Form.Hide()
+        End Try
+        Hauptmenü.btn_Fahrtkosten_click(Hauptmenü.btn_Kosten, EventArgs.Empty)
+        Try
+            Meldungen_beantworten()
+            Seiten_sammeln(Beihilfe.My.MyProject.Forms.frm_Kosten, "btn_Drucke_Click")
+        Finally
+            Beihilfe.My.MyProject.Forms.frm_Kosten.Hide()
+            Hauptmenü.Enabled = True
+        End Try
+        Assert.Equal("1-R-0", Kosten(0).strBelegNr)
+        Assert.Empty(Meldungen)
+        Seiten_prüfen(1)
     End Sub
 
 End Class

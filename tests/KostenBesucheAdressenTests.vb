@@ -49,6 +49,8 @@ Public Class KostenBesucheAdressenTests
         maxAdressen = 1
         File.WriteAllLines(ProgVariablen.PfadDaten_allgemein & "Kostenart.txt", {"Brille", "Fahrtkosten"}, Text.Encoding.Default)
         File.WriteAllLines(ProgVariablen.PfadDaten_allgemein & "Kostengrund.txt", {"Sehhilfe"}, Text.Encoding.Default)
+        ' the lists are read when the form loads, as at the program's first opening of the costs
+        Beihilfe.My.MyProject.Forms.frm_Kosten = Nothing
     End Sub
 
     Private Sub Kosten_öffnen()

@@ -106,7 +106,6 @@ Partial Public Class ClassProg
                     .DrawString("Daten Prognose", Start.pr.Font10B, Brushes.Black, Start.PX, CInt(Start.PY + 0.2))
                     .DrawString(Seite + 1, Start.pr.Font10B, Brushes.Black, Start.PX + 270, Start.PY)
                     Start.pr.LineH(10, Start.PY + 6, 277, e)
-                    If Seite = 0 Then Start.PY = 33
                     .DrawString("Datum", Start.pr.Font9B, Brushes.Black, Start.PX, Start.PY + 9)
                     .DrawString("Patient", Start.pr.Font9B, Brushes.Black, Start.PX + 22, Start.PY + 9)
                     .DrawString("Rechnungsgeber", Start.pr.Font9B, Brushes.Black, Start.PX + 59, Start.PY + 9)
@@ -130,7 +129,6 @@ Partial Public Class ClassProg
                     .DrawString("beantragt", Start.pr.Font9B, Brushes.Black, Start.PX + 250, Start.PY + 11)
 
                     Start.PY = 33
-                    If Seite = 0 Then Start.PY = 22
                 Case 4
                     If Seite > 0 Then Start.PY = 10
                     Start.pr.LineH(10, Start.PY - 1, 277, e)
@@ -378,7 +376,7 @@ Partial Public Class ClassProg
                     .DrawString("Typ", Start.pr.Font9B, Brushes.Black, Start.PX + 140, Start.PY + 9)
                     .DrawString("Re-Summe", Start.pr.Font9B, Brushes.Black, Start.PX + 152, Start.PY + 9)
                     ' As in list 4, totals are read from the frm_Prognose labels at print time.
-                    Start.pr.Right(frm_Prognose.lbl_Beihilfe_RE_Summe.Text, Start.PX + 170, Start.PY + 13, Start.pr.Font9B, e)
+                    Start.pr.Right(frm_Prognose.lbl_Vers_RE_Summe.Text, Start.PX + 170, Start.PY + 13, Start.pr.Font9B, e)
                     .DrawString("erwartet", Start.pr.Font9B, Brushes.Black, Start.PX + 176, Start.PY + 9)
                     Start.pr.Right(frm_Prognose.lbl_Vers_erwartet_Summe.Text, Start.PX + 193, Start.PY + 13, Start.pr.Font9B, e)
 

@@ -436,6 +436,13 @@ Public Class frm_Adressen
 			.PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
 			.DefaultPageSettings.Landscape = True
 		End With
+		' Mit einer gezeigten Adresse druckt der Knopf deren Umschlag C4 statt der Liste.
+		If grp_Adressen.Visible And Not flag_neu Then
+			Druckhandler_löschen()
+			AddHandler PD.PrintPage, AddressOf Druck_Umschlag_C4
+			PD.DocumentName = "Umschlag C4"
+			PD.DefaultPageSettings.Landscape = False
+		End If
 
 		PrintPreviewDialog1 = New PrintPreviewDialog
 		With PrintPreviewDialog1
@@ -980,13 +987,16 @@ Public Class frm_Adressen
 		Dim stringformat1 As New StringFormat()
 		' Vertical text: sender line at x 40 mm, name at 35 and street at 30, side by side for the
 		' envelope window.
-		stringformat1.FormatFlags = StringFormatFlags.DirectionVertical
+		' StringFormatFlags.DirectionVertical zeichnet Monos libgdiplus nicht: die Seite wird um 90° gedreht,
+		' ein Punkt (x, y) liegt dann bei (y, -x), und jede Zeile steht rechts von ihrem x wie senkrechter Text.
+		stringformat1.LineAlignment = StringAlignment.Far
+		e.Graphics.RotateTransform(90)
 		With Adresse(DS)
-			e.Graphics.DrawString(Kundendaten.Antragsteller_Name & " * " & Kundendaten.Antragsteller_Vorname & ", " & Kundendaten.Antragsteller_PLZ & " * " & Kundendaten.Antragsteller_Ort, pr.Font8, pr.FColor, PX, PY, stringformat1)
-			pr.LineV(PX, PY, 65, e)
+			e.Graphics.DrawString(Kundendaten.Antragsteller_Name & " * " & Kundendaten.Antragsteller_Vorname & ", " & Kundendaten.Antragsteller_PLZ & " * " & Kundendaten.Antragsteller_Ort, pr.Font8, pr.FColor, PY, -PX, stringformat1)
+			pr.LineH(PY, -PX, 65, e)
 
-			e.Graphics.DrawString(.Name, pr.Font12, pr.FColor, PX - 5, PY, stringformat1)
-			e.Graphics.DrawString(.Weg, pr.Font12, pr.FColor, PX - 10, PY, stringformat1)
+			e.Graphics.DrawString(.Name, pr.Font12, pr.FColor, PY, -(PX - 5), stringformat1)
+			e.Graphics.DrawString(.Weg, pr.Font12, pr.FColor, PY, -(PX - 10), stringformat1)
 		End With
 		e.HasMorePages = False
 	End Sub

@@ -32,6 +32,8 @@ Public Class frm_Fahrtkosten
         If flag_Eintrag_vorhanden = False Then
             maxKosten = maxKosten + 1
             DSKosten = intC
+            ' Ein neuer Platz ist leer wie ein freigegebener (Texte "" statt Nothing, wie aus der Datei gelesen).
+            frm_Kosten.Kosten_default_setzen(DSKosten)
 
         End If
 
