@@ -90,7 +90,9 @@ Public Class HauptmenüTests
             Assert.True(.rdb_VersDaten_VN.Checked)
             Assert.True(.rdb_VersDaten_Ehegatte.Visible)
             Assert.False(.rdb_VersDaten_Kind1.Visible)
-            .cbo_Versicherung.Text = "HUK-Coburg"
+            ' die Liste bietet die Versicherungen mit eigenem Formular
+            .cbo_Versicherung.SelectedItem = "HUK"
+            Assert.Equal("HUK", .cbo_Versicherung.Text)
             .tb_Erstattungskonto_IBAN.Text = "DE75 5121 0800 1245 1261 99"
             Meldungen_beantworten(DialogResult.Yes)
             Auslösen(Menü, "btn_Erstattung_nach_Beitrag_Click", .btn_Erstattung_nach_Beitrag)
@@ -103,7 +105,7 @@ Public Class HauptmenüTests
             .tb_Telefon.Text = "0261 4980"
             Auslösen(Menü, "btn_Speichern_Versicherung_Click", .btn_Speichern_Versicherung)
             .rdb_VersDaten_VN.Checked = True
-            Assert.Equal("HUK-Coburg", .cbo_Versicherung.Text)
+            Assert.Equal("HUK", .cbo_Versicherung.Text)
             Auslösen(Menü, "btn_Versicherung_schließen_Click", .btn_Versicherung_schließen)
         End With
 
@@ -111,7 +113,7 @@ Public Class HauptmenüTests
         Kontodaten = New _Kontodaten
         ClassProgs.DatenVersicherung_einlesen()
         ClassProgs.Kontodaten_einlesen()
-        Assert.Equal("HUK-Coburg", DatenVersicherung.VersicherungName)
+        Assert.Equal("HUK", DatenVersicherung.VersicherungName)
         Assert.Equal("Debeka", DatenVersicherung.Ehegatte_VersicherungName)
         Assert.Equal("0261 4980", DatenVersicherung.Ehegatte_VersicherungTelefon)
         Assert.Equal("DE75 5121 0800 1245 1261 99", Kontodaten.IBANBeitragskontoVers)

@@ -258,6 +258,11 @@ Public Class KostenBesucheAdressenTests
                 Assert.Contains("DTSTART:" & Today.AddDays(2).ToString("yyyyMMdd") & "T103000", Kalender)
                 Assert.Contains("DTEND:" & Today.AddDays(2).ToString("yyyyMMdd") & "T113000", Kalender)
                 Assert.Contains("SUMMARY:Arzt: Antragsteller*Dr. Auge", Kalender)
+                ' Google mit der Kundendatei neben dem Programm: primary.ics des Google-Ersatzes
+                Dim Google As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Google-Kalender", "primary.ics")
+                Länge = If(File.Exists(Google), New FileInfo(Google).Length, 0)
+                .btn_GoogleCalendar.PerformClick()
+                Assert.Contains("DTSTART:" & Today.AddDays(2).ToString("yyyyMMdd") & "T103000", File.ReadAllText(Google).Substring(CInt(Länge)))
 
                 ' löschen nimmt den Fahrtkostenbeleg mit
                 Meldungen_beantworten(DialogResult.Yes)
@@ -321,6 +326,13 @@ Public Class KostenBesucheAdressenTests
                     Assert.Equal("Fahrt zu Dr. Zahn", .KostenGrund)
                 End With
                 Assert.Equal("Ja", Adresse(0).inKV)
+                ' in der Kostenverwaltung gelöscht, ist die Adresse nicht mehr "in KV"
+                Kosten_öffnen()
+                Auslösen(Kosten_Form, "DaGr_Kosten_CellMouseDoubleClick", Kosten_Form.DaGr_Kosten, Mausklick(10, 0, MouseButtons.Left))
+                Meldungen_beantworten(DialogResult.Yes)
+                Kosten_Form.btn_DatensatzLöschen.PerformClick()
+                Assert.Equal("", Adresse(0).inKV)
+                Kosten_Form.Hide()
 
                 ' die Demo nimmt keine sechste Adresse
                 maxAdressen = 5

@@ -144,6 +144,14 @@ Public Class RechnungenTests
                 Auslösen(Form, "tb_Suchen_KeyDown", .tb_Suchen, New KeyEventArgs(Keys.Enter))
                 Assert.Equal(0, DS)
                 Assert.StartsWith("DS: 0 Rechnung von Dr. Zahn", .grp_Rechnungen.Text)
+
+                ' ein Klick auf den Kopf "Summe" sortiert nach dem Betrag, der nächste umgekehrt
+                Dim Kopfklick = Sub() GetType(DataGridView).GetMethod("OnColumnHeaderMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(.DaGr_Rechnungen,
+                                    {New DataGridViewCellMouseEventArgs(.DaGr_Rechnungen.Columns("xREsumme").Index, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                Kopfklick()
+                Assert.Equal({108.0, 300.0}, .DaGr_Rechnungen.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CDbl(r.Cells("xREsumme").Value)))
+                Kopfklick()
+                Assert.Equal({300.0, 108.0}, .DaGr_Rechnungen.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CDbl(r.Cells("xREsumme").Value)))
             End With
         Finally
             Schließen()

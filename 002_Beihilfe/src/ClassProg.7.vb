@@ -472,4 +472,56 @@ Partial Public Class ClassProg
 
 #End Region
 
+#Region "Betragsspalten sortieren"
+
+    ''' <summary>
+    ''' Mono sortiert eine Spalte mit Zahlen nach ihrem angezeigten Text und bricht beim
+    ''' Währungsformat "C2" ("3,50 €") ab: diese Spalten sortiert das Programm beim Klick auf den
+    ''' Kopf selbst nach dem Betrag, im Wechsel auf- und absteigend.
+    ''' </summary>
+    Public Sub Betragsspalten_sortieren(Grid As DataGridView)
+        For Each Spalte As DataGridViewColumn In Grid.Columns
+            If Spalte.DefaultCellStyle.Format = "C2" Then Spalte.SortMode = DataGridViewColumnSortMode.Programmatic
+        Next
+        AddHandler Grid.ColumnHeaderMouseClick,
+            Sub(sender As Object, e As DataGridViewCellMouseEventArgs)
+                Dim Richtung = If(Grid.Columns(e.ColumnIndex).HeaderCell.SortGlyphDirection = SortOrder.Ascending,
+                                  System.ComponentModel.ListSortDirection.Descending, System.ComponentModel.ListSortDirection.Ascending)
+                ' das Sortierzeichen steht nur an der zuletzt sortierten Spalte
+                For Each Spalte As DataGridViewColumn In Grid.Columns
+                    If Spalte.SortMode = DataGridViewColumnSortMode.Programmatic Then Spalte.HeaderCell.SortGlyphDirection = SortOrder.None
+                Next
+                If Grid.Columns(e.ColumnIndex).SortMode = DataGridViewColumnSortMode.Programmatic Then Grid_sortieren(Grid, e.ColumnIndex, Richtung)
+            End Sub
+    End Sub
+
+    ''' <summary>
+    ''' Sortiert die Tabelle nach der Spalte: eine Betragsspalte (Betragsspalten_sortieren) nach den
+    ''' Beträgen, die anderen wie DataGridView.Sort.
+    ''' </summary>
+    Public Sub Grid_sortieren(Grid As DataGridView, Spalte As Integer, Richtung As System.ComponentModel.ListSortDirection)
+        If Grid.Columns(Spalte).SortMode <> DataGridViewColumnSortMode.Programmatic Then
+            Grid.Sort(Grid.Columns(Spalte), Richtung)
+            Exit Sub
+        End If
+        Grid.Sort(New Betragsvergleich(Spalte, Richtung))
+        Grid.Columns(Spalte).HeaderCell.SortGlyphDirection = If(Richtung = System.ComponentModel.ListSortDirection.Ascending, SortOrder.Ascending, SortOrder.Descending)
+    End Sub
+
+    Private Class Betragsvergleich
+        Implements IComparer
+        Private ReadOnly Spalte, Faktor As Integer
+
+        Public Sub New(Spalte As Integer, Richtung As System.ComponentModel.ListSortDirection)
+            Me.Spalte = Spalte
+            Faktor = If(Richtung = System.ComponentModel.ListSortDirection.Ascending, 1, -1)
+        End Sub
+
+        Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
+            Return Faktor * Comparer.Default.Compare(x.Cells(Spalte).Value, y.Cells(Spalte).Value)
+        End Function
+    End Class
+
+#End Region
+
 End Class

@@ -695,6 +695,7 @@ Module Start
             File.WriteAllText(.PfadDaten_allgemein & "Kostenart.txt", "")
             File.WriteAllText(.PfadDaten_allgemein & "Kostengrund.txt", "")
             File.Copy(.PfadProgramm & "\Leistungsart_allgemein.txt", .PfadDaten_allgemein & "Leistungsart_allgemein.txt")
+            File.Copy(.PfadProgramm & "\Versicherungen.txt", .PfadDaten_allgemein & "Versicherungen.txt")
         End With
         With Einstellungen
             .byNutzer = 1

@@ -46,6 +46,7 @@ Partial Public Class frm_Arztbesuche
         ' The grid is set up before it is filled, so the Date column type and styles apply to the
         ' loaded rows.
         SetupDataGridView()
+        ClassProgs.Betragsspalten_sortieren(DaGr_Besuche)
         Grid_Besuche_füllen()
         With grp_Besuche
             .Location = New Point(460, 100)

@@ -72,7 +72,7 @@ Partial Public Class frm_Arztbesuche
                 .Columns("xtermin").Visible = True
             End If
 
-            .Sort(DaGr_Besuche.Columns(Spalte_Grid_erwerber), System.ComponentModel.ListSortDirection.Descending)
+            ClassProgs.Grid_sortieren(DaGr_Besuche, Spalte_Grid_erwerber, System.ComponentModel.ListSortDirection.Descending)
             .ClearSelection()
             .Visible = True
             lbl_Fahrtkosten.Text = "Fahrtkosten: " & FKosten.ToString("N2") & " €"

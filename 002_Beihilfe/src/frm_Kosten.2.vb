@@ -136,10 +136,10 @@ Partial Public Class frm_Kosten
                             ClassProgs.Besuche_einlesen()
                         Case 3 ' Quelle = Adresse
                             flagRechnung = False
-                            ' The address stays marked (inKV) while any entry in Kosten still has
-                            ' this DS_Quelle. inKV is cleared only when no entry matches.
+                            ' The address stays marked (inKV) while any other entry in Kosten still
+                            ' has this DS_Quelle. inKV is cleared only when no other entry matches.
                             For i As Integer = 0 To maxKosten
-                                If Kosten(i).DS_Quelle = .DS_Quelle Then
+                                If i <> DS And Kosten(i).DS_Quelle = .DS_Quelle Then
                                     flagRechnung = True
                                     Exit For
                                 End If

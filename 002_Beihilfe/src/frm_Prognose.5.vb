@@ -27,6 +27,7 @@ Partial Public Class frm_Prognose
         ' Mono sortiert eine Spalte nur dann nach Datum, wenn ihre Zellvorlage den Typ Date hat
         DaGr_Beihilfe.Columns(1).CellTemplate.ValueType = GetType(Date)
         DaGr_Vers.Columns(1).CellTemplate.ValueType = GetType(Date)
+        ClassProgs.Betragsspalten_sortieren(DaGr_Vers)
 
         ' Mono verkleinert diese Felder beim Skalieren unter eine Textzeile und zeichnet dann keinen Text
         For Each Feld As Label In {lbl_Beihilfe_RE_Summe, lbl_Beihilfe_Abzug, lbl_Beihilfe_beihilfefähig, lbl_Beihilfe_erwartet, lbl_Beihilfe_erstattet,

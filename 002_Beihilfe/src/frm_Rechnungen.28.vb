@@ -17,6 +17,7 @@ Partial Public Class frm_Rechnungen
             .Size = New Size(ScreenWidth - 40, ScreenHeight - 200)
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect
         End With
+        ClassProgs.Betragsspalten_sortieren(DaGr_Rechnungen)
         grp_Rechnungen.Location = New Point(20, 90)
         ' speichern neben löschen, neue Rechnung und Neueingabe abbrechen an einer Stelle
         btn_Rechnung_speichern.Bounds = New Rectangle(145, 22, 73, 53)

@@ -4,7 +4,8 @@
 ' doctor's appointment into the Google calendar, in the namespaces Beihilfe imports.
 ' The sign-in is a plain stand-in: AuthorizeAsync gives the credential of the named user at once,
 ' without a browser or the network, and stores no token. The client file the caller opens
-' (Google_Credentials.json) must exist; its content is not needed, for no server is asked.
+' (Google_Credentials.json, a placeholder shipped with this stand-in) must exist; its content is
+' not needed, for no server is asked.
 ' Where the appointments land: EventsResource.InsertRequest.Execute appends the event as an
 ' iCalendar entry (a VCALENDAR block holding one VEVENT) to the text file
 '     <My Documents>\Google-Kalender\<calendar id>.ics    (Beihilfe uses the calendar "primary")
