@@ -177,7 +177,7 @@ Partial Public Class ClassProg
                     strGroß = Split(a, " ")
                     Try
                         For i = LBound(strGroß) To UBound(strGroß)
-                            If Val(strGroß(i)) <> 0 Then
+                            If strGroß(i) = "" OrElse Val(strGroß(i)) <> 0 Then
 
                             ElseIf strGroß(i) = "von" Or strGroß(i) = "der" Or strGroß(i) = "van" Or strGroß(i) = "de" Or strGroß(i) = "vom" Or strGroß(i) = "und" Or strGroß(i) = "zu" _
                                   Or strGroß(i) = "vor" Or strGroß(i) = "an" Or strGroß(i) = "am" Or strGroß(i) = "auf" Or strGroß(i) = "sen." Or strGroß(i) = "jun." Or strGroß(i) = "aus" _
@@ -203,7 +203,7 @@ Partial Public Class ClassProg
             Dim strGroß As String()
             strGroß = Split(a, "-")
             For i = LBound(strGroß) To UBound(strGroß)
-                If Val(strGroß(i)) <> 0 Then
+                If strGroß(i) = "" OrElse Val(strGroß(i)) <> 0 Then
 
                 ElseIf strGroß(i) = "von" Or strGroß(i) = "der" Or strGroß(i) = "van" Or strGroß(i) = "de" Or strGroß(i) = "vom" Or strGroß(i) = "und" Or strGroß(i) = "zu" _
                                 Or strGroß(i) = "vor" Or strGroß(i) = "an" Or strGroß(i) = "am" Or strGroß(i) = "auf" Or strGroß(i) = "sen." Or strGroß(i) = "jun." Or strGroß(i) = "aus" _
