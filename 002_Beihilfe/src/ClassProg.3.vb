@@ -175,7 +175,7 @@ Partial Public Class ClassProg
                         Else
                             .strBelegNr = byNutzer & "-R-" & Kosten(intCount_Kosten_Neu).BelegNr
                         End If
-                        .Beihilfeberechtigter = strBeihilfeberechtigter
+                        .Beihilfeberechtigter = strNutzer
                     Else
                         .strBelegNr = "|"
                         .Beihilfeberechtigter = ""
@@ -549,6 +549,7 @@ Partial Public Class ClassProg
                 ' ClassProgs.Kosten_einlesen is called.
                 Einstellungen.byVersionDateiKosten = 0
                 ClassProgs.Kosten_einlesen()
+                i = maxKosten + 1
                 Beep()
                 MsgBox("Es wurde ein Datenfehler festgestellt bei den Kosten." & vbLf & vbLf &
                    "Eventuell hilft eine Datenrestauration.", MsgBoxStyle.Exclamation, "Datenfehler")
