@@ -142,8 +142,8 @@ Partial Public Class ClassProg
     ''' </summary>
     Public Sub Adressen_speichern()
         Dim strFile As String = ProgVariablen.PfadDaten_allgemein & "Adressen.txt"
+        Dim objWriter As System.IO.StreamWriter = Nothing
         Try
-            Dim objWriter As System.IO.StreamWriter
             Dim i As Integer
             ' False overwrites the whole file instead of appending. The encoding matches the one
             ' the readers use.
@@ -194,6 +194,7 @@ Partial Public Class ClassProg
             objWriter.Close()
             objWriter = Nothing
         Catch ex As Exception
+            If objWriter IsNot Nothing Then objWriter.Close()
             MsgBox(ex.Message.ToString & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Source: " & ex.StackTrace.ToString,
                        MsgBoxStyle.Critical, "Fehler bei Adressen speichern...")
             Beep()
@@ -207,30 +208,30 @@ Partial Public Class ClassProg
     ''' </summary>
     Public Sub Adressen_einlesen()
 
-        ' Each older layout is read, saved in layout 5 and then read again. The recursion ends at
-        ' Case 5 because Adressen_speichern sets byVersionDateiAdressen to 5 after writing. Any
-        ' other version value reads nothing and leaves the address list unchanged.
+        ' Each older layout is read, saved in layout 5 and then read again. It is read again only
+        ' when Adressen_speichern has set byVersionDateiAdressen to 5, so a failed save does not
+        ' recurse. Any other version value reads nothing and leaves the address list unchanged.
         Select Case Einstellungen.byVersionDateiAdressen
             Case 0
                 Adressen_einlesen_0()
                 Adressen_speichern()
-                Adressen_einlesen()
+                If Einstellungen.byVersionDateiAdressen = 5 Then Adressen_einlesen()
             Case 1
                 Adressen_einlesen_1()
                 Adressen_speichern()
-                Adressen_einlesen()
+                If Einstellungen.byVersionDateiAdressen = 5 Then Adressen_einlesen()
             Case 2
                 Adressen_einlesen_2()
                 Adressen_speichern()
-                Adressen_einlesen()
+                If Einstellungen.byVersionDateiAdressen = 5 Then Adressen_einlesen()
             Case 3
                 Adressen_einlesen_3()
                 Adressen_speichern()
-                Adressen_einlesen()
+                If Einstellungen.byVersionDateiAdressen = 5 Then Adressen_einlesen()
             Case 4
                 Adressen_einlesen_4()
                 Adressen_speichern()
-                Adressen_einlesen()
+                If Einstellungen.byVersionDateiAdressen = 5 Then Adressen_einlesen()
             Case 5
                 Adressen_einlesen_5()
         End Select
@@ -247,6 +248,7 @@ Partial Public Class ClassProg
             Dim objReaderBetreuer As System.IO.StreamReader
             objReaderBetreuer = My.Computer.FileSystem.OpenTextFileReader(strPfadDaten, System.Text.Encoding.Default)
             DSAdresse = 0
+            Try
 
             Do While Not objReaderBetreuer.EndOfStream
                 With Adresse(DSAdresse)
@@ -267,7 +269,9 @@ Partial Public Class ClassProg
                 End With
                 DSAdresse += 1
             Loop
-            objReaderBetreuer.Close()
+            Finally
+                objReaderBetreuer.Close()
+            End Try
             ' DSAdresse counts the records read. After the decrement it is the last index, or -1
             ' for an empty file.
             DSAdresse -= 1
@@ -286,6 +290,7 @@ Partial Public Class ClassProg
             Dim objReaderBetreuer As System.IO.StreamReader
             objReaderBetreuer = My.Computer.FileSystem.OpenTextFileReader(strPfadDaten, System.Text.Encoding.Default)
             DSAdresse = 0
+            Try
 
             Do While Not objReaderBetreuer.EndOfStream
                 With Adresse(DSAdresse)
@@ -307,7 +312,9 @@ Partial Public Class ClassProg
                 End With
                 DSAdresse += 1
             Loop
-            objReaderBetreuer.Close()
+            Finally
+                objReaderBetreuer.Close()
+            End Try
             DSAdresse -= 1
             maxAdressen = DSAdresse
         Else
@@ -323,6 +330,7 @@ Partial Public Class ClassProg
             Dim objReaderBetreuer As System.IO.StreamReader
             objReaderBetreuer = My.Computer.FileSystem.OpenTextFileReader(strPfadDaten, System.Text.Encoding.Default)
             DSAdresse = 0
+            Try
 
             Do While Not objReaderBetreuer.EndOfStream
                 With Adresse(DSAdresse)
@@ -345,7 +353,9 @@ Partial Public Class ClassProg
                 End With
                 DSAdresse += 1
             Loop
-            objReaderBetreuer.Close()
+            Finally
+                objReaderBetreuer.Close()
+            End Try
             DSAdresse -= 1
             maxAdressen = DSAdresse
         Else
@@ -361,6 +371,7 @@ Partial Public Class ClassProg
             Dim objReaderBetreuer As System.IO.StreamReader
             objReaderBetreuer = My.Computer.FileSystem.OpenTextFileReader(strPfadDaten, System.Text.Encoding.Default)
             DSAdresse = 0
+            Try
 
             Do While Not objReaderBetreuer.EndOfStream
                 With Adresse(DSAdresse)
@@ -384,7 +395,9 @@ Partial Public Class ClassProg
                 End With
                 DSAdresse += 1
             Loop
-            objReaderBetreuer.Close()
+            Finally
+                objReaderBetreuer.Close()
+            End Try
             DSAdresse -= 1
             maxAdressen = DSAdresse
         Else
@@ -400,6 +413,7 @@ Partial Public Class ClassProg
             Dim objReaderBetreuer As System.IO.StreamReader
             objReaderBetreuer = My.Computer.FileSystem.OpenTextFileReader(strPfadDaten, System.Text.Encoding.Default)
             DSAdresse = 0
+            Try
 
             Do While Not objReaderBetreuer.EndOfStream
                 With Adresse(DSAdresse)
@@ -426,7 +440,9 @@ Partial Public Class ClassProg
                 End With
                 DSAdresse += 1
             Loop
-            objReaderBetreuer.Close()
+            Finally
+                objReaderBetreuer.Close()
+            End Try
             DSAdresse -= 1
             maxAdressen = DSAdresse
         Else
@@ -443,6 +459,7 @@ Partial Public Class ClassProg
             Dim objReaderBetreuer As System.IO.StreamReader
             objReaderBetreuer = My.Computer.FileSystem.OpenTextFileReader(strPfadDaten, System.Text.Encoding.Default)
             DSAdresse = 0
+            Try
 
             Do While Not objReaderBetreuer.EndOfStream
                 With Adresse(DSAdresse)
@@ -473,7 +490,9 @@ Partial Public Class ClassProg
                 End With
                 DSAdresse += 1
             Loop
-            objReaderBetreuer.Close()
+            Finally
+                objReaderBetreuer.Close()
+            End Try
             DSAdresse -= 1
             maxAdressen = DSAdresse
         Else
