@@ -137,6 +137,8 @@ Partial Public Class ClassProg
 
         Catch ex As Exception
             MsgBox("fehler medikamente speichern")
+            STR_Writer.Close()
+            Exit Sub
 
         End Try
 
@@ -169,6 +171,8 @@ Partial Public Class ClassProg
             Try
                 Antrag = CType(Formatter.Deserialize(Stream), Antrag1)
             Catch ex As Exception
+                Beep()
+                MsgBox("Problem beim Laden", MsgBoxStyle.Exclamation, strPI)
             Finally
                 Stream.Close()
             End Try
@@ -177,11 +181,12 @@ Partial Public Class ClassProg
 
     Public Sub Kundendaten_Speichern()
 
-        Dim Stream As New System.IO.FileStream(ProgVariablen.PfadDaten & "Kundendaten.txt", System.IO.FileMode.Create, IO.FileAccess.Write)
+        Dim Stream As New System.IO.MemoryStream
         Dim Formatter As New BinaryFormatter
 
         Try
             Formatter.Serialize(Stream, Kundendaten)
+            System.IO.File.WriteAllBytes(ProgVariablen.PfadDaten & "Kundendaten.txt", Stream.ToArray())
 
         Catch ex As Exception
             Beep()
@@ -198,6 +203,7 @@ Partial Public Class ClassProg
                 Kundendaten = CType(Formatter.Deserialize(Stream), Kundendaten1)
             Catch ex As Exception
                 Beep()
+                MsgBox("Problem beim Laden der Kundendaten", MsgBoxStyle.Exclamation, strPI)
             Finally
                 Stream.Close()
             End Try
@@ -298,7 +304,7 @@ Partial Public Class ClassProg
                 strBeihilfebereich = "Saarland"
             End If
             If .Beihilfebereich = 27 Then
-                strBeihilfebereich = "Märkischer Kreis (NRW)Then"
+                strBeihilfebereich = "Märkischer Kreis (NRW)"
             End If
             If .Beihilfebereich = 28 Then
                 strBeihilfebereich = "Bremen"
@@ -378,10 +384,11 @@ Partial Public Class ClassProg
         Try
             If Not System.IO.Directory.Exists(ProgVariablen.PfadDaten_allgemein) Then
             Else
-                Dim Stream As New System.IO.FileStream(ProgVariablen.PfadDaten_allgemein & "Einstellungen.txt", System.IO.FileMode.Create, IO.FileAccess.Write)
+                Dim Stream As New System.IO.MemoryStream
                 Try
                     Dim Formatter As New BinaryFormatter
                     Formatter.Serialize(Stream, Einstellungen)
+                    System.IO.File.WriteAllBytes(ProgVariablen.PfadDaten_allgemein & "Einstellungen.txt", Stream.ToArray())
 
                 Catch ex As Exception
                     Beep()
@@ -408,6 +415,8 @@ Partial Public Class ClassProg
                 Einstellungen = CType(Formatter.Deserialize(Stream), Einstellungen1)
             Catch ex As Exception
                 Beep()
+                MsgBox("Die Einstellungen können nicht gelesen werden." & lf2 &
+                       "Eventuell hilft eine Datenrestauration.", MsgBoxStyle.Critical, strPI)
             Finally
                 Stream.Close()
 
@@ -478,8 +487,9 @@ Partial Public Class ClassProg
         Dim Pfad As String
         Pfad = ProgVariablen.PfadDaten & "Einstellungen_Nutzer.txt"
 
+        Dim STR_Writer As System.IO.StreamWriter = Nothing
         Try
-            Dim STR_Writer As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(Pfad, False, System.Text.Encoding.Default)
+            STR_Writer = My.Computer.FileSystem.OpenTextFileWriter(Pfad, False, System.Text.Encoding.Default)
             With Einstellungen
                 STR_Writer.WriteLine(CInt(.byVersionDateiRechnungen))
                 STR_Writer.WriteLine(CInt(.byVersionDateiArztBesuche))
@@ -490,6 +500,8 @@ Partial Public Class ClassProg
         Catch ex As Exception
             MsgBox(ex.Message.ToString & vbCrLf & vbCrLf & "Source: " & ex.StackTrace.ToString, vbCritical, "Fehler bei Einstellungen_nutzer speichern...")
             Beep()
+        Finally
+            If STR_Writer IsNot Nothing Then STR_Writer.Close()
         End Try
 
     End Sub
@@ -497,8 +509,9 @@ Partial Public Class ClassProg
 
         If System.IO.File.Exists(ProgVariablen.PfadDaten & "Einstellungen_Nutzer.txt") Then
             Dim Pfad As String = ProgVariablen.PfadDaten & "Einstellungen_Nutzer.txt"
+            Dim STR_Reader As System.IO.StreamReader = Nothing
             Try
-                Dim STR_Reader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Pfad)
+                STR_Reader = My.Computer.FileSystem.OpenTextFileReader(Pfad)
                 With Einstellungen
                     .byVersionDateiRechnungen = CByte(STR_Reader.ReadLine())
                     .byVersionDateiArztBesuche = CByte(STR_Reader.ReadLine())
@@ -511,6 +524,8 @@ Partial Public Class ClassProg
             Catch ex As Exception
                 MsgBox(ex.Message.ToString & vbCrLf & vbCrLf & "Source: " & ex.StackTrace.ToString, vbCritical, "Fehler bei Einstellungen_nutzer einlesen...")
                 Beep()
+            Finally
+                If STR_Reader IsNot Nothing Then STR_Reader.Close()
             End Try
         End If
     End Sub
