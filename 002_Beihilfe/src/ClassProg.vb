@@ -212,6 +212,8 @@ Partial Public Class ClassProg
             funcDownloadFile = True
         Catch ex As Exception
             funcDownloadFile = False
+        Finally
+            wc.Dispose()
         End Try
 
         Return funcDownloadFile
@@ -250,8 +252,11 @@ Partial Public Class ClassProg
             Dim outFile As New FileStream(aFile, FileMode.Open, FileAccess.Read)
             Dim formatter = New BinaryFormatter
 
-            Kontodaten = CType(formatter.Deserialize(outFile), _Kontodaten)
-            outFile.Close()
+            Try
+                Kontodaten = CType(formatter.Deserialize(outFile), _Kontodaten)
+            Finally
+                outFile.Close()
+            End Try
 
         End If
 
@@ -474,8 +479,11 @@ Partial Public Class ClassProg
 
         inFile = New FileStream(ProgVariablen.PfadDaten & "DatenVersicherung.txt", FileMode.Create, FileAccess.Write)
         formatter = New BinaryFormatter
-        formatter.Serialize(inFile, DatenVersicherung)
-        inFile.Close()
+        Try
+            formatter.Serialize(inFile, DatenVersicherung)
+        Finally
+            inFile.Close()
+        End Try
     End Sub
 
     Public Function funcCheckEingabeKey(Key As String, Art As String) As String
@@ -549,7 +557,7 @@ Partial Public Class ClassProg
                     Beep()
                     MsgBox(ex.Message.ToString & vbNewLine & vbNewLine & "Source: " & ex.StackTrace.ToString, MsgBoxStyle.Critical, "Fehler in Versicherungen einlesen...")
                 Finally
-                    readerVer.Close()
+                    If readerVer IsNot Nothing Then readerVer.Close()
                 End Try
 
 
@@ -577,6 +585,8 @@ Partial Public Class ClassProg
 
             Catch ex As Exception
                 flag_Internet_ok = False
+            Finally
+                wc.Dispose()
             End Try
 
         End If
