@@ -247,7 +247,7 @@ Partial Public Class frm_Hauptmenü
                 Try
                     Process.Start(ProgVariablen.PfadFirma & "Update_Beihilfe.exe")
                 Catch ex As Exception
-
+                    MsgBox("Die Aktualisierung konnte nicht gestartet werden." & lf2 & ex.Message & lf2 & "Bitte versuchen Sie Aktualisierung von der Website auszuführen:" & lf2 & ProgVariablen.WebSiteBeihilfe, MsgBoxStyle.Exclamation + vbOKOnly, strPI)
                 End Try
                 End
             Else
