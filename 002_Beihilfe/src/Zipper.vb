@@ -75,7 +75,7 @@ Public Class Zipper
             MsgBox(ex.ToString & Start.lf2 & "Entzippen nicht möglich." & Start.lf2 & "- Passwort falsch?" & vbLf & "- falsche .zip Datei?" & vbLf & "- .zip Datei beschädigt?" & Start.lf2 & "Die Funktion wird abgebrochen." & Start.lf2 & "Daten werden wieder hergestellt.", MsgBoxStyle.Critical, Start.strPI)
             If Not Start.flag_nur_Entzippen_Versionsprüfung Then
                 If System.IO.Directory.Exists(Start.ProgVariablen.PfadFirma & "-Backup_daten") Then
-                    Start.ClassProgs.CopyFolder(Start.ProgVariablen.PfadFirma & "-Backup_daten", Start.ProgVariablen.PfadDaten, True, True)
+                    Start.ClassProgs.CopyFolder(Start.ProgVariablen.PfadFirma & "-Backup_daten", ZielVerzeichnis, True, True)
                     System.IO.Directory.Delete(Start.ProgVariablen.PfadFirma & "-Backup_daten", True)
                 End If
             End If
