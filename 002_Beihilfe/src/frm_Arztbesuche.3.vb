@@ -100,7 +100,7 @@ Partial Public Class frm_Arztbesuche
                 ' one digit: "1-F-17" gives 17. This path sets the caption but leaves the
                 ' checkbox's Enabled state as it is. If neither loop matches, DSKosten keeps its
                 ' previous value.
-                If Kosten(iz).strBelegNr <> "|" AndAlso Kosten(iz).strBelegNr <> "" AndAlso Val(Kosten(iz).strBelegNr.Substring(4)) = DS Then
+                If Kosten(iz).strBelegNr <> "|" AndAlso Kosten(iz).strBelegNr <> "" AndAlso Kosten(iz).strBelegNr.Length >= 4 AndAlso Val(Kosten(iz).strBelegNr.Substring(4)) = DS Then
                     DSKosten = iz
                     chk_Steuerrelevant.Text = "Steuerrelevant" & vbLf & "(in die Kostenverwaltung" & vbLf & "übernehmen/löschen)" & vbLf & "Beleg " & Kosten(iz).strBelegNr
                     Exit Sub
@@ -223,6 +223,11 @@ Partial Public Class frm_Arztbesuche
     End Sub
 
     Private Sub btn_Artzbesuch_speichern_Click(sender As Object, e As EventArgs) Handles btn_Arztbesuch_speichern.Click
+        If Not IsDate(tb_Besuchs_Datum.Text) Then
+            MsgBox("Bitte ein gültiges Datum eingeben", MsgBoxStyle.Exclamation, strPI)
+            tb_Besuchs_Datum.Focus()
+            Exit Sub
+        End If
         If flag_Neu = True Then
             If Trim(cbo_Bei.Text) = "" Or Trim(cbo_Patient.Text) = "" Then
                 MsgBox("Ein Name und Patient muss angegeben werden", MsgBoxStyle.Exclamation, strPI)
@@ -269,6 +274,7 @@ Partial Public Class frm_Arztbesuche
         ' above runs only for new entries.
         With Besuche(DS)
             .Fachrichtung_Arzt = tb_Fachrichtung.Text
+            If flag_Neu Then .Besuch_DS_Adresse = Besuch_Neueingabe.Besuch_DS_Adresse
             .Besuchsdatum = tb_Besuchs_Datum.Text
             .Besuchbei = cbo_Bei.Text
             .BesuchPatient = cbo_Patient.Text
@@ -277,9 +283,10 @@ Partial Public Class frm_Arztbesuche
 
             .BesuchMedikamente = tb_Medikamente.Text
             .BesuchBemerkung = tb_Bemerkung.Text
-            ' The label may hold the shortened "...\" form set in Datensatz_setzen, and that text
-            ' is what is stored here.
+            ' The label may hold the shortened "...\" form set in Datensatz_setzen, which is
+            ' expanded back to the scan folder before it is stored here.
             .BefundScan = lbl_Scanverknüpfung.Text
+            If ProgVariablen.PfadScans <> "" Then .BefundScan = .BefundScan.Replace("...\", ProgVariablen.PfadScans)
 
             .dblFahrtkosten = tb_Fahrtkosten.Text
             .flag_Steuerrelevant = chk_Steuerrelevant.Checked
@@ -289,6 +296,7 @@ Partial Public Class frm_Arztbesuche
             .flag_Rechnung_erhalten = chk_Rechnung_erhalten.Checked
 
 
+            If rdb_keineFahrtkosten.Checked = True Then .byFahrtkosten = 0
             If rdb_Öffi.Checked = True Then .byFahrtkosten = 1
             If rdb_Taxi.Checked = True Then .byFahrtkosten = 2
             If rdb_PKW.Checked = True Then .byFahrtkosten = 3
@@ -366,9 +374,9 @@ Partial Public Class frm_Arztbesuche
             btn_GoogleCalendar.Visible = False
 
             grp_Termin.Visible = False
-            ' Choosing today or an earlier day clears the stored Termin of the current visit at
+            ' Choosing today or an earlier day clears the stored Termin of an opened visit at
             ' once, not only on save.
-            Besuche(DS).Termin = ""
+            If Not flag_Neu Then Besuche(DS).Termin = ""
             strUhrzeitTermin = ""
             grp_Termin.Text = "Termin wählen"
         End If
@@ -390,15 +398,20 @@ Partial Public Class frm_Arztbesuche
     Private Sub cbo_Bei_Leave(sender As Object, e As EventArgs) Handles cbo_Bei.Leave
         With cbo_Bei
             Dim alt As String = .Text
-            Besuche(DS).Besuch_DS_Adresse = "-"
+            If flag_Neu Then Besuch_Neueingabe.Besuch_DS_Adresse = "-" Else Besuche(DS).Besuch_DS_Adresse = "-"
             Dim ok As Boolean
             ' This is an exact name match, and the first hit wins. Without a hit,
             ' Besuch_DS_Adresse stays "-".
             For Ds1 As Integer = 0 To maxAdressen
                 If Adresse(Ds1).Name = .Text Then
                     ok = True
-                    Besuche(DS).Besuch_DS_Adresse = Ds1
-                    Besuche(DS).Fachrichtung_Arzt = Adresse(Ds1).Fachrichtung
+                    If flag_Neu Then
+                        Besuch_Neueingabe.Besuch_DS_Adresse = Ds1
+                        Besuch_Neueingabe.Fachrichtung_Arzt = Adresse(Ds1).Fachrichtung
+                    Else
+                        Besuche(DS).Besuch_DS_Adresse = Ds1
+                        Besuche(DS).Fachrichtung_Arzt = Adresse(Ds1).Fachrichtung
+                    End If
                     Exit For
                 End If
             Next
@@ -558,8 +571,8 @@ Partial Public Class frm_Arztbesuche
             chk_Steuerrelevant.Checked = False
             btn_Beleg_Fahrtkosten_drucken.Enabled = False
             flag_Neu = True
-            ' Until it is saved the new visit has no slot. cbo_Bei and the calendar write into
-            ' Besuche(DS), so DS points past the used slots rather than at the visit shown last.
+            ' Until it is saved the new visit has no slot, so DS points past the used slots rather
+            ' than at the visit shown last.
             DS = maxBesuche + 1
             btn_Arztbesuch_speichern.BackColor = Color.Tomato
             btn_DatensatzLöschen.Visible = False
