@@ -64,12 +64,14 @@ Partial Public Class frm_Arztbesuche
             ' The call blocks the UI thread until authorization finishes. With the second argument
             ' True, the "token.json" folder is used as given, relative to the working directory,
             ' so a stored token is reused on later runs.
-            userCredential = GoogleWebAuthorizationBroker.AuthorizeAsync(
-                GoogleClientSecrets.Load(fsCredentials).Secrets,
-                strScopes,
-                "user",
-                CancellationToken.None,
-                New FileDataStore(tokenStoragePath, True)).Result
+            Using fsCredentials
+                userCredential = GoogleWebAuthorizationBroker.AuthorizeAsync(
+                    GoogleClientSecrets.Load(fsCredentials).Secrets,
+                    strScopes,
+                    "user",
+                    CancellationToken.None,
+                    New FileDataStore(tokenStoragePath, True)).Result
+            End Using
             Dim ServiceInitializer As BaseClientService.Initializer = New BaseClientService.Initializer()
             ServiceInitializer.HttpClientInitializer = userCredential
             ServiceInitializer.ApplicationName = Application.ProductName
@@ -366,7 +368,7 @@ weiter:
             strMinute = tb_Minute.Text
             ' Single-digit minutes are padded with a zero. For example, "7" becomes "07" and "30"
             ' stays unchanged.
-            If Val(strMinute) < 10 Then
+            If Len(strMinute) < 2 Then
                 strMinute = "0" & strMinute
             End If
             tb_Minute.BackColor = Color.White
@@ -428,6 +430,8 @@ weiter:
                     End If
                 Case Keys.Escape
                     tb_Suchen.Text = ""
+                    strSuchbegriff = ""
+                    Grid_Besuche_füllen()
                 Case Keys.Back
                     ' KeyDown fires before the character is removed, so the new prefix is one
                     ' shorter than the current text. For example, "MEI" plus Backspace searches
@@ -457,18 +461,17 @@ weiter:
                     If .RowCount > 0 Then
                         Dim strVergleich As String
                         For Zeile = 0 To .Rows.Count - 1
-                            ' Rows are hidden one by one until the first match. Rows after the
-                            ' first match keep their previous visibility.
+                            ' Every row is shown or hidden by whether it matches the shorter
+                            ' prefix.
                             .Rows(Zeile).Visible = False
                             strVergleich = UCase(CStr(DaGr_Besuche.Item(Start.Spalte_Grid_erwerber, Zeile).Value))
                             If lngEndSel <= Len(strVergleich) Then
                                 If strVergleich.Substring(0, lngEndSel) = UCase(tb_Suchen.Text.Substring(0, lngEndSel)) Then
                                     .Rows(Zeile).Visible = True
-                                    Application.DoEvents()
-                                    Exit Sub
                                 End If
                             End If
                         Next
+                        Application.DoEvents()
                     End If
             End Select
         End With
