@@ -106,6 +106,8 @@ Public Class frm_Einstellungen
                 Dim Prozess As Process = System.Diagnostics.Process.Start(ProgVariablen.PfadFernwartung)
                 Prozess.WaitForInputIdle()
             Catch ex As Exception
+                Beep()
+                MsgBox("Die Fernwartung konnte nicht gestartet werden." & lf2 & ex.Message, vbCritical, strPI)
             End Try
         Else
             'Hier Fernwartung über Internet starten
@@ -130,6 +132,7 @@ Public Class frm_Einstellungen
     Private Sub tb_km_pauschale_Leave(sender As Object, e As EventArgs) Handles tb_km_Pauschale.Leave
         With Me.tb_km_Pauschale
             If .Text = "" Then .Text = "0"
+            If Not IsNumeric(.Text) Then .Text = "0"
             .BackColor = Color.White
             .Text = Format(CDbl(.Text), "0.00 €")
             System.Windows.Forms.Application.DoEvents()
@@ -252,6 +255,8 @@ Public Class frm_Einstellungen
                 End If
                 Me.lbl_Scanverzeichnis.Text = Neues_Verzeichnis
                 ProgVariablen.PfadScans = Neues_Verzeichnis
+            Else
+                Exit Sub
             End If
             Me.lbl_info.Visible = False
             Me.lbl_Datenverzeichnis.Text = ProgVariablen.PfadFirma
@@ -395,16 +400,19 @@ Public Class frm_Einstellungen
                 ProgVariablen.PfadFirma = .SelectedPath & "DorteTix\"
                 'Registry Info anlegen
                 Try
-                    Dim regKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    Dim Suffix As String = "DorteTix\Beihilfe"
-                    Dim regKeyNeu As RegistryKey = regKey.CreateSubKey(Suffix)
-                    regKeyNeu.SetValue("DatenPfad", ProgVariablen.PfadFirma)
+                    Using regKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
+                        Dim Suffix As String = "DorteTix\Beihilfe"
+                        Using regKeyNeu As RegistryKey = regKey.CreateSubKey(Suffix)
+                            regKeyNeu.SetValue("DatenPfad", ProgVariablen.PfadFirma)
+                        End Using
+                    End Using
                 Catch ex As Exception
                     Beep()
                     MsgBox("Es hat ein Problem gegeben." & lf2 &
                            "Die Registry kann nicht beschrieben werden", vbCritical, strPI)
                     ProgVariablen.PfadFirma = AltesVerzeichnis
                     Me.lbl_info.Visible = False
+                    Me.Cursor = Cursors.Default
                     Exit Sub
 
                 End Try
@@ -453,11 +461,13 @@ Public Class frm_Einstellungen
         End Try
 
         Try
-            Dim regKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-            Dim Suffix As String = "DorteTix\Beihilfe"
-            Dim regKeyNeu As RegistryKey = regKey.CreateSubKey(Suffix)
+            Using regKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
+                Dim Suffix As String = "DorteTix\Beihilfe"
+                Using regKeyNeu As RegistryKey = regKey.CreateSubKey(Suffix)
 
-            regKeyNeu.DeleteValue("DatenPfad")
+                    regKeyNeu.DeleteValue("DatenPfad", False)
+                End Using
+            End Using
         Catch ex As Exception
             Beep()
             MsgBox("Es hat ein Problem gegeben." & lf2 &
@@ -575,6 +585,7 @@ Public Class frm_Einstellungen
             If .Text = "" Then
                 .Text = "0"
             End If
+            If Not IsNumeric(.Text) Then .Text = "0"
             .BackColor = Color.White
             .Text = Format(CDbl(.Text), "0.00 €")
             System.Windows.Forms.Application.DoEvents()
@@ -594,6 +605,7 @@ Public Class frm_Einstellungen
             If .Text = "" Then
                 .Text = "0"
             End If
+            If Not IsNumeric(.Text) Then .Text = "0"
             .BackColor = Color.White
             .Text = Format(CDbl(.Text), "0.00 €")
             System.Windows.Forms.Application.DoEvents()
@@ -613,6 +625,7 @@ Public Class frm_Einstellungen
             If .Text = "" Then
                 .Text = "0"
             End If
+            If Not IsNumeric(.Text) Then .Text = "0"
             .BackColor = Color.White
             .Text = Format(CDbl(.Text), "0.00 €")
             System.Windows.Forms.Application.DoEvents()
