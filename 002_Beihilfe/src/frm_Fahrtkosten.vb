@@ -18,6 +18,8 @@ Public Class frm_Fahrtkosten
     Private Sub btn_zur_Verwaltung_Click_1(sender As Object, e As EventArgs) Handles btn_zur_Verwaltung.Click, rdb_ÖPNV.Click, rdb_PKW.Click, rdb_Taxi.Click
         Dim flag_Eintrag_vorhanden As Boolean
         Dim intC As Integer
+        Dim flag_Rechnung_ok As Boolean = frm_Rechnungen.funcRechnung_prüfen
+        If flag_Rechnung_ok = False Then Exit Sub
 
         ' A slot whose strBelegNr is "|" is free; the first one found is reused.
         For intC = 0 To maxKosten Step 1
@@ -58,7 +60,7 @@ Public Class frm_Fahrtkosten
         If DSKosten > -1 Then
             ' Nothing is written or saved unless the invoice check passes; the dialog then stays
             ' open.
-            If frm_Rechnungen.funcRechnung_prüfen = True Then
+            If flag_Rechnung_ok = True Then
                 With Kosten(DSKosten)
                     .BelegNr = DS ' enthält Nr des ausgewählten Eintrags, ggf. für Löschvorgang
                     .byQuelle = 1
