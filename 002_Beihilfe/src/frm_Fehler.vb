@@ -43,16 +43,16 @@ Public Class frm_Fehler
             Dim pos As Integer
             pos = InStr(strStacktrace, "Zeile")
             If pos > 0 Then
-                ' InStr is 1-based and Substring is 0-based, so pos + 5 skips "Zeile" and the
-                ' character after it, then takes 8 characters. If fewer than 8 remain, Substring
-                ' throws and the Catch below runs.
-                strZeile = strStacktrace.Substring(pos + 5, 8)
+                ' InStr and Mid are both 1-based, so pos + 6 skips "Zeile" and the
+                ' character after it, then takes up to 8 characters. If fewer than 8 remain, Mid
+                ' returns the rest.
+                strZeile = Mid(strStacktrace, pos + 6, 8)
             End If
 
             ' When both words occur, the "line" match runs last and overwrites the "Zeile" result.
-            pos = InStr(strStacktrace, "line")
+            pos = InStr(strStacktrace, ":line ")
             If pos > 0 Then
-                strZeile = strStacktrace.Substring(pos)
+                strZeile = Split(Mid(strStacktrace, pos + 6), vbLf)(0).Trim()
             End If
 
             lbl_Zeile.Text = strZeile
@@ -157,6 +157,7 @@ Public Class frm_Fehler
             ' pr.Print sends the page to the printer only when the preview returns OK.
             If .ShowDialog() = DialogResult.OK Then pr.Print()
         End With
+        PrintPreviewDialog1.Dispose()
     End Sub
 
     Private Sub Fehler_drucken(ByVal sender As Object, ByVal e As PrintPageEventArgs)
@@ -235,8 +236,8 @@ Public Class frm_Fehler
             Case Else
                 MsgBox("Unbekannter  Fehler." & vbLf & vbLf & strError & vbLf & vbLf & "Keine Behandlung möglich." & vbLf & vbLf &
                        "Das Programm muss beendet werden." & vbLf & vbLf & "Es wird versucht die Daten zu sichern.")
+            Dim strzw As String
             Try
-                Dim strzw As String
                 strzw = Now.ToString
                 ' Colons are not allowed in Windows folder names, e.g. "12:34:56" becomes
                 ' "12.34.56".
@@ -247,7 +248,7 @@ Public Class frm_Fehler
                 MsgBox("Sicherung nicht möglich" & vbLf & vbLf & "Das Programm wird beendet.")
                 End
             End Try
-            MsgBox("Daten nach:" & vbLf & vbLf & ProgVariablen.PfadFirma & "Datensicherung_nach Fehler_" & ProgVariablen.Name_JL & vbLf & vbLf & "geschrieben." & vbLf & vbLf & "Das Programm wird beendet.")
+            MsgBox("Daten nach:" & vbLf & vbLf & ProgVariablen.PfadFirma & "Datensicherung_nach Fehler_" & ProgVariablen.Name_JL & "_" & strzw & "\Daten" & vbLf & vbLf & "geschrieben." & vbLf & vbLf & "Das Programm wird beendet.")
             End
         End Select
     End Sub
