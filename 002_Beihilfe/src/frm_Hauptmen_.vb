@@ -5,6 +5,9 @@ Partial Public Class frm_Hauptmenü
 
     Private Sub rdb_verheiratet_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles rdb_verheiratet.MouseUp, rdb_Witwe.MouseUp, rdb_Lebenspartner.MouseUp
 
+        Kundendaten.Ehegatte_verheiratet = False
+        Kundendaten.Ehegatte_Lebenspartner = False
+        Kundendaten.Ehegatte_Witwe = False
         If rdb_verheiratet.Checked = True Then
             Kundendaten.Ehegatte_verheiratet = True
         ElseIf rdb_Lebenspartner.Checked = True Then
@@ -411,7 +414,7 @@ Partial Public Class frm_Hauptmenü
             .DaGr_Kosten.Visible = False
             Application.DoEvents()
             Dim strFilename = ProgVariablen.PfadDaten & "DaGr_Kosten_Spalten.txt"
-            Dim inBildschirm As System.IO.StreamReader
+            Dim inBildschirm As System.IO.StreamReader = Nothing
             Try
                 inBildschirm = My.Computer.FileSystem.OpenTextFileReader(strFilename, System.Text.Encoding.Default)
                 Dim x As Integer
@@ -423,6 +426,8 @@ Partial Public Class frm_Hauptmenü
             Catch ex As Exception
                 Beep()
                 Exit Try
+            Finally
+                If inBildschirm IsNot Nothing Then inBildschirm.Close()
             End Try
 
             .Spalten_Kosten_setzen()
