@@ -181,6 +181,7 @@ Partial Public Class frm_Kosten
         dbl_Steuersumme = 0
         dbl_Zuzahlungssumme = 0
         ReDim flag_Rechnung_berücksichtigen(3000)
+        Dim DS_vorher As Integer = DS
         With DaGr_Kosten
             ' The grid is hidden during the loop so it is not repainted for every row.
             .Visible = False
@@ -211,6 +212,7 @@ Partial Public Class frm_Kosten
                 End If
             Next
             Summen_addieren()
+            DS = DS_vorher
             .Visible = True
             Cursor = Cursors.Default
             Application.DoEvents()
@@ -364,11 +366,10 @@ Partial Public Class frm_Kosten
                 ' Page units are millimetres, so rows stop 190 mm down the page.
                 If PY > 190 Then Exit For
                 If DaGr_Kosten.Rows(u).Visible = True Then
-                    ' This sets the shared DS, so after printing DS points at the last printed
-                    ' record, not the one selected before.
-                    DS = CInt(DaGr_Kosten.Item(0, u).Value)
+                    ' This uses a local index, so the shared DS keeps the record selected before.
+                    Dim DSDruck As Integer = CInt(DaGr_Kosten.Item(0, u).Value)
                     With e.Graphics
-                        pr.Right(DS, PX, PY, pr.Font10, e)
+                        pr.Right(DSDruck, PX, PY, pr.Font10, e)
                         If Einstellungen.byNutzer = 2 Then
                             .DrawString(DaGr_Kosten.Item("xBeihilfeberechtigter", u).Value.ToString, pr.Font8, pr.FColor, PX + 2, PY)
                         End If
@@ -376,10 +377,10 @@ Partial Public Class frm_Kosten
                         strBetrag = CDbl(DaGr_Kosten.Item("xSumme", u).Value).ToString("C")
                         pr.Right(strBetrag, PX + Verschiebewert + 40, PY, pr.Font8, e)
                         .DrawString(DaGr_Kosten.Item("xBeleg", u).Value, pr.Font8, pr.FColor, PX + Verschiebewert + 45, PY)
-                        If Kosten(DS).flag_Steuerrelevant Then
+                        If Kosten(DSDruck).flag_Steuerrelevant Then
                             .DrawString("Ja", pr.Font8, pr.FColor, PX + Verschiebewert + 63, PY)
                         End If
-                        If Kosten(DS).flag_Zuzahlungsrelevant Then
+                        If Kosten(DSDruck).flag_Zuzahlungsrelevant Then
                             .DrawString("Ja", pr.Font8, pr.FColor, PX + Verschiebewert + 79, PY)
                         End If
                         .DrawString(DaGr_Kosten.Item("xGrund", u).Value.ToString, pr.Font8, pr.FColor, PX + Verschiebewert + 120, PY)
@@ -458,8 +459,9 @@ Partial Public Class frm_Kosten
         With Kosten(DS)
             Daten = Split(.strBelegNr, "-")
             If Daten.Length <> 3 Then Exit Sub
-            ' CByte throws if the first part of the receipt number is not numeric.
-            If CByte(Daten(0)) <> byNutzer_im_Programm Then MsgBox("kein Zugang, falscher Nutzer", vbExclamation, strPI) : Exit Sub
+            ' A first part that is not a user number counts as a different user.
+            Dim byNutzerBeleg As Byte
+            If Not Byte.TryParse(Daten(0), byNutzerBeleg) OrElse byNutzerBeleg <> byNutzer_im_Programm Then MsgBox("kein Zugang, falscher Nutzer", vbExclamation, strPI) : Exit Sub
             If .byQuelle = 0 Then MsgBox("Quelle wurde in alten Versionen nicht gespeichert", vbExclamation, strPI) : Exit Sub
             ' The string literal is converted to a Date with the current culture, so its meaning
             ' depends on the system date format. For such older records with DS_Quelle 0 the
