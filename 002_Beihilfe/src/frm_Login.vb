@@ -8,7 +8,10 @@ Public Class frm_Login
             byNutzer_im_Programm = 1
             With Einstellungen
                 strNutzer = .Nutzer_Name1
-                If .PfadScansNutzer1 <> Nothing Then ProgVariablen.PfadScans = .PfadScansNutzer1
+                If .PfadScansNutzer1 <> Nothing Then
+                    ProgVariablen.PfadScans = .PfadScansNutzer1
+                    If Not ProgVariablen.PfadScans.EndsWith("\") Then ProgVariablen.PfadScans += "\"
+                End If
             End With
         End If
 
