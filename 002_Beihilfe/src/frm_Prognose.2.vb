@@ -624,6 +624,8 @@ Partial Public Class frm_Prognose
     End Sub
 
     Private Sub DaGr_Beihilfe_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DaGr_Beihilfe.CellMouseDoubleClick
+        ' RowIndex is -1 for the header row, which is ignored.
+        If e.RowIndex = -1 Then Exit Sub
 
         ' This form is closed before the invoice form is opened through the main menu button.
         btn_schließen.PerformClick()
