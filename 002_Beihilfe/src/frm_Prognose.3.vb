@@ -25,6 +25,7 @@ Partial Public Class frm_Prognose
                     If strSuchbegriff <> CStr(DaGr_Beihilfe(Spalte_Grid_erwerber, i).Value) Then
                         .Rows(i).Visible = False
                     Else
+                        .Rows(i).Visible = True
                         Anzahl_Positionen += 1
                         dblSumme_Rechnungen_Beihilfe += CDbl(DaGr_Beihilfe(6, i).Value)
                         ' The deduction is the invoiced amount (column 6) minus the eligible
@@ -56,8 +57,8 @@ Partial Public Class frm_Prognose
         lbl_Beihilfe_erstattet.Text = dbl_Beihilfe_erstattet.ToString("N2")
         ' The / operator divides as floating point, so the average is the summed row percentages
         ' over the matching row count; for example, 80 and 70 over 2 rows give 75. With no
-        ' matching rows, 0/0 yields NaN rather than throwing.
-        lbl_Beihilfe_erstattet_Prozent.Text = intBeihilfe_erstattet_Prozent / Anzahl_Positionen
+        ' matching rows, 0 is shown.
+        lbl_Beihilfe_erstattet_Prozent.Text = If(Anzahl_Positionen > 0, intBeihilfe_erstattet_Prozent / Anzahl_Positionen, 0)
         lbl_Beihilfe_erwartet.Text = dbl_Beihilfe_erwartet.ToString("N2")
     End Sub
 
@@ -66,6 +67,8 @@ Partial Public Class frm_Prognose
     End Sub
 
     Private Sub DaGr_Vers_CellMouseDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DaGr_Vers.CellMouseDoubleClick
+        ' RowIndex is -1 for the header row, which is ignored.
+        If e.RowIndex = -1 Then Exit Sub
 
         ' This window closes and the invoice window opens before the record is selected in it.
         ' Column 0 supplies the value passed to Datensatz_setzen.
@@ -118,6 +121,7 @@ Partial Public Class frm_Prognose
                     If strSuchbegriff <> CStr(DaGr_Vers(Spalte_Grid_erwerber, i).Value) Then
                         .Rows(i).Visible = False
                     Else
+                        .Rows(i).Visible = True
                         Anzahl_Positionen += 1
                         dbl_Vers_erwartet_Summe += CDbl(DaGr_Vers("xxVers_erwartet", i).Value)
                         dblSumme_Rechnungen_Vers += CDbl(DaGr_Vers(6, i).Value)
@@ -144,7 +148,7 @@ Partial Public Class frm_Prognose
         lbl_Vers_RE_Summe.Text = dblSumme_Rechnungen_Vers.ToString("C")
         lbl_Vers_erstattet.Text = dbl_Vers_erstattet.ToString("C")
         lbl_Vers_erwartet_Summe.Text = dbl_Vers_erwartet_Summe.ToString("C")
-        lbl_Vers_Prozent_erstattet.Text = Val(CStr(intVers_erstattet_Prozent / Anzahl_Positionen))
+        lbl_Vers_Prozent_erstattet.Text = Val(Str(intVers_erstattet_Prozent / Anzahl_Positionen))
         lbl_Vers_Diff.Text = dbl_Vers_Diff.ToString("C")
     End Sub
 
