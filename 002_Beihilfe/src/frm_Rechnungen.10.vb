@@ -23,6 +23,7 @@ Partial Public Class frm_Rechnungen
         ' Image.FromFile throws FileNotFoundException otherwise.
         Dim meinbild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Sachsen_Zusammenstellung_Summen.jpg")
         g.DrawImage(meinbild, zielRechteck)
+        meinbild.Dispose()
 
         ClassProgs.DemoDruck(e, False, False)
 
@@ -69,10 +70,11 @@ Partial Public Class frm_Rechnungen
         For t = 0 To listPosKinder.Count - 1
             PosKinder_gedruckt += 1
             DS = CInt(listPosKinder(t))
+            BelegNr = 0
+            vorname = ""
             With Kundendaten
                 ' RePatient must equal "Nachname, Vorname" exactly. If several children match, the
-                ' last one wins. If none matches, BelegNr and vorname keep the values from the
-                ' previous row.
+                ' last one wins. If none matches, BelegNr is 0 and vorname stays empty.
                 If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then
                     BelegNr = 1
                     vorname = .Kind1_Vorname
@@ -205,6 +207,7 @@ Partial Public Class frm_Rechnungen
         Dim zielRechteck As New Rectangle(17, 10, 167, 270)
         Dim meinbild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BNA_Zusammenstellung.jpg")
         g.DrawImage(meinbild, zielRechteck)
+        meinbild.Dispose()
 
         ' weiß überschreiben...
         PY = 35.0
@@ -344,6 +347,7 @@ Partial Public Class frm_Rechnungen
         End If
 
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "MärkischerKreis_Summen.jpg")
+        If Not flag_Formular_Vorhanden Then Exit Sub
         AddHandler PD.PrintPage, AddressOf Beihilfe_MäKr_drucken
 #Region "Printer definieren"
         With PD
@@ -370,7 +374,6 @@ Partial Public Class frm_Rechnungen
         End If
 #End Region
         ' Drucken:
-        AddHandler PD.PrintPage, AddressOf Beihilfe_MäKr_drucken
         Dim x As Integer = Einstellungen.AnzahlAusdrucke
         Dim i As Integer
         For i = 1 To x
@@ -392,6 +395,7 @@ Partial Public Class frm_Rechnungen
         Dim zielRechteck As New Rectangle(-1, -2, 210, 295)
         Dim meinbild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "MärkischerKreis_Summen.jpg")
         g.DrawImage(meinbild, zielRechteck)
+        meinbild.Dispose()
         ClassProgs.DemoDruck(e, False, False)
 
         ' Blanks the two total fields at 268 mm, where the invoice total and the other-party total
@@ -460,9 +464,10 @@ Partial Public Class frm_Rechnungen
             BelegNr += 1
             With Rechnungen(DS)
                 e.Graphics.DrawString(.dtReDatum.ToShortDateString, pr.Font12, pr.FColor, PX + 3.0F, PY)
-                ' Prozent is reset for each row, so an unmatched child prints 0. Position is not
-                ' reset and keeps the previous child's number.
+                ' Prozent and Position are reset for each row, so an unmatched child prints 0 for
+                ' both.
                 Prozent = 0
+                Position = 0
                 With Kundendaten
                     If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then Position = 1 : Prozent = .Kind1_Erst_Prozent_Vers
                     If .Kind2_Nachname & ", " & .Kind2_Vorname = Rechnungen(DS).RePatient Then Position = 2 : Prozent = .Kind2_Erst_Prozent_Vers
