@@ -103,7 +103,7 @@ Partial Public Class frm_Rechnungen
                     pr.Right(.dblReSumme.ToString("C"), Start.PX + 81, Start.PY + 0, pr.Font10, e)
 
                     Summe_Beleg += .dblReSumme
-                    If BelegNr < 20 Then Summe_1 += .dblReSumme
+                    If BelegNr <= 20 Then Summe_1 += .dblReSumme
 
                     ' Rows here are 6.8 mm apart. The "P" column uses 7 mm.
                     Start.PY += 6.8
@@ -433,6 +433,7 @@ Partial Public Class frm_Rechnungen
 
         Next
 
+        imageToPrint.Dispose()
         e.HasMorePages = False
 
 
@@ -579,6 +580,7 @@ Partial Public Class frm_Rechnungen
         If Pflege_pP > 219 Then flag_FormularFehler = True
         If Pflege_vP > 255 Then flag_FormularFehler = True
 
+        imageToPrint.Dispose()
         e.HasMorePages = False
 
     End Sub
