@@ -23,8 +23,9 @@ Partial Public Class frm_Rechnungen
             ' Sizes are in millimetres from here on; the form image is drawn over 300 × 210 mm,
             ' starting slightly outside the top-left corner.
             Dim rectDest As New Rectangle(-4, -2, 300, 210)
-            Dim imgFrontJpg As Image = Bitmap.FromFile(ProgVariablen.PfadFormulare & "Zoll_Summen_1-20.jpg")
-            .DrawImage(imgFrontJpg, rectDest)
+            Using imgFrontJpg As Image = Bitmap.FromFile(ProgVariablen.PfadFormulare & "Zoll_Summen_1-20.jpg")
+                .DrawImage(imgFrontJpg, rectDest)
+            End Using
         End With
         ClassProgs.DemoDruck(e, False, False)
 
@@ -159,6 +160,7 @@ Partial Public Class frm_Rechnungen
                     .MinimumSize = New Size(375, 250)
                     .Document = PD
                     If .ShowDialog() = Windows.Forms.DialogResult.OK Then
+                        BelegNr = 0
                         PD.Print()
                     End If
                 End With
@@ -166,6 +168,7 @@ Partial Public Class frm_Rechnungen
                 ' Prints the set number of copies. Only this direct path marks the claim as
                 ' submitted.
                 For i = 1 To Einstellungen.AnzahlAusdrucke
+                    BelegNr = 0
                     PD.Print()
                     PD.Dispose()
                 Next
