@@ -19,6 +19,7 @@ Partial Public Class frm_Rechnungen
         BildRect = New Rectangle(-3, -2, 211, 296)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "AXA_S1.jpg")
         Gr.DrawImage(Bild, BildRect)
+        Bild.Dispose()
         ' The grand total starts from zero on every print of page 1. Formular_AXA_drucken adds
         ' each person's sum.
         dblVers_GesamtSumme_Einreichungen = 0
@@ -97,6 +98,7 @@ Partial Public Class frm_Rechnungen
         BildRect = New Rectangle(-3, -2, 211, 296)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "AXA_S2.jpg")
         gr.DrawImage(Bild, BildRect)
+        Bild.Dispose()
         ClassProgs.DemoDruck(e, False, False)
         gr.DrawString(strAbsenderzeile, pr.Font7, pr.FColor, 22, 44)
         pr.LineH(22, 47, 72, e)
@@ -161,6 +163,7 @@ Partial Public Class frm_Rechnungen
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Allianz.jpg")
         BildRect = New Rectangle(-2, -2, 210, 295)
         e.Graphics.DrawImage(Bild, BildRect)
+        Bild.Dispose()
 
         PX = 110 : PY = 33
         ClassProgs.DemoDruck(e, False, False)
@@ -191,6 +194,7 @@ Partial Public Class frm_Rechnungen
         BildRect = New Rectangle(-2, -2, 208, 295)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "UKV.jpg")
         e.Graphics.DrawImage(Bild, BildRect)
+        Bild.Dispose()
 
         PX = 16
         ClassProgs.DemoDruck(e, False, False)
@@ -272,6 +276,7 @@ Partial Public Class frm_Rechnungen
         BildRect = New Rectangle(-2, -2, 208, 295)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_BayernBKK.jpg")
         e.Graphics.DrawImage(Bild, BildRect)
+        Bild.Dispose()
 
         PX = 18
         ClassProgs.DemoDruck(e, False, False)
