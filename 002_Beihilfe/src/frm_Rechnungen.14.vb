@@ -198,9 +198,8 @@ Partial Public Class frm_Rechnungen
                     If lfdNrKind > letztes_Kind Then	' neues Kind
                         letztes_Kind = lfdNrKind
                         ' Emits the previous child's subtotal before the next header. The first
-                        ' child has no earlier sum, and a child whose positions add up to zero or
-                        ' less gets no subtotal line.
-                        If dblGesamtSumme > 0 Then
+                        ' child has no earlier sum.
+                        If x > 0 Then
                             .DrawString("Zwischensumme:", pr.Font9B, pr.FColor, PX + 127, PY)
                             pr.Right(dblGesamtSumme.ToString("C"), PX + 180, PY, pr.Font9B, e)
                             pr.LineH(PX, PY + 5, 190, e)		 ' Funktion zum Zeichnen einer Linie
@@ -326,6 +325,7 @@ Partial Public Class frm_Rechnungen
             ' coordinate on this form is measured against that placement.
             Dim Bild_PKV As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Barmenia_4664.jpg")
             .DrawImage(Bild_PKV, rect5)
+            Bild_PKV.Dispose()
 
             ClassProgs.DemoDruck(e, False, False)
 
@@ -505,7 +505,7 @@ Partial Public Class frm_Rechnungen
                         pxstart += 22
                         If pxstart > 140 Then flag_FormularFehler = True
                         'Name direkt über das Datagrid drucken
-                        pr.Center(strVorname, pxstart - 10, 96, pr.Font8, e)
+                        pr.Center(strVorname, pxstart - 12, 138, pr.Font8, e)
 
                     End If
                     pr.Right((ClassProgs.func_ohneEZeichenundTausender(DaGr_Einreichungen.Item(7, i).Value.ToString)), px2, Zeile2, pr.Font10, e)
@@ -524,7 +524,7 @@ Partial Public Class frm_Rechnungen
                         pxstart += 22
                         If pxstart > 140 Then flag_FormularFehler = True
                         'Name direkt über das Datagrid drucken
-                        pr.Center(strVorname, pxstart - 10, 96, pr.Font8, e)
+                        pr.Center(strVorname, pxstart - 12, 138, pr.Font8, e)
 
                     End If
                     pr.Right((ClassProgs.func_ohneEZeichenundTausender(DaGr_Einreichungen.Item(7, i).Value.ToString)), px3, Zeile3, pr.Font10, e)
@@ -541,7 +541,7 @@ Partial Public Class frm_Rechnungen
                         pxstart += 22
                         If pxstart > 140 Then flag_FormularFehler = True
                         'Name direkt über das Datagrid drucken
-                        pr.Center(strVorname, pxstart - 10, 96, pr.Font8, e)
+                        pr.Center(strVorname, pxstart - 12, 138, pr.Font8, e)
 
                     End If
                     pr.Right((ClassProgs.func_ohneEZeichenundTausender(DaGr_Einreichungen.Item(7, i).Value.ToString)), px4, Zeile4, pr.Font10, e)
