@@ -9,6 +9,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(0, 0, 215, 290)
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Central_XY042.jpg")
         g.DrawImage(myImage, rec)
+        myImage.Dispose()
         ' PrintPage can be raised more than once for the same page, so the running total is reset
         ' here. Without this, a second rendering would add every patient again.
         dblVers_GesamtSumme_Einreichungen = 0.0
@@ -140,6 +141,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(-6, -2, 212, 297)
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Inter_Summenzusammenstellung.jpg")
         g.DrawImage(myImage, rec)
+        myImage.Dispose()
         dblVers_GesamtSumme_Einreichungen = 0.0
         ClassProgs.DemoDruck(e, False, False)
 
@@ -193,6 +195,7 @@ Partial Public Class frm_Rechnungen
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Inter_Antrag.jpg")
         Dim rec As New Rectangle(-3, -2, 211, 295)
         g.DrawImage(myImage, rec)
+        myImage.Dispose()
 
         ClassProgs.DemoDruck(e, False, False)
 
@@ -381,6 +384,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(-2, -2, 208, 295)
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "LKH.jpg")
         e.Graphics.DrawImage(myImage, rec)
+        myImage.Dispose()
         PX = 20
         ClassProgs.DemoDruck(e, False, False)
 
@@ -445,6 +449,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(-1, 0, 205, 287)
         Dim myImage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Deutscher_Ring.bmp")
         g.DrawImage(myImage, rec)
+        myImage.Dispose()
         PX = 20 : PY = 7
         ClassProgs.DemoDruck(e, False, False)
 
