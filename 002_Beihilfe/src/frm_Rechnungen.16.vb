@@ -14,6 +14,7 @@ Partial Public Class frm_Rechnungen
         ' FromFile throws FileNotFoundException and nothing is printed.
         Dim img As Image = img.FromFile(ProgVariablen.PfadFormulare & "Antrag_Signal-Iduna.jpg")
         g.DrawImage(img, rec)
+        img.Dispose()
 
         PX = 18 : PY = 44
         ClassProgs.DemoDruck(e, False, False)
@@ -84,6 +85,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(-2, -2, 212, 296)
         Dim img As Image = img.FromFile(ProgVariablen.PfadFormulare & "Antrag_Nürnberger_201605.jpg")
         g.DrawImage(img, rec)
+        img.Dispose()
 
         ' The total is rebuilt for each page from the per-patient sums added in
         ' Formular_Nürnberger_drucken.
@@ -209,7 +211,7 @@ Partial Public Class frm_Rechnungen
                         ' A full block marks the column with ">>>>>" and moves the category 40 mm
                         ' right. pxstart moves with it, so continuation columns use up the same
                         ' space as further patients.
-                        pr.Center(">>>>>", px1 - 10, 253, pr.Font10, e) : px1 += 40 : pxstart2 = 121 : i = 0 : pxstart += 40 : If pxstart > 194 Then flag_FormularFehler = True
+                        pr.Center(">>>>>", px1 - 10, 253, pr.Font10, e) : px1 += 40 : pxstart2 = 121 : i = 0 : pxstart = Math.Max(pxstart, px1) : If pxstart > 194 Then flag_FormularFehler = True
                         pr.Center(strVorname, px1 - 22, py, pr.Font10, e)
                     End If
                     e.Graphics.DrawString(datumString, pr.Font10, pr.FColor, px1 - 38, pxstart2)
@@ -219,8 +221,8 @@ Partial Public Class frm_Rechnungen
 
                 ElseIf art = "R" Then '----------------------------------------------------------------------------------- Rezept
                     If i1 = 3 Then
-                        pr.Center(">>>>>", px1 - 10, 253, pr.Font10, e) : px2 += 40 : pxstart3 = 157 : i1 = 0 : pxstart += 40 : If pxstart > 194 Then flag_FormularFehler = True
-                        pr.Center(strVorname, px1 - 18, 89, pr.Font10, e)
+                        pr.Center(">>>>>", px2 - 10, 253, pr.Font10, e) : px2 += 40 : pxstart3 = 157 : i1 = 0 : pxstart = Math.Max(pxstart, px2) : If pxstart > 194 Then flag_FormularFehler = True
+                        pr.Center(strVorname, px2 - 22, py, pr.Font10, e)
                     End If
 
                     e.Graphics.DrawString(datumString, pr.Font10, pr.FColor, px2 - 37, pxstart3)
@@ -230,8 +232,8 @@ Partial Public Class frm_Rechnungen
 
                 ElseIf UCase(art) = "HB" Then '-------------------------------------------------------------------------------- Heilbehandlung
                     If i2 = 3 Then
-                        pr.Center(">>>>>", px1 - 10, 253, pr.Font10, e) : px3 += 40 : pxstart4 = 176 : i2 = 0 : pxstart += 40 : If pxstart > 194 Then flag_FormularFehler = True
-                        pr.Center(strVorname, px1 - 18, 89, pr.Font10, e)
+                        pr.Center(">>>>>", px3 - 10, 253, pr.Font10, e) : px3 += 40 : pxstart4 = 176 : i2 = 0 : pxstart = Math.Max(pxstart, px3) : If pxstart > 194 Then flag_FormularFehler = True
+                        pr.Center(strVorname, px3 - 22, py, pr.Font10, e)
                     End If
 
                     e.Graphics.DrawString(datumString, pr.Font10, pr.FColor, px3 - 37, pxstart4)
@@ -243,8 +245,8 @@ Partial Public Class frm_Rechnungen
                     If i3 = 2 Then
                         ' For Hilfsmittel, the form counts as full once pxstart goes beyond 180
                         ' mm, not 194.
-                        pr.Center(">>>>>", px1 - 10, 253, pr.Font10, e) : px4 += 40 : pxstart5 = 193 : i3 = 0 : pxstart += 40 : If pxstart > 180 Then flag_FormularFehler = True
-                        pr.Center(strVorname, px1 - 18, 89, pr.Font10, e)
+                        pr.Center(">>>>>", px4 - 10, 253, pr.Font10, e) : px4 += 40 : pxstart5 = 193 : i3 = 0 : pxstart = Math.Max(pxstart, px4) : If pxstart > 180 Then flag_FormularFehler = True
+                        pr.Center(strVorname, px4 - 22, py, pr.Font10, e)
                     End If
 
                     e.Graphics.DrawString(datumString, pr.Font10, pr.FColor, px4 - 37, pxstart5)
@@ -254,8 +256,8 @@ Partial Public Class frm_Rechnungen
 
                 ElseIf art = "K" Then '----------------------------------------------------------------------------------- Kur/Reha
                     If i4 = 4 Then
-                        pr.Center(">>>>>", px1 - 10, 253, pr.Font10, e) : px5 += 40 : pxstart6 = 211 : i4 = 0 : pxstart += 40 : If pxstart > 194 Then flag_FormularFehler = True
-                        pr.Center(strVorname, px1 - 18, 89, pr.Font10, e)
+                        pr.Center(">>>>>", px5 - 10, 253, pr.Font10, e) : px5 += 40 : pxstart6 = 211 : i4 = 0 : pxstart = Math.Max(pxstart, px5) : If pxstart > 194 Then flag_FormularFehler = True
+                        pr.Center(strVorname, px5 - 22, py, pr.Font10, e)
                     End If
 
                     e.Graphics.DrawString(datumString, pr.Font10, pr.FColor, px5 - 37, pxstart6)
@@ -265,8 +267,8 @@ Partial Public Class frm_Rechnungen
 
                 ElseIf art = "Z" Then '----------------------------------------------------------------------------------- Zahn
                     If i5 = 2 Then
-                        pr.Center(">>>>>", px1 - 10, 253, pr.Font10, e) : px6 += 40 : pxstart7 = 236 : i5 = 0 : pxstart += 40 : If pxstart > 194 Then flag_FormularFehler = True
-                        pr.Center(strVorname, px1 - 18, 89, pr.Font10, e)
+                        pr.Center(">>>>>", px6 - 10, 253, pr.Font10, e) : px6 += 40 : pxstart7 = 236 : i5 = 0 : pxstart = Math.Max(pxstart, px6) : If pxstart > 194 Then flag_FormularFehler = True
+                        pr.Center(strVorname, px6 - 22, py, pr.Font10, e)
                     End If
 
                     e.Graphics.DrawString(datumString, pr.Font10, pr.FColor, px6 - 37, pxstart7)
@@ -277,8 +279,8 @@ Partial Public Class frm_Rechnungen
                 Else '--------------------------------------------------------------------------------- Krankenhaus
 
                     If i6 = 1 Then
-                        pr.Center(">>>>>", px1 - 10, 253, pr.Font10, e) : px7 += 40 : pxstart8 = 247 : i6 = 0 : pxstart += 40 : If pxstart > 194 Then flag_FormularFehler = True
-                        pr.Center(strVorname, px1 - 18, 89, pr.Font10, e)
+                        pr.Center(">>>>>", px7 - 10, 253, pr.Font10, e) : px7 += 40 : pxstart8 = 247 : i6 = 0 : pxstart = Math.Max(pxstart, px7) : If pxstart > 194 Then flag_FormularFehler = True
+                        pr.Center(strVorname, px7 - 22, py, pr.Font10, e)
                     End If
 
                     e.Graphics.DrawString(datumString, pr.Font10, pr.FColor, px7 - 37, pxstart8)
@@ -312,6 +314,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(-3, -3, 209, 289)
         Dim img As Image = img.FromFile(ProgVariablen.PfadFormulare & "Antrag_DBV.jpg")
         g.DrawImage(img, rec)
+        img.Dispose()
 
         '############################ Versicherungsinfos
         ClassProgs.DemoDruck(e, False, False)
