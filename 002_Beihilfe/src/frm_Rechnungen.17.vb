@@ -157,6 +157,7 @@ Partial Public Class frm_Rechnungen
         ' left of the origin.
         Dim rect As Rectangle = New Rectangle(-4, -3, 211, 295)
         g.DrawImage(strVorlage, rect)
+        strVorlage.Dispose()
 
         Start.ClassProgs.DemoDruck(e, False, False)
 
@@ -179,6 +180,7 @@ Partial Public Class frm_Rechnungen
         Dim rect As Rectangle = New Rectangle(-3, -3, 210, 297)
         Dim strVorlage As Image = Image.FromFile(Start.ProgVariablen.PfadFormulare & "HUK_KP21001.jpg")
         g.DrawImage(strVorlage, rect)
+        strVorlage.Dispose()
 
         Start.ClassProgs.DemoDruck(e, False, False)
 
