@@ -238,6 +238,7 @@ Partial Public Class frm_Rechnungen
             ' Each copy shows three previews in turn, pages 1 to 3. A page prints only when its
             ' dialog returns OK. With a count of 0 or less, nothing is shown.
             For n = 1 To Einstellungen.AnzahlAusdrucke
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     .Size = New System.Drawing.Size(PrintviewWidth, printviewHeight)
@@ -260,6 +261,8 @@ Partial Public Class frm_Rechnungen
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         PD.Print()
                     End If
+                    Druckhandler_löschen()
+                    AddHandler PD.PrintPage, AddressOf Beihilfe_BAA_S1_drucken
                 End With
             Next
         End With
@@ -271,8 +274,9 @@ Partial Public Class frm_Rechnungen
         ' 210 mm width.
         pr.Millimeter(e.Graphics)
         Dim rectDraw As New Rectangle(-2, -1, 210, 295)
-        Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S1_0418.jpg")
-        e.Graphics.DrawImage(img, rectDraw)
+        Using img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S1_0418.jpg")
+            e.Graphics.DrawImage(img, rectDraw)
+        End Using
         ' Most fields are placed relative to this anchor, so changing PX or PY moves them
         ' together. Example: the surname lands at (112, 49) mm.
         PX = 112
@@ -310,16 +314,18 @@ Partial Public Class frm_Rechnungen
     Private Sub Beihilfe_BAA_S2_drucken(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
         pr.Millimeter(e.Graphics)
         Dim rectDraw As New Rectangle(-2, -2, 210, 294)
-        Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S2_0418.jpg")
-        e.Graphics.DrawImage(img, rectDraw)
+        Using img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S2_0418.jpg")
+            e.Graphics.DrawImage(img, rectDraw)
+        End Using
         e.HasMorePages = False
     End Sub
 
     Private Sub Beihilfe_BAA_S3_drucken(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
         pr.Millimeter(e.Graphics)
         Dim rectDraw As New Rectangle(-2, -2, 210, 295)
-        Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S3_0418.jpg")
-        e.Graphics.DrawImage(img, rectDraw)
+        Using img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BAA_S3_0418.jpg")
+            e.Graphics.DrawImage(img, rectDraw)
+        End Using
         ClassProgs.DemoDruck(e, False, False)
         ' Place and today's date at fixed absolute positions, taken at the moment of printing.
         e.Graphics.DrawString(Kundendaten.Antragsteller_Ort & ", den " & DateTime.Now.ToShortDateString, pr.Font14, pr.FColor, 15, 255)
@@ -337,7 +343,7 @@ Partial Public Class frm_Rechnungen
         LinkLabel_Zoll.LinkClicked, LinkLabel3.LinkClicked
 
         ' Shared by both link labels, which open the same page.
-        LinkLabel_BADV.LinkVisited = True
+        CType(sender, LinkLabel).LinkVisited = True
         System.Diagnostics.Process.Start("http://www.bva.bund.de/DE/Organisation/Abteilungen/Abteilung_VII/020_Beihilfe/beihilfe_node.html")
     End Sub
 
