@@ -3,6 +3,9 @@ Imports System.Drawing.Printing
 Partial Public Class frm_Rechnungen
     Inherits System.Windows.Forms.Form
 
+    ' Row of DaGr_Einreichungen where the next printed page starts.
+    Private iDruckzeile_Einreichungen As Integer = 0
+
     Private Enum Spalte_DaGr_Rechnungen As Byte
         DSNr = 0
         Datum = 1
@@ -230,8 +233,6 @@ Partial Public Class frm_Rechnungen
     Private Sub DaGr_Rechnungen_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DaGr_Rechnungen.ColumnHeaderMouseClick
         ' An empty grid leaves the search column and the sort label unchanged.
         If DaGr_Rechnungen.RowCount = 0 Then Exit Sub
-        Spalte_Grid_erwerber = e.ColumnIndex ' 7 nur zur Information
-
         strSortierung = DaGr_Rechnungen.Columns(e.ColumnIndex).HeaderText
 
         ' Columns with these header texts are refused with a beep, and the search box is not
@@ -240,6 +241,7 @@ Partial Public Class frm_Rechnungen
             Beep()
             Exit Sub
         End If
+        Spalte_Grid_erwerber = e.ColumnIndex ' 7 nur zur Information
         lbl_Spalte_Sortierung.Text = "suchen in Spalte > " & strSortierung & "<"
 
         btn_Reset_Grid_Rechnungen.BackColor = Color.Yellow
@@ -270,6 +272,8 @@ Partial Public Class frm_Rechnungen
                 Case Keys.Escape
                     ' ganz löschen
                     tb_Suchen.Text = ""
+                    strSuchbegriff = ""
+                    Grid_Rechnungen_füllen()
                 Case Keys.Back
                     ' teilweise löschen
                     iLen = Len(tb_Suchen.Text) - 1
@@ -302,11 +306,10 @@ Partial Public Class frm_Rechnungen
                                     RowData = UCase(tb_Suchen.Text.Substring(0, iLen))
                                     If CurrentRow.Substring(0, iLen) = RowData Then
                                         .Rows(Zeile).Visible = True
-                                        Application.DoEvents()
-                                        Exit Sub
                                     End If
                                 End If
                             Next
+                            Application.DoEvents()
                         End If
                     End If
             End Select
@@ -325,11 +328,13 @@ Partial Public Class frm_Rechnungen
         ' AddHandler does not replace a PrintPage handler already attached to PD. Every attached
         ' handler draws on each page.
         AddHandler PD.PrintPage, AddressOf Druck_Tabelle_Einreichungen_nach_Ordnung
+        iDruckzeile_Einreichungen = 0
         With PD
             .DocumentName = "Beihilfeantrag"
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
             .DefaultPageSettings.Landscape = False
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     If flag_Druckvorschau Then
@@ -380,13 +385,18 @@ Partial Public Class frm_Rechnungen
             Dim Fnt As Font
             x = 15
             y = 40
-            For i As Integer = 0 To DaGr_Einreichungen.RowCount - 1
+            For i As Integer = iDruckzeile_Einreichungen To DaGr_Einreichungen.RowCount - 1
+                If y + 6 > .MarginBounds.Bottom * 0.254F Then
+                    iDruckzeile_Einreichungen = i
+                    .HasMorePages = True
+                    Exit Sub
+                End If
                 Fnt = pr.Font10
 
-                ' Column 0 holds the record number used as index into Rechnungen. DS is
-                ' overwritten, so after printing it points at the last printed row.
-                DS = DaGr_Einreichungen.Item(0, i).Value
-                Dim Re As Rechungen1 = Rechnungen(DS)
+                ' Column 0 holds the record number used as index into Rechnungen. It is read
+                ' into a local variable, so DS keeps the current record.
+                Dim DS_Druck As Integer = DaGr_Einreichungen.Item(0, i).Value
+                Dim Re As Rechungen1 = Rechnungen(DS_Druck)
                 ' Right-aligned so its end lands at x. Column 1 starts 3 mm to the right of it.
                 pr.Right(DaGr_Einreichungen.Item(0, i).Value, x, y, pr.Font10, e)
 
@@ -403,9 +413,10 @@ Partial Public Class frm_Rechnungen
                 ' Rows are 6 mm apart from y 40 onward.
                 y = y + 6
             Next
-            ' Everything is drawn on one page. Rows beyond the page height are not carried to a
-            ' second page.
+            ' Rows beyond the page height are carried to the next page; after the last row the
+            ' start row is reset.
             .HasMorePages = False
+            iDruckzeile_Einreichungen = 0
         End With
     End Sub
 
