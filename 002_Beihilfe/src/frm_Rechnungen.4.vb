@@ -95,11 +95,14 @@ Partial Public Class frm_Rechnungen
             ' characters. With dd.MM.yyyy it gives "Vers. (1.Kind) dd.MM.yyyy.txt".
             If File.Exists(ProgVariablen.PfadEinreichungen & strAntragsname & ".txt") Then
                 Beep()
-                ' Yes keeps the name and overwrites the file. No appends "-" and rnd.Next(1, 50),
-                ' which yields 1 to 49, e.g. "-17".
+                ' Yes keeps the name and overwrites the file. No appends "-" and a number from 1 to
+                ' 49 that no saved claim of that day has yet, e.g. "-17".
                 If MsgBox("An diesem Tag wurde bereits ein Antrag:" & lf2 & strAntragsname & lf2 & "gestellt und gespeichert." & lf2 & """JA"" überschreiben" & lf2 & """NEIN"" neuen Antrag speichern.", vbQuestion + vbYesNo + vbDefaultButton2, "Antrag speichern") = MsgBoxResult.No Then
                     Dim rnd As New Random
-                    strAntragsname = strAntragsname & "-" & rnd.Next(1, 50)
+                    Dim strBasisname As String = strAntragsname
+                    Do
+                        strAntragsname = strBasisname & "-" & rnd.Next(1, 50)
+                    Loop While File.Exists(ProgVariablen.PfadEinreichungen & strAntragsname & ".txt")
                 End If
             End If
 
@@ -154,7 +157,10 @@ Partial Public Class frm_Rechnungen
             Dim strName As String = "Beihilfe " & dtp_Formular.Value.ToShortDateString
             If MsgBox("An diesem Tag wurde bereits ein Antrag:" & lf2 & strName & lf2 & "gestellt und gespeichert." & lf2 & """JA"" überschreiben" & lf2 & """NEIN"" neuen Antrag speichern.", vbQuestion + vbYesNo + vbDefaultButton2, "Antrag speichern") = MsgBoxResult.No Then
                 Dim rnd As New Random
-                strName = strName & "-" & rnd.Next(1, 50)
+                Dim strBasisname As String = strName
+                Do
+                    strName = strBasisname & "-" & rnd.Next(1, 50)
+                Loop While File.Exists(ProgVariablen.PfadEinreichungen & strName & ".txt")
             End If
             ' Here the claim is saved before the bills, the reverse of the insurer path.
             ClassProgs.Antrag_speichern(strName & ".txt")
