@@ -26,6 +26,7 @@ Partial Public Class frm_Rechnungen
         Dim Rect As New Rectangle(-4, -4, 296, 210)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Erlangen_Summen.jpg")
         e.Graphics.DrawImage(img, Rect)
+        img.Dispose()
         ClassProgs.DemoDruck(e, False, False)
 
         ' White boxes cover parts of the scanned form on row yyp, where the three column totals
@@ -229,6 +230,7 @@ Partial Public Class frm_Rechnungen
                 ElseIf flag_Antrag_kurz = False Then
                     AddHandler PD.PrintPage, AddressOf Beihilfe_TH_lang_drucken
                 End If
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     ' Hides the first item of the preview's tool strip; printing happens only
@@ -241,7 +243,9 @@ Partial Public Class frm_Rechnungen
                     ' Each run of the PrintPage handler moves Seite, BelegNr and the all*_gedruckt
                     ' counters on by one page of positions, for the preview as well as for
                     ' PD.Print.
+                    Dim merk_Seite = Seite, merk_BelegNr = BelegNr, merk_A = allePosAntragsteller_gedruckt, merk_E = allePosEhegatte_gedruckt, merk_K = allePosKinder_gedruckt, merk_Alle = alle_Pos_gedruckt, merk_Übertrag = Summe_Übertrag
                     If .ShowDialog = DialogResult.OK Then
+                        Seite = merk_Seite : BelegNr = merk_BelegNr : allePosAntragsteller_gedruckt = merk_A : allePosEhegatte_gedruckt = merk_E : allePosKinder_gedruckt = merk_K : alle_Pos_gedruckt = merk_Alle : Summe_Übertrag = merk_Übertrag
                         PD.Print()
                         PD.Dispose()
                     End If
@@ -257,7 +261,9 @@ Partial Public Class frm_Rechnungen
                             AddHandler PD.PrintPage, AddressOf Beihilfe_TH_lang_drucken
                         End If
                         .Document = PD
+                        merk_Seite = Seite : merk_BelegNr = BelegNr : merk_A = allePosAntragsteller_gedruckt : merk_E = allePosEhegatte_gedruckt : merk_K = allePosKinder_gedruckt : merk_Alle = alle_Pos_gedruckt : merk_Übertrag = Summe_Übertrag
                         If .ShowDialog = DialogResult.OK Then
+                            Seite = merk_Seite : BelegNr = merk_BelegNr : allePosAntragsteller_gedruckt = merk_A : allePosEhegatte_gedruckt = merk_E : allePosKinder_gedruckt = merk_K : alle_Pos_gedruckt = merk_Alle : Summe_Übertrag = merk_Übertrag
                             PD.Print()
                             PD.Dispose()
                         End If
@@ -337,6 +343,7 @@ Partial Public Class frm_Rechnungen
         Dim Rect As New Rectangle(-2, -2, 210, 296)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "TH_Zusammenstellung_kurz_0420.jpg")
         e.Graphics.DrawImage(img, Rect)
+        img.Dispose()
         ClassProgs.DemoDruck(e, False, False)
 
         'Seite
@@ -410,7 +417,7 @@ Partial Public Class frm_Rechnungen
                 pr.Right(.dblReSumme.ToString("N2"), PX + 128, PY + 1, pr.Font12, e)
 
                 If .dblErstattung_von_anderer_Seite > 0 Then pr.Right(.dblErstattung_von_anderer_Seite.ToString("N2"), PX + 160, PY + 1, pr.Font12, e)
-                Summe_Einreichungen_Antragsteller += .dblReSumme
+                Summe_Einreichungen_Ehegatte += .dblReSumme
                 Summe_Übertrag += .dblReSumme
 
                 PY += 5.7
@@ -443,7 +450,7 @@ Partial Public Class frm_Rechnungen
                 pr.Right(.dblReSumme.ToString("N2"), PX + 128, PY + 1, pr.Font12, e)
 
                 If .dblErstattung_von_anderer_Seite > 0 Then pr.Right(.dblErstattung_von_anderer_Seite.ToString("N2"), PX + 160, PY + 1, pr.Font12, e)
-                Summe_Einreichungen_Antragsteller += .dblReSumme
+                Summe_Einreichungen_Kinder += .dblReSumme
                 Summe_Übertrag += .dblReSumme
 
                 PY += 5.7
