@@ -16,7 +16,9 @@ Partial Public Class frm_Rechnungen
         flag_FormularFehler = False
         Druckhandler_löschen()
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "Berlin_Summen_Beihilfe.jpg")
+        If flag_Formular_Vorhanden = False AndAlso chk_Berlin_Pflege_Einreichungen.Checked = False Then Exit Sub
         ClassProgs.CheckFormular_vorhanden(ProgVariablen.PfadFormulare, "Berlin_Summen_Pflege.jpg")
+        If flag_Formular_Vorhanden = False AndAlso chk_Berlin_Pflege_Einreichungen.Checked = True Then Exit Sub
 
         ' The total row count across all three groups decides when paging stops.
         alle_zudruckende_Positionen = listPosAntragsteller.Count + listPosEhegatte.Count + listPosKinder.Count
@@ -73,6 +75,8 @@ Partial Public Class frm_Rechnungen
                     allePosEhegatte_gedruckt = 0
                     allePosKinder_gedruckt = 0
                     Summe_Übertrag = 0
+                    Seite = 3
+                    BelegNr = 1
                     ' With no positions at all, the loop does not run and no page is printed.
                     Do Until alle_Pos_gedruckt >= alle_zudruckende_Positionen
                         Druckhandler_löschen()
@@ -108,6 +112,7 @@ Partial Public Class frm_Rechnungen
                 bild = Image.FromFile(ProgVariablen.PfadFormulare & "Berlin_Summen_Pflege.jpg")
             End If
             .DrawImage(bild, gr)
+            bild.Dispose()
 
             ClassProgs.DemoDruck(e, False, False)
             e.Graphics.DrawString(dtp_Formular.Value.ToShortDateString, pr.Font10, pr.FColor, PX + 95, PY)
@@ -181,10 +186,10 @@ Partial Public Class frm_Rechnungen
                 alle_Pos_gedruckt += 1
                 allePosKinder_gedruckt += 1
                 DS = CInt(listPosKinder.Item(nnn))
+                Vorname = ""
                 With Kundendaten
                     ' Children are matched by the exact text "Nachname, Vorname" against
-                    ' RePatient. If no child matches, Vorname keeps the previous row's value, or
-                    ' "" on the first row.
+                    ' RePatient. If no child matches, Vorname stays "".
                     If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then Vorname = .Kind1_Vorname
                     If .Kind2_Nachname & ", " & .Kind2_Vorname = Rechnungen(DS).RePatient Then Vorname = .Kind2_Vorname
                     If .Kind3_Nachname & ", " & .Kind3_Vorname = Rechnungen(DS).RePatient Then Vorname = .Kind3_Vorname
@@ -215,11 +220,11 @@ Partial Public Class frm_Rechnungen
             If alle_Pos_gedruckt < alle_zudruckende_Positionen Then
                 ' The first sheet keeps the page number printed on the form. From the second sheet
                 ' on, the incremented Seite is written over that area.
-                Seite += 1 'Format geht bis drei
-                If Seite > 4 Then 'Seitennummer Summen-Formular
+                If Seite > 3 Then 'Seitennummer Summen-Formular
                     .FillRectangle(Brushes.White, PX + 80, 9, 10, 4)
                     e.Graphics.DrawString("- " & Seite & " -", pr.Font9B, pr.FColor, PX + 80, 10)
                 End If
+                Seite += 1 'Format geht bis drei
                 .FillRectangle(Brushes.White, PX + 100, 244, 16, 6)
                 e.Graphics.DrawString("Übertrag:", pr.Font10B, pr.FColor, PX + 98, 245)
                 pr.Right(Summe_Übertrag.ToString("C"), PX + 135, 245, pr.Font10, e)
@@ -382,6 +387,7 @@ Partial Public Class frm_Rechnungen
 
             bild = Image.FromFile(ProgVariablen.PfadFormulare & "BuPo_Summenzusammenstellung.jpg")
             .DrawImage(bild, Source)
+            bild.Dispose()
 
             ClassProgs.DemoDruck(e, False, False)
             e.Graphics.DrawString(dtp_Formular.Value.ToShortDateString, pr.Font12, pr.FColor, PX, PY)
@@ -527,7 +533,7 @@ Partial Public Class frm_Rechnungen
                         PD.Print()
                         PD.Dispose()
                     Next
-                    RemoveHandler PD.PrintPage, AddressOf Beihilfe_BP_drucken
+                    RemoveHandler PD.PrintPage, AddressOf Beihilfe_BAV_drucken
                     ' As with the BuPo form, the claim is marked as submitted only when all lists
                     ' fit.
                     If (listPosAntragsteller.Count > 13) Or (listPosEhegatte.Count > 13) Or (listPosKinder.Count > 13) Then
