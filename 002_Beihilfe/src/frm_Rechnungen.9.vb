@@ -13,9 +13,9 @@ Partial Public Class frm_Rechnungen
 
         Dim gezaehlte_Pos As Integer = 0
 
-        ' The carry-over restarts at zero on every RBK page, so the carry-over printed here covers
-        ' only this page's amounts.
-        Summe_Übertrag = 0
+        ' The carry-over restarts at zero only on the first RBK page, so the carry-over printed here
+        ' is a running total of all pages so far.
+        If alle_Pos_gedruckt = 0 Then Summe_Übertrag = 0
         Start.PX = 12 : Start.PY = 15
         Dim g As Graphics = e.Graphics
         ' All coordinates below are millimetres. The background image is stretched to about the
@@ -25,6 +25,7 @@ Partial Public Class frm_Rechnungen
         Dim RBK_Zusammenstellung_Rect As New Rectangle(-2, -2, 210, 295)
         Dim ForGrundbild As Image = Image.FromFile(ProgVariablen.PfadFormulare + "RBK_Zusammenstellung_2015.jpg")
         g.DrawImage(ForGrundbild, RBK_Zusammenstellung_Rect)
+        ForGrundbild.Dispose()
 
         ClassProgs.DemoDruck(e, False, False)
 
@@ -239,6 +240,7 @@ Partial Public Class frm_Rechnungen
         Dim Rect_Grundformular As New Rectangle(14, 11, 184, 275)
         Dim Img_Grundbild As Image = Image.FromFile(ProgVariablen.PfadFormulare + "SA_Zusammenstellung.jpg")
         g.DrawImage(Img_Grundbild, Rect_Grundformular)
+        Img_Grundbild.Dispose()
 
         ClassProgs.DemoDruck(e, False, False)
         With Kundendaten
