@@ -101,6 +101,7 @@ Public Class frm_Fahrtkosten
                         End If
                     End If
                     .kostenScanDokument = frm_Rechnungen.lbl_Scanverknüpfung.Text
+                    If ProgVariablen.PfadScans <> "" Then .kostenScanDokument = .kostenScanDokument.Replace("...\", ProgVariablen.PfadScans)
                     ' Only these two entries map to names from Kundendaten, as "Name, Vorname";
                     ' any other patient is stored as typed.
                     If frm_Rechnungen.cbo_Patient.Text = "Antragsteller" Then

@@ -244,6 +244,7 @@ Partial Public Class frm_Kosten
                 .KostenArt = tb_Kostenart.Text
                 .KostenGrund = tb_Kostengrund.Text
                 .kostenScanDokument = lbl_Scanverknüpfung.Text
+                If ProgVariablen.PfadScans <> "" Then .kostenScanDokument = .kostenScanDokument.Replace("...\", ProgVariablen.PfadScans)
                 .Patient = cbo_Patient.Text
                 .Rechnungsgeber = cbo_Rechnungsgeber.Text
                 .dblKosten = CDbl(tb_Summe.Text)
