@@ -525,6 +525,7 @@ Partial Public Class frm_Rechnungen
             Dim BildRect_1 As New Rectangle(-4, -3, 211, 297)   '210/297mm
             Dim Bild As Image = Image.FromFile(ProgVariablen.PfadFormulare & "DRV Nord Summenzusammenstellung 1003 1220.jpg")
             .DrawImage(Bild, BildRect_1)
+            Bild.Dispose()
         End With
 
         ClassProgs.DemoDruck(e, False, False)

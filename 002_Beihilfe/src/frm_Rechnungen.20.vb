@@ -445,6 +445,7 @@ Partial Public Class frm_Rechnungen
         ' their boxes.
         Dim PrintRect As New Rectangle(-2, -2, 211, 295)
         G.DrawImage(objImage, PrintRect)
+        objImage.Dispose()
 
         ClassProgs.DemoDruck(e, False, False)
 

@@ -212,6 +212,7 @@ Partial Public Class frm_Rechnungen
             Dim rec As New Rectangle(-2, -2, 210, 295)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BaWü_Summenzusammenstellung.jpg")
             .DrawImage(Blankoformular, rec)
+            Blankoformular.Dispose()
         End With
 
         ClassProgs.DemoDruck(e, False, False)
@@ -318,10 +319,12 @@ Partial Public Class frm_Rechnungen
             If flag_Antrag_kurz = True Then
                 Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "NVK_Summen_kurz.jpg")
                 .DrawImage(Blankoformular, rec)
+                Blankoformular.Dispose()
                 PY_Zeilen = 70 : PY_Summe = 236
             Else
                 Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "NVK_Summen_lang.jpg")
                 .DrawImage(Blankoformular, rec)
+                Blankoformular.Dispose()
                 PY_Zeilen = 60 : PY_Summe = 216
                 Zeilenabstand = 7.8
             End If
@@ -381,6 +384,7 @@ Partial Public Class frm_Rechnungen
             Dim rec As New Rectangle(-2, -2, 208, 295)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BY_Beamtenkasse_S3.jpg")
             .DrawImage(Blankoformular, rec)
+            Blankoformular.Dispose()
         End With
 
         ClassProgs.DemoDruck(e, False, False)
@@ -515,6 +519,7 @@ Partial Public Class frm_Rechnungen
             Dim rec As New Rectangle(-4, -2, 296, 210)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Bundesbank_Summen_neu.jpg")
             .DrawImage(Blankoformular, rec)
+            Blankoformular.Dispose()
         End With
 
         ClassProgs.DemoDruck(e, False, False)
@@ -587,6 +592,7 @@ Partial Public Class frm_Rechnungen
         Dim rectDraw As New Rectangle(-2, -1, 210, 295)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "NRW_Kurzantrag.jpg")
         e.Graphics.DrawImage(img, rectDraw)
+        img.Dispose()
 
         ClassProgs.DemoDruck(e, False, False)
 
@@ -655,6 +661,7 @@ Partial Public Class frm_Rechnungen
             Dim rec As New Rectangle(-2, -2, 210, 296)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & Formular)
             .DrawImage(Blankoformular, rec)
+            Blankoformular.Dispose()
         End With
 
         ClassProgs.DemoDruck(e, False, False)
@@ -704,6 +711,7 @@ Partial Public Class frm_Rechnungen
             Dim rec As New Rectangle(-2, -2, 210, 296)
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & Formular)
             .DrawImage(Blankoformular, rec)
+            Blankoformular.Dispose()
         End With
 
         ClassProgs.DemoDruck(e, False, False)

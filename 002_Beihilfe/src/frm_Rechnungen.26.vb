@@ -11,6 +11,7 @@ Partial Public Class frm_Rechnungen
         BildRect = New Rectangle(-2, -2, 210, 295)
         Bild = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Debeka_01092016.jpg")
         e.Graphics.DrawImage(Bild, BildRect)
+        Bild.Dispose()
 
         PX = 18
         ClassProgs.DemoDruck(e, False, False)
@@ -88,6 +89,7 @@ Partial Public Class frm_Rechnungen
         Dim strVorlage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Debeka_Anschreiben_01092016.jpg")
         Dim rect As Rectangle = New Rectangle(-4, -3, 211, 295)
         g.DrawImage(strVorlage, rect)
+        strVorlage.Dispose()
 
         ClassProgs.DemoDruck(e, False, False)
 
@@ -110,6 +112,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(-2, -2, 210, 295)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_DKV_3151.jpg")
         g.DrawImage(img, rec)
+        img.Dispose()
 
         PX = 18
         ClassProgs.DemoDruck(e, False, False)
@@ -162,6 +165,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(-2, -2, 212, 296)
         Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "universa_0114.jpg")
         g.DrawImage(img, rec)
+        img.Dispose()
 
         dblVers_GesamtSumme_Einreichungen = 0
 

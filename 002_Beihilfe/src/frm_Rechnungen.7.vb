@@ -269,6 +269,7 @@ Partial Public Class frm_Rechnungen
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "BADV_Summen_041001-1.jpg")
 
             .DrawImage(Blankoformular, rec)
+            Blankoformular.Dispose()
 
         End With
 
@@ -442,6 +443,7 @@ Partial Public Class frm_Rechnungen
             Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Kreis_Minden_Summen.jpg")
 
             .DrawImage(Blankoformular, rec)
+            Blankoformular.Dispose()
         End With
 
         ClassProgs.DemoDruck(e, False, False)
@@ -628,11 +630,13 @@ Partial Public Class frm_Rechnungen
             If flag_Antrag_kurz = True Then
                 Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "SH_VAK_Summen_kurz_Beamte-0820.jpg")
                 .DrawImage(Blankoformular, rec)
+                Blankoformular.Dispose()
                 PY = 61 : PX = 36
 
             Else
                 Dim Blankoformular As Image = Image.FromFile(ProgVariablen.PfadFormulare & "SH_VAK_Summen_lang_Beamte-0820.jpg")
                 .DrawImage(Blankoformular, rec)
+                Blankoformular.Dispose()
                 PY = 56 : PX = 37
 
                 Zeilenabstand = 7.8
