@@ -128,6 +128,7 @@ Partial Public Class frm_Rechnungen
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
 
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     ' Hides the first item of the preview toolbar; printing from a preview then
@@ -183,6 +184,7 @@ Partial Public Class frm_Rechnungen
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
 
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     pr.Druckknopf(PrintPreviewDialog1, False)
@@ -405,6 +407,7 @@ Partial Public Class frm_Rechnungen
 
                 AddHandler PD.PrintPage, AddressOf Beihilfe_DRV_Nord_drucken
                 ' erste Seite drucken
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     pr.Druckknopf(PrintPreviewDialog1, False)
@@ -789,6 +792,7 @@ Partial Public Class frm_Rechnungen
                 '    Druckvorschau
                 '
                 ' ---------------------------------------------------------------------
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     pr.Druckknopf(PrintPreviewDialog1, False)

@@ -15,6 +15,7 @@ Partial Public Class frm_Hauptmenü
             .PrinterSettings.PrinterName = cbo_Drucker.Text
             .DefaultPageSettings.Landscape = True
         End With
+        If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
         PrintPreviewDialog1 = New PrintPreviewDialog
         With PrintPreviewDialog1
             .Size = New Size(PrintviewWidth, printviewHeight)

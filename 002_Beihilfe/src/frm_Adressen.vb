@@ -444,6 +444,7 @@ Public Class frm_Adressen
 			PD.DefaultPageSettings.Landscape = False
 		End If
 
+		If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
 		PrintPreviewDialog1 = New PrintPreviewDialog
 		With PrintPreviewDialog1
 			.Size = New Size(PrintviewWidth, printviewHeight)

@@ -293,6 +293,7 @@ Partial Public Class frm_Kosten
                     .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
                 End With
         End Select
+        If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
         PrintPreviewDialog1 = New PrintPreviewDialog
         With PrintPreviewDialog1
             .Size = New Drawing.Size(PrintviewWidth, printviewHeight)
@@ -319,6 +320,7 @@ Partial Public Class frm_Kosten
             .DefaultPageSettings.Landscape = True ' Landscape als Querdruck
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
         End With
+        If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
         PrintPreviewDialog1 = New PrintPreviewDialog
         With PrintPreviewDialog1
             .Size = New Drawing.Size(PrintviewWidth, printviewHeight)

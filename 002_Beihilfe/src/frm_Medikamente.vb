@@ -219,6 +219,7 @@ Public Class frm_Medikamente
             pr.Druckknopf(PrintPreviewDialog1, True)
             If .ShowDialog() = DialogResult.OK Then PD.Print()
         End With
+        PrintPreviewDialog1.Dispose()
     End Sub
 
     ''' <summary>

@@ -23,6 +23,7 @@ Partial Public Class frm_Prognose
             .DefaultPageSettings.Landscape = True
         End With
 
+        If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
         PrintPreviewDialog1 = New PrintPreviewDialog
         With PrintPreviewDialog1
             .Size = New Size(PrintviewWidth, printviewHeight)

@@ -149,6 +149,7 @@ Partial Public Class frm_Rechnungen
         If flag_Druckvorschau Then
             ' *******************************************************************************
             ' als PrintpreviewDialog - sichtbar
+            If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
                 ' Hides the print button of the dialog's tool strip.
@@ -361,6 +362,7 @@ Partial Public Class frm_Rechnungen
         If flag_Druckvorschau Then
             ' *******************************************************************************
             ' als PrintpreviewDialog - sichtbar
+            If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
                 If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
@@ -517,6 +519,7 @@ Partial Public Class frm_Rechnungen
         If flag_Druckvorschau Then
             ' *******************************************************************************
             ' als PrintpreviewDialog - sichtbar
+            If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
                 pr.Druckknopf(PrintPreviewDialog1, False)

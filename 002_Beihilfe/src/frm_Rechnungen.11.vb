@@ -283,6 +283,7 @@ Partial Public Class frm_Rechnungen
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
             .DefaultPageSettings.Landscape = False
             If flag_Druckvorschau Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
 
                 With PrintPreviewDialog1
@@ -605,6 +606,7 @@ Partial Public Class frm_Rechnungen
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
             .DefaultPageSettings.Landscape = True
             If flag_Druckvorschau Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
 
                 With PrintPreviewDialog1

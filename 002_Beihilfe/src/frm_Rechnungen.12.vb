@@ -148,6 +148,7 @@ Partial Public Class frm_Rechnungen
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
             .DefaultPageSettings.Landscape = False
             If flag_Druckvorschau Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     If flag_Druckvorschau Then

@@ -344,6 +344,7 @@ Partial Public Class frm_Rechnungen
             .DefaultPageSettings.Landscape = False
         End With
 
+        If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
         PrintPreviewDialog1 = New PrintPreviewDialog
         With PrintPreviewDialog1
             .Size = New Size(PrintviewWidth, printviewHeight)
@@ -581,6 +582,7 @@ Partial Public Class frm_Rechnungen
             .DefaultPageSettings.Landscape = False
         End With
         If flag_Druckvorschau = True Then
+            If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
                 ' Hides the first item of the standard preview toolbar, which is its print button.
@@ -624,6 +626,7 @@ Partial Public Class frm_Rechnungen
                 .DefaultPageSettings.Landscape = False
             End With
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)

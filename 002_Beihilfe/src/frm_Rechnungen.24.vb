@@ -78,6 +78,7 @@ Partial Public Class frm_Rechnungen
                 Else
                     AddHandler PD.PrintPage, AddressOf Beihilfe_BW_drucken
                 End If
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     pr.Druckknopf(PrintPreviewDialog1, False)
@@ -159,6 +160,7 @@ Partial Public Class frm_Rechnungen
             .DefaultPageSettings.Landscape = False
 
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     pr.Druckknopf(PrintPreviewDialog1, False)

@@ -29,6 +29,7 @@ Partial Public Class frm_Rechnungen
             .DefaultPageSettings.Landscape = Querformat
 
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     pr.Druckknopf(PrintPreviewDialog1, False)
@@ -91,6 +92,7 @@ Partial Public Class frm_Rechnungen
             .DefaultPageSettings.Landscape = Querformat
 
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     pr.Druckknopf(PrintPreviewDialog1, Druckknopf)

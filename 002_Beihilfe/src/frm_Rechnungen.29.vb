@@ -254,6 +254,7 @@ Partial Public Class frm_Rechnungen
             .DefaultPageSettings.Landscape = True
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
         End With
+        If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
         PrintPreviewDialog1 = New PrintPreviewDialog
         With PrintPreviewDialog1
             .Size = New Size(PrintviewWidth, printviewHeight)

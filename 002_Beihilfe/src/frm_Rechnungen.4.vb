@@ -375,6 +375,7 @@ Partial Public Class frm_Rechnungen
                 ' The preview branch only shows the document. It never marks the bills as
                 ' submitted.
                 If flag_Druckvorschau = True Then
+                    If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                     PrintPreviewDialog1 = New PrintPreviewDialog
                     With PrintPreviewDialog1
                         If flag_Druckvorschau = True Then
@@ -494,6 +495,7 @@ Partial Public Class frm_Rechnungen
 
         ' As above, a preview does not mark anything as submitted.
         If flag_Druckvorschau = True Then
+            If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
             PrintPreviewDialog1 = New PrintPreviewDialog
             With PrintPreviewDialog1
                 If flag_Druckvorschau = True Then

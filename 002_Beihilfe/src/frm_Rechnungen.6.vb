@@ -40,6 +40,7 @@ Partial Public Class frm_Rechnungen
             If flag_Druckvorschau = True Then
                 AddHandler PD.PrintPage, AddressOf Beihilfe_Berlin_drucken
 
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     ' Hides the preview toolbar's own print button, so printing only happens
@@ -328,6 +329,7 @@ Partial Public Class frm_Rechnungen
                 .DefaultPageSettings.Landscape = True
 
                 If flag_Druckvorschau = True Then
+                    If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                     PrintPreviewDialog1 = New PrintPreviewDialog
                     With PrintPreviewDialog1
                         If flag_Druckvorschau = True Then
@@ -510,6 +512,7 @@ Partial Public Class frm_Rechnungen
                 .DefaultPageSettings.Landscape = True
 
                 If flag_Druckvorschau = True Then
+                    If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                     PrintPreviewDialog1 = New PrintPreviewDialog
                     With PrintPreviewDialog1
                         If flag_Druckvorschau = True Then

@@ -211,6 +211,7 @@ Partial Public Class frm_Rechnungen
 
                 If flag_Druckvorschau = True Then
 
+                    If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                     PrintPreviewDialog1 = New PrintPreviewDialog
 
                     With PrintPreviewDialog1
@@ -403,6 +404,7 @@ Partial Public Class frm_Rechnungen
 
             If flag_Druckvorschau = True Then
 
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
 
                 With PrintPreviewDialog1
@@ -583,6 +585,7 @@ Partial Public Class frm_Rechnungen
 
             If flag_Druckvorschau = True Then
 
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
 
                 With PrintPreviewDialog1
@@ -754,6 +757,7 @@ Partial Public Class frm_Rechnungen
             .PrinterSettings.PrinterName = frm_Hauptmenü.cbo_Drucker.Text
 
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     pr.Druckknopf(PrintPreviewDialog1, False)

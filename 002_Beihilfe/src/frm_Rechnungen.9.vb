@@ -174,6 +174,7 @@ Partial Public Class frm_Rechnungen
             .DefaultPageSettings.Landscape = False
 
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
@@ -364,6 +365,7 @@ Partial Public Class frm_Rechnungen
             .DefaultPageSettings.Landscape = False
 
             If flag_Druckvorschau = True Then
+                If PrintPreviewDialog1 IsNot Nothing Then PrintPreviewDialog1.Dispose()
                 PrintPreviewDialog1 = New PrintPreviewDialog
                 With PrintPreviewDialog1
                     If flag_Druckvorschau Then pr.Druckknopf(PrintPreviewDialog1, False)
