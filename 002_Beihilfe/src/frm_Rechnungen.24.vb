@@ -281,6 +281,7 @@ Partial Public Class frm_Rechnungen
             pr.Right(BelegNr.ToString, PX + 4, PY, pr.Font10, e)
             BelegNr += 1
             DS = CInt(listPosKinder(je))
+            Kind_Nr = 0
             With Kundendaten
                 If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 1
                 If .Kind2_Nachname & ", " & .Kind2_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 2
@@ -389,6 +390,7 @@ Partial Public Class frm_Rechnungen
             pr.Right(BelegNr.ToString, PX + 4, PY, pr.Font10, e)
             BelegNr += 1
             DS = CInt(listPosKinder(je))
+            Vorname = ""
             With Kundendaten
                 If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then Vorname = .Kind1_Vorname
                 If .Kind2_Nachname & ", " & .Kind2_Vorname = Rechnungen(DS).RePatient Then Vorname = .Kind2_Vorname
@@ -500,6 +502,7 @@ Partial Public Class frm_Rechnungen
             pr.Right(BelegNr.ToString, PX + 4, PY, pr.Font10, e)
             BelegNr += 1
             DS = CInt(listPosKinder(je))
+            Kind_Nr = 0
             With Kundendaten
                 If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 1
                 If .Kind2_Nachname & ", " & .Kind2_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 2
@@ -614,6 +617,7 @@ Partial Public Class frm_Rechnungen
             pr.Right(BelegNr.ToString, PX + 4, PY, pr.Font12, e)
             BelegNr += 1
             DS = CInt(listPosKinder(je))
+            Vorname = ""
             With Kundendaten
                 If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then Vorname = .Kind1_Vorname
                 If .Kind2_Nachname & ", " & .Kind2_Vorname = Rechnungen(DS).RePatient Then Vorname = .Kind2_Vorname

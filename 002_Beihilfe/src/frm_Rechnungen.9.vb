@@ -107,10 +107,11 @@ Partial Public Class frm_Rechnungen
             With Rechnungen(DS)
                 ClassProgs.Einzel_Einstellung_Person_laden(DS)
                 e.Graphics.DrawString(.dtReDatum.ToShortDateString, pr.Font10, pr.FColor, PX + 5, PY)
+                Kind_Nr = 0
                 With Kundendaten
                     ' The child number comes from comparing "Nachname, Vorname" with RePatient,
                     ' and a later match overrides an earlier one. If nothing matches, Kind_Nr
-                    ' keeps the value of the previous row, which is 0 on the first.
+                    ' is 0.
                     If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 1
                     If .Kind2_Nachname & ", " & .Kind2_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 2
                     If .Kind3_Nachname & ", " & .Kind3_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 3
@@ -305,6 +306,7 @@ Partial Public Class frm_Rechnungen
             DS = CInt(listPosKinder(je))
             pr.Right(BelegNr.ToString, PX + 2, PY, pr.Font12, e)
             BelegNr += 1
+            Kind_Nr = 0
             With Kundendaten
                 If .Kind1_Nachname & ", " & .Kind1_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 1
                 If .Kind2_Nachname & ", " & .Kind2_Vorname = Rechnungen(DS).RePatient Then Kind_Nr = 2
