@@ -49,6 +49,12 @@ Public Class EinstellungenSicherungTests
             Assert.Equal(Einstellungen.PfadSicherungen, .lbl_Sicherungspfad.Text)
             Assert.True(.btn_Nutzer2_anlegen.Visible)
 
+            ' eine Pauschale ohne Zahl wird 0,00 €
+            .tb_km_Pauschale.Text = "abc"
+            Auslösen(Einstellungsform, "tb_km_pauschale_Leave", .tb_km_Pauschale)
+            Assert.Equal("0,00 €", .tb_km_Pauschale.Text)
+            .tb_km_Pauschale.Text = "0,42"
+            Auslösen(Einstellungsform, "tb_km_pauschale_Leave", .tb_km_Pauschale)
             .chk_Outlook_nutzen.Checked = True
             .rdb_Überweisungsdatei_WiesoMeinGeld.Checked = True
             .btn_Einstellungen_schließen.PerformClick()

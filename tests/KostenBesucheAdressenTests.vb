@@ -221,8 +221,18 @@ Public Class KostenBesucheAdressenTests
                 .cbo_Bei.Text = "Dr. Auge"
                 .cbo_Patient.Text = "Antragsteller"
                 .grp_Termin.Controls.OfType(Of Button)().First(Function(b) b.Text = "10").PerformClick()
+                ' eine getippte Minute "07" bleibt zweistellig
+                .tb_Minute.Text = "07"
+                Auslösen(Besuche_Form, "tb_Minute_Leave", .tb_Minute)
+                Assert.Equal("Termin: 10:07", .grp_Termin.Text)
                 Auslösen(Besuche_Form, "lbl_Minute_Click", .lbl_Minute30)
                 Assert.Equal("Termin: 10:30", .grp_Termin.Text)
+                ' ein ungültiges Datum wird nicht gespeichert
+                .tb_Besuchs_Datum.Text = "32.13.2026"
+                Meldungen_beantworten(DialogResult.Yes)
+                .btn_Arztbesuch_speichern.PerformClick()
+                Assert.Equal(-1, maxBesuche)
+                .tb_Besuchs_Datum.Text = Today.AddDays(2).ToShortDateString
                 Meldungen_beantworten(DialogResult.Yes)
                 .btn_Arztbesuch_speichern.PerformClick()
                 Assert.Equal(0, maxBesuche)
