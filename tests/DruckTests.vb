@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports Beihilfe
 
 ''' <summary>
-''' Print jobs (B9 and the print parts of B5, B8, B10): each job through the program's starter,
+''' Print jobs: each job through the program's starter,
 ''' its pages rendered by a PreviewPrintController instead of the printer, then read back. Mono
 ''' prints and previews only with a valid printer, so the machine needs one (the CUPS queue "PDF").
 ''' </summary>

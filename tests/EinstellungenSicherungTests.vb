@@ -3,8 +3,8 @@ Imports System.Threading
 Imports Beihilfe
 
 ''' <summary>
-''' Settings (B17), backup and restore (B18), program end (B19), licence form (B20), error report
-''' (B21) and the online parts (B22); then the licence refusal, the backup count kept at the end
+''' Settings, backup and restore, program end, licence form, error report
+''' and the online parts; then the licence refusal, the backup count kept at the end
 ''' and the restore of a broken backup.
 ''' </summary>
 Public Class EinstellungenSicherungTests

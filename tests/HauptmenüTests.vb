@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports Beihilfe
 
 ''' <summary>
-''' The main menu's jobs: personal data (B2), insurance data per person (B3), the Beihilfe settings
-''' and authority (B4) and the applications overview (B5), then the rules they rest on.
+''' The main menu's jobs: personal data, insurance data per person, the Beihilfe settings
+''' and authority and the applications overview, then the rules they rest on.
 ''' </summary>
 Public Class HauptmenüTests
 

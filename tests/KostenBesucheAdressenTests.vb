@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Beihilfe
 
 ''' <summary>
-''' Costs and travel costs (B11), doctor visits (B12) and addresses (B13) through their forms, then
+''' Costs and travel costs, doctor visits and addresses through their forms, then
 ''' the rules they rest on: the co-payment bands of § 33 EStG, the travel-cost amounts and the
 ''' filters of the lists.
 ''' </summary>

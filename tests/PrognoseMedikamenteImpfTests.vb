@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Beihilfe
 
 ''' <summary>
-''' Forecast and evaluation (B14), medications (B15) and vaccination status (B16), and the sums the
+''' Forecast and evaluation, medications and vaccination status, and the sums the
 ''' evaluation grids of frm_Prognose rest on.
 ''' </summary>
 Public Class PrognoseMedikamenteImpfTests

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Beihilfe
 
 ''' <summary>
-''' Invoices (B6), prescription sums and refunds (B7) and submissions (B8) through frm_Rechnungen,
+''' Invoices, prescription sums and refunds and submissions through frm_Rechnungen,
 ''' then the deduction and refund rules they rest on.
 ''' </summary>
 Public Class RechnungenTests
