@@ -12,7 +12,6 @@ Partial Public Class ClassProg
     ' ''' Kosten einlesen mit Transfer der Kosten aus der alten Datei in die neue Datei (aus 2 Jahren)
     ' ''' </summary>
     Sub update_kosten()
-        Dim i, k As Integer
         Dim lngBezug, lngStart_neu, lngEnde_neu As Integer
         Dim byNutzer As Integer
         Dim strBeihilfeberechtigter As String = ""

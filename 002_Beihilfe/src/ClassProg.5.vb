@@ -27,7 +27,6 @@ Partial Public Class ClassProg
             Try
                 id = 0
                 While Not STR_Reader.EndOfStream
-                    Dim KD = Medikamente(id)
                     Medikamente(id).MediName = STR_Reader.ReadLine()
                     Medikamente(id).MediAblaufDatum = CDate(STR_Reader.ReadLine())
                     Medikamente(id).MediVon = STR_Reader.ReadLine()
@@ -70,7 +69,6 @@ Partial Public Class ClassProg
             Try
                 id = 0
                 While Not STR_Reader.EndOfStream
-                    Dim KD = Medikamente(id)
                     Medikamente(id).MediName = STR_Reader.ReadLine()
                     Medikamente(id).MediAblaufDatum = CDate(STR_Reader.ReadLine())
                     Medikamente(id).MediVon = STR_Reader.ReadLine()
@@ -115,7 +113,6 @@ Partial Public Class ClassProg
         Try
 
             For id = 0 To maxMedikamente
-                Dim KD = Medikamente(id)
                 STR_Writer.WriteLine(Medikamente(id).MediName)
                 STR_Writer.WriteLine(Medikamente(id).MediAblaufDatum.ToShortDateString)
                 STR_Writer.WriteLine(Medikamente(id).MediVon)

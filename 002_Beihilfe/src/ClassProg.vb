@@ -547,8 +547,7 @@ Partial Public Class ClassProg
 
                     Do While Not readerVer.EndOfStream
                         Dim strV As String = readerVer.ReadLine()
-                        Dim Test As Boolean = strV = ""
-                        If Test = False Then .cbo_Versicherung.Items.Add(strV)
+                        If strV <> "" Then .cbo_Versicherung.Items.Add(strV)
                     Loop
 
                     readerVer.Close()

@@ -26,7 +26,6 @@ Partial Public Class frm_Rechnungen
     Private Sub Drucken_Anschreiben_Belegsummen(sender As Object, e As Drawing.Printing.PrintPageEventArgs)
         Dim dblGesamtSumme As Double
         Dim zw_strPerson As String
-        Dim intMaxBelege As Integer
 
         Versicherung_Index_setzen()
 
@@ -371,7 +370,6 @@ Partial Public Class frm_Rechnungen
 
             'Person 1-4
 
-            Dim pers As String		 'Hält den Namen der aktuellen Person
 
             'erste Zeile für Personen ist grundsätzlich die unterste (ohne Fülllinie)
             pxstart = 61

@@ -9,7 +9,6 @@ Partial Public Class frm_Rechnungen
     Private Sub btn_alsCSV_speichern_Click(sender As Object, e As EventArgs) Handles btn_alsCSV_speichern.Click
         Dim strDateiname As String = ""
         Dim sw As StreamWriter = Nothing
-        Dim intZeile As Integer
 
         btn_alsCSV_speichern.BackColor = Color.LightGreen
         If MsgBox("Die angezeigte Tabelle in eine .csv Datei speichern?", vbQuestion + vbYesNo, strPA) = vbNo Then
@@ -27,8 +26,8 @@ Partial Public Class frm_Rechnungen
         ' ANSI code page, not UTF-8.
         sw = My.Computer.FileSystem.OpenTextFileWriter(strDateiname, False, System.Text.Encoding.Default)
 
-        Dim strBeihilfe_erstattungsfähig, strReSumme, strBeihilfe_Selbstbehalt, strVers_erstattungsfähig, strDifferenz_Summe, strBeihilfe_beantragt_am, strVers_beantragt_am, strReDatum_fällig_am, strReBezahlt_am As String
-        Dim strErstattung_von_anderer_Seite, strBeihilfe_einreichen, strVers_einreichen, strRechnung_in_Kosten, strMarkierter_Eintrag, strBeihilfe_ID_Nr, strVersicherung_ID_Nr As String
+        Dim strBeihilfe_erstattungsfähig, strReSumme, strBeihilfe_Selbstbehalt, strVers_erstattungsfähig, strBeihilfe_beantragt_am, strVers_beantragt_am, strReDatum_fällig_am, strReBezahlt_am As String
+        Dim strErstattung_von_anderer_Seite, strBeihilfe_einreichen, strVers_einreichen, strRechnung_in_Kosten, strMarkierter_Eintrag As String
 
         If DaGr_Rechnungen.RowCount = 0 Then
             Exit Sub
@@ -179,11 +178,8 @@ Partial Public Class frm_Rechnungen
     Private Sub Überweisungsdatei_WISO_MeinGeld_erstellen()
         Dim strDateiname As String = ""
         Dim sw As StreamWriter = Nothing
-        Dim intZeile As Integer
         Dim strDatum As String = ""
         Dim strIBAN As String = ""
-        Dim intDS As Integer
-        Dim intA As Integer
         Dim intZeilen_exportiert As Integer
         Dim intListeRen_ID As New List(Of Integer)
 
@@ -417,10 +413,7 @@ Partial Public Class frm_Rechnungen
 
 
     Private Sub Antrag_Münchner_drucken(sender As Object, e As Printing.PrintPageEventArgs)
-        Dim strBez As String
-        Dim strDatum As String
         Dim G As System.Drawing.Graphics
-        Dim S1, S2 As String
 
         ' The form has four name columns. With more persons the page ends blank and no field is
         ' drawn.
