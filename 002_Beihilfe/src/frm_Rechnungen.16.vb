@@ -12,7 +12,7 @@ Partial Public Class frm_Rechnungen
         Dim rec As New Rectangle(-1, 0, 205, 287)
         ' The form image is loaded from disk on every printed page. If the file is missing,
         ' FromFile throws FileNotFoundException and nothing is printed.
-        Dim img As Image = img.FromFile(ProgVariablen.PfadFormulare & "Antrag_Signal-Iduna.jpg")
+        Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Signal-Iduna.jpg")
         g.DrawImage(img, rec)
         img.Dispose()
 
@@ -83,7 +83,7 @@ Partial Public Class frm_Rechnungen
         Dim g As Graphics : g = e.Graphics 'Umrandung zum Testen
         pr.Millimeter(g)
         Dim rec As New Rectangle(-2, -2, 212, 296)
-        Dim img As Image = img.FromFile(ProgVariablen.PfadFormulare & "Antrag_Nürnberger_201605.jpg")
+        Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Nürnberger_201605.jpg")
         g.DrawImage(img, rec)
         img.Dispose()
 
@@ -312,7 +312,7 @@ Partial Public Class frm_Rechnungen
         Dim g As Graphics : g = e.Graphics 'Umrandung zum Testen
         pr.Millimeter(g)
         Dim rec As New Rectangle(-3, -3, 209, 289)
-        Dim img As Image = img.FromFile(ProgVariablen.PfadFormulare & "Antrag_DBV.jpg")
+        Dim img As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_DBV.jpg")
         g.DrawImage(img, rec)
         img.Dispose()
 
