@@ -152,12 +152,12 @@ Partial Public Class frm_Rechnungen
         pr.Millimeter(g)
 
         ' Image.FromFile throws FileNotFoundException if the template is not in the forms folder.
-        Dim strVorlage As Image = Image.FromFile(Start.ProgVariablen.PfadFormulare & "HUK_Anschreiben.jpg")
+        Dim imgVorlage As Image = Image.FromFile(Start.ProgVariablen.PfadFormulare & "HUK_Anschreiben.jpg")
         ' The template is stretched into this rectangle, which is close to A4 and offset up and
         ' left of the origin.
         Dim rect As Rectangle = New Rectangle(-4, -3, 211, 295)
-        g.DrawImage(strVorlage, rect)
-        strVorlage.Dispose()
+        g.DrawImage(imgVorlage, rect)
+        imgVorlage.Dispose()
 
         Start.ClassProgs.DemoDruck(e, False, False)
 
@@ -178,9 +178,9 @@ Partial Public Class frm_Rechnungen
         pr.Millimeter(g)
 
         Dim rect As Rectangle = New Rectangle(-3, -3, 210, 297)
-        Dim strVorlage As Image = Image.FromFile(Start.ProgVariablen.PfadFormulare & "HUK_KP21001.jpg")
-        g.DrawImage(strVorlage, rect)
-        strVorlage.Dispose()
+        Dim imgVorlage As Image = Image.FromFile(Start.ProgVariablen.PfadFormulare & "HUK_KP21001.jpg")
+        g.DrawImage(imgVorlage, rect)
+        imgVorlage.Dispose()
 
         Start.ClassProgs.DemoDruck(e, False, False)
 

@@ -86,10 +86,10 @@ Partial Public Class frm_Rechnungen
         Dim g = e.Graphics
         pr.Millimeter(g)
 
-        Dim strVorlage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Debeka_Anschreiben_01092016.jpg")
+        Dim imgVorlage As Image = Image.FromFile(ProgVariablen.PfadFormulare & "Antrag_Debeka_Anschreiben_01092016.jpg")
         Dim rect As Rectangle = New Rectangle(-4, -3, 211, 295)
-        g.DrawImage(strVorlage, rect)
-        strVorlage.Dispose()
+        g.DrawImage(imgVorlage, rect)
+        imgVorlage.Dispose()
 
         ClassProgs.DemoDruck(e, False, False)
 
