@@ -311,7 +311,7 @@ Partial Public Class frm_Hauptmenü
 
     ''' <summary>
     ''' Übernimmt die Adresse des Antragstellers in die Felder des Ehegatten (wie die Knöpfe der
-    ''' Kinder, frm_Hauptmen_.2.vb).
+    ''' Kinder, frm_Hauptmenü.Kinder_PKV_und_löschen.vb).
     ''' </summary>
     Private Sub btn_gleicheAdresse_MouseUp(sender As Object, e As MouseEventArgs) Handles btn_gleicheAdresse.MouseUp
         With Kundendaten
@@ -323,7 +323,7 @@ Partial Public Class frm_Hauptmenü
     End Sub
 
     ''' <summary>
-    ''' Wie die PKV-Knöpfe der Kinder (frm_Hauptmen_.2.vb): Ehegatte_PKV ist 0 beim Antragsteller
+    ''' Wie die PKV-Knöpfe der Kinder (frm_Hauptmenü.Kinder_PKV_und_löschen.vb): Ehegatte_PKV ist 0 beim Antragsteller
     ''' versichert und 2 mit eigener PKV; der Ehegatte ist Person 7 der Versicherungsdaten.
     ''' </summary>
     Private Sub chk_Ehegatte_andere_Versicherung_Click(sender As Object, e As EventArgs) Handles chk_Ehegatte_andere_Versicherung.Click
@@ -524,7 +524,7 @@ Partial Public Class frm_Hauptmenü
     End Sub
 
     ''' <summary>
-    ''' Umkehrung von btn_Beitrag_nach_Erstattung (frm_Hauptmen_.vb).
+    ''' Umkehrung von btn_Beitrag_nach_Erstattung (frm_Hauptmenü.Links_Prognose_Kosten_Update.vb).
     ''' </summary>
     Private Sub btn_Erstattung_nach_Beitrag_Click(sender As Object, e As EventArgs) Handles btn_Erstattung_nach_Beitrag.Click
         If MsgBox("Erstattungskonto auch als Beitragskonto setzen?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, strPA) <> MsgBoxResult.No Then

@@ -10,7 +10,7 @@ Partial Public Class frm_Hauptmenü
     End Sub
 
     ''' <summary>
-    ''' Wie btn_Kosten (frm_Hauptmen_.vb): Knopf markieren, Hauptmenü sperren, Form vorbereiten und
+    ''' Wie btn_Kosten (frm_Hauptmenü.Links_Prognose_Kosten_Update.vb): Knopf markieren, Hauptmenü sperren, Form vorbereiten und
     ''' zeigen. Das Schließen der Form gibt das Hauptmenü wieder frei.
     ''' </summary>
     Private Sub Rechnungen_öffnen()
@@ -128,7 +128,7 @@ Partial Public Class frm_Hauptmenü
 
     ''' <summary>
     ''' Der Name des Versicherungsantrags, in dem die Rechnung DS eingereicht wird (wie
-    ''' frm_Rechnungen.4.vb: "Vers.", "Vers. (Ehegatte)", "Vers. (1.Kind)" ...): Ehegatte und Kinder
+    ''' frm_Rechnungen.Druck_einleiten_eingereicht_setzen.vb: "Vers.", "Vers. (Ehegatte)", "Vers. (1.Kind)" ...): Ehegatte und Kinder
     ''' mit eigener PKV haben eigene Anträge, ein Kind beim Ehegatten versichert gehört zu dessen.
     ''' </summary>
     Private Function funcAntrag_Versicherung(DS As Integer) As String
@@ -155,7 +155,7 @@ Partial Public Class frm_Hauptmenü
 
     ''' <summary>
     ''' Die Knöpfe der Beihilfebereiche, der Index ist der Code in Kundendaten.Beihilfebereich (die
-    ''' Namen setzt Kundendaten_einlesen, ClassProg.5.vb). Code 8 (BADV) liest das Programm als 5.
+    ''' Namen setzt Kundendaten_einlesen, ClassProg.Einstellungen_und_Kundendaten.vb). Code 8 (BADV) liest das Programm als 5.
     ''' </summary>
     Private Function funcBeihilfebereich_Knöpfe() As RadioButton()
         Return {rdb_Beihilfebereich_BW, rdb_Beihilfebereich_HH, rdb_Beihilfebereich_NS, rdb_Beihilfebereich_NRW, rdb_Beihilfebereich_Berlin,
@@ -274,7 +274,7 @@ Partial Public Class frm_Hauptmenü
 
     ''' <summary>
     ''' Genau eine Abzugsregel gilt; "zuzahlungsbefreit" gibt es nur beim Kostendämpfungsgesetz
-    ''' (wie Einstellungen_Beihilfe_setzen, ClassProg.5.vb).
+    ''' (wie Einstellungen_Beihilfe_setzen, ClassProg.Einstellungen_und_Kundendaten.vb).
     ''' </summary>
     Private Sub rdb_Beihilfe_Abzug_Click(sender As Object, e As EventArgs) Handles rdb_Beihilfe_Abzug_Festbetrag_vorgelagert.Click, rdb_Beihilfe_Abzug_Festbetrag_nachgelagert.Click,
         rdb_Beihilfe_Prozentabzug.Click, rdb_Beihilfe_Kostendämpfung.Click, rdb_Beihilfe_kein_Abzug.Click
