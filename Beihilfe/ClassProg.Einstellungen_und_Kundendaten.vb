@@ -163,7 +163,7 @@ Partial Public Class ClassProg
     Sub Antrag_einlesen(ByVal Daten As String)
         If System.IO.File.Exists(Daten) Then
             Dim Stream As New System.IO.FileStream(Daten, System.IO.FileMode.Open, IO.FileAccess.Read)
-            Dim Formatter As New BinaryFormatter
+            Dim Formatter As New BinaryFormatter With {.Binder = New Antragsbinder}
 
             Try
                 Antrag = CType(Formatter.Deserialize(Stream), Antrag1)
@@ -175,6 +175,15 @@ Partial Public Class ClassProg
             End Try
         End If
     End Sub
+
+    ''' <summary>Eine Antragsdatei kann von anderswo kommen: sie darf nur einen Antrag1 enthalten.</summary>
+    Private Class Antragsbinder
+        Inherits Runtime.Serialization.SerializationBinder
+        Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
+            If typeName <> GetType(Antrag1).FullName Then Throw New Runtime.Serialization.SerializationException(typeName)
+            Return GetType(Antrag1)
+        End Function
+    End Class
 
     Public Sub Kundendaten_Speichern()
 

@@ -106,6 +106,7 @@ Public Class frm_Adressen
 	Private Sub tb_Taxikosten_Leave(sender As Object, e As System.EventArgs) Handles tb_Taxikosten.Leave
 		With tb_Taxikosten
 			.BackColor = Color.White
+			If Not IsNumeric(.Text) Then .Text = "0"
 			Adresse(DS).dblTaxi = CDbl(.Text)
 			' Stores the parsed value, then redisplays it in currency format.
 			.Text = Adresse(DS).dblTaxi.ToString("C")
@@ -128,6 +129,7 @@ Public Class frm_Adressen
 	Private Sub tb_Öffentl_Leave(sender As Object, e As EventArgs) Handles tb_Öffi.Leave
 		With tb_Öffi
 			.BackColor = Color.White
+			If Not IsNumeric(.Text) Then .Text = "0"
 			Adresse(DS).dblÖPNV = CDbl(.Text)
 			.Text = Adresse(DS).dblÖPNV.ToString("C")
 			If Adresse(DS).dblÖPNV > 0 Then
@@ -141,6 +143,7 @@ Public Class frm_Adressen
 
 	Private Sub tb_KM_Leave(sender As Object, e As EventArgs) Handles tb_KM.Leave
 		tb_KM.BackColor = Color.White
+		If Not IsNumeric(tb_KM.Text) Then tb_KM.Text = "0"
 		Adresse(DS).intKM = CInt(tb_KM.Text)
 		If Adresse(DS).intKM > 0 Then
 			btn_Fahrtkosten_PKW_in_KV.Enabled = True
@@ -463,6 +466,8 @@ Public Class frm_Adressen
 	''' aborted print would start the next one mid-list.
 	''' </summary>
 	Sub Adressenliste_drucken(sender As Object, e As Drawing.Printing.PrintPageEventArgs)
+		' Eigenes DS: das der gezeigten Adresse bleibt für Speichern und Löschen.
+		Dim DS As Integer
 		ClassProgs.Kopf_Drucken(e, 1, page, "", "")
 		ClassProgs.DemoDruck(e, True, False)
 		PX = 15

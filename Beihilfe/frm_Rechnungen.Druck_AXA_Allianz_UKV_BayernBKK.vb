@@ -76,8 +76,8 @@ Partial Public Class frm_Rechnungen
             px1 = pxstart : px2 = pxstart : px3 = pxstart : px4 = pxstart : px5 = pxstart : px6 = pxstart
             Patientendaten_holen_für_PKV_Formular(pers)
             Formular_AXA_drucken(e, strName(pers))
-            ' On overflow the remaining persons are not printed. Only this path writes the grand
-            ' total, at 183/258 mm, before ending the page.
+            ' On overflow the remaining persons are not printed. The total so far goes to the grand
+            ' total field at 183/258 mm before the page ends.
             If flag_FormularFehler = True Then
                 Antrag_überladen()
                 ' "C" formats with the current culture's currency symbol.
@@ -86,6 +86,7 @@ Partial Public Class frm_Rechnungen
             End If
             pxstart += 44
         Next
+        If dblVers_GesamtSumme_Einreichungen > 0 Then pr.Right(dblVers_GesamtSumme_Einreichungen.ToString("C"), 183, 258, pr.Font10, e)
         e.HasMorePages = False
     End Sub
 
@@ -257,7 +258,7 @@ Partial Public Class frm_Rechnungen
             If chk_Einreichung_BKK_Pflegeleistungen.Checked Then
                 e.Graphics.DrawString("X", pr.Font12B, pr.FColor, PX + 88, PY + 129)
             Else
-                e.Graphics.DrawString("X", pr.Font12B, pr.FColor, PX + 88, PY + 129)
+                e.Graphics.DrawString("X", pr.Font12B, pr.FColor, PX + 103, PY + 129)
             End If
         Else
             e.Graphics.DrawString("X", pr.Font10B, pr.FColor, PX + 15, PY + 129)

@@ -211,8 +211,8 @@ Partial Public Class frm_Rechnungen
         End If
 
         ' Person columns start 49 mm apart: 59, 108, 157, 206. Formular_HUK_drucken treats pxstart
-        ' > 200 as overloaded, and a block overflow there adds a further 50 mm to pxstart before
-        ' the next person.
+        ' > 200 as overloaded, and a block overflow there moves pxstart to the continuation column
+        ' before the next person.
         pxstart = 59
         For Person = 1 To maxPers
 
@@ -298,7 +298,7 @@ Partial Public Class frm_Rechnungen
                         PY1 -= 20
                         Start.pr.Center(strVorname, px1 - 6, Start.PY, Start.pr.Font10, e)
                         Start.pr.Center(strGeboren, px1 + 21, Start.PY, Start.pr.Font10, e)
-                        pxstart += 50
+                        pxstart = Math.Max(pxstart, px1)
                         If pxstart > 200 Then Antrag_überladen()
                     End If
                     Start.pr.Right(Tagezeile, px1, PY1, Start.pr.Font10, e)
@@ -315,7 +315,7 @@ Partial Public Class frm_Rechnungen
                         PY2 -= 25
                         Start.pr.Center(strVorname, px2 - 6, Start.PY, Start.pr.Font10, e)
                         Start.pr.Center(strGeboren, px2 + 21, Start.PY, Start.pr.Font10, e)
-                        pxstart += 50
+                        pxstart = Math.Max(pxstart, px2)
                         If pxstart > 200 Then Antrag_überladen()
                     End If
                     Start.pr.Right(Tagezeile, px2, PY2, Start.pr.Font10, e)
@@ -329,7 +329,7 @@ Partial Public Class frm_Rechnungen
                         a3 = 0
                         px3 += 50
                         PY3 -= 10
-                        pxstart += 50
+                        pxstart = Math.Max(pxstart, px3)
                         If pxstart > 200 Then Antrag_überladen()
                         Start.pr.Center(strVorname, px3 - 6, Start.PY, Start.pr.Font10, e)
                         Start.pr.Center(strGeboren, px3 + 21, Start.PY, Start.pr.Font10, e)
@@ -347,7 +347,7 @@ Partial Public Class frm_Rechnungen
                         PY4 -= 9.5
                         Start.pr.Center(strVorname, px4 - 6, Start.PY, Start.pr.Font10, e)
                         Start.pr.Center(strGeboren, px4 + 21, Start.PY, Start.pr.Font10, e)
-                        pxstart += 50
+                        pxstart = Math.Max(pxstart, px4)
                         If pxstart > 200 Then Antrag_überladen()
                     End If
                     Start.pr.Right(Tagezeile, px4, PY4, Start.pr.Font10, e)
@@ -362,7 +362,7 @@ Partial Public Class frm_Rechnungen
                         PY5 -= 15
                         Start.pr.Center(strVorname, px5 - 6, Start.PY, Start.pr.Font10, e)
                         Start.pr.Center(strGeboren, px5 + 21, Start.PY, Start.pr.Font10, e)
-                        pxstart += 50
+                        pxstart = Math.Max(pxstart, px5)
                         If pxstart > 200 Then Antrag_überladen()
                     End If
                     Start.pr.Right(Tagezeile, px5, PY5, Start.pr.Font10, e)
@@ -379,7 +379,7 @@ Partial Public Class frm_Rechnungen
                         Start.pr.Center(strVorname, px6 - 6, Start.PY, Start.pr.Font10, e)
                         Start.pr.Center(strGeboren, px6 + 21, Start.PY, Start.pr.Font10, e)
 
-                        pxstart += 50
+                        pxstart = Math.Max(pxstart, px6)
                         If pxstart > 200 Then Antrag_überladen()
                     End If
                     Start.pr.Right(Tagezeile, px6, PY6, Start.pr.Font10, e)

@@ -16,9 +16,7 @@ Partial Public Class frm_Rechnungen
             Exit Sub
         End If
 
-        FolderBrowserDialog1.ShowDialog()
-        ' Only an empty path stops here. After Cancel, SelectedPath keeps any folder chosen
-        ' earlier.
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If FolderBrowserDialog1.SelectedPath = "" Then Exit Sub
 
         strDateiname = FolderBrowserDialog1.SelectedPath & "\Beihilfe Tabelle Rechnungen.csv"
@@ -183,7 +181,7 @@ Partial Public Class frm_Rechnungen
         Dim intZeilen_exportiert As Integer
         Dim intListeRen_ID As New List(Of Integer)
 
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If FolderBrowserDialog1.SelectedPath = "" Then Exit Sub
 
         ' DateTime.Now turns into text with a colon-separated time, and colons are not allowed in
@@ -363,11 +361,11 @@ Partial Public Class frm_Rechnungen
     End Sub
 
     Private Sub tb_Umschlag_PX_Leave(sender As Object, e As EventArgs) Handles tb_Umschlag_PX.Leave
-        Einstellungen.intUmschlag_PX1 = tb_Umschlag_PX.Text
+        If IsNumeric(tb_Umschlag_PX.Text) Then Einstellungen.intUmschlag_PX1 = tb_Umschlag_PX.Text
     End Sub
 
     Private Sub tb_Umschlag_PY_TextChanged(sender As Object, e As EventArgs) Handles tb_Umschlag_PY.TextChanged
-        Einstellungen.intUmschlag_PY1 = tb_Umschlag_PY.Text
+        If IsNumeric(tb_Umschlag_PY.Text) Then Einstellungen.intUmschlag_PY1 = tb_Umschlag_PY.Text
     End Sub
 
     Private Sub btn_perApp_eingereicht_Click(sender As Object, e As EventArgs) Handles btn_perApp_eingereicht.Click

@@ -146,6 +146,39 @@ Public Class DruckTests
     End Sub
 
     ''' <summary>
+    ''' Insurer forms: AXA writes the grand total at 183/258 mm; UKV's care benefit box differs
+    ''' between yes and no; on HUK, Max's ambulant and prescription blocks both run on into the same
+    ''' next column, so Erika still fits on the form.
+    ''' </summary>
+    <Fact>
+    Public Sub Versicherungsformulare_Gesamtsumme_Pflegeleistungen_Folgespalte()
+        Daten(13, 3, 2)
+        Versicherung("AXA")
+        Drucken()
+        Dim mm As Double = Sammler.Seiten(0).Width / 210
+        ' the page image is the printable area, so 258 mm on the form lie at about 248 mm here, below the person totals
+        Dim Gesamtsumme As New Rectangle(CInt(150 * mm), CInt(246 * mm), CInt(35 * mm), CInt(8 * mm))
+        Assert.True(Schwarz(Sammler.Seiten(0).Clone(Gesamtsumme, Sammler.Seiten(0).PixelFormat)).Width > 0)
+
+        Daten(13, 3, 2)
+        Versicherung("Union Krankenversicherung")
+        Form.chk_Einreichung_BKK_Pflegestufe.Checked = True
+        Drucken()
+        Form.chk_Einreichung_BKK_Pflegeleistungen.Checked = Not Form.chk_Einreichung_BKK_Pflegeleistungen.Checked
+        Versicherung("Union Krankenversicherung")
+        Drucken()
+        Form.chk_Einreichung_BKK_Pflegestufe.Checked = False
+        Assert.False(Gleich(Sammler.Seiten(0), Sammler.Seiten(1)))
+
+        Daten(13, 11, 1)
+        For i As Integer = 5 To 10 : Rechnungen(i).ReTypBeihilfe = "R" : Next
+        Versicherung("HUK")
+        Meldungen_beantworten(DialogResult.No, DialogResult.No)
+        Auslösen(Form, "btn_Druck_Einreichung_Click")
+        Assert.DoesNotContain(Meldungen, Function(m) m.Contains("mehr Personen"))
+    End Sub
+
+    ''' <summary>
     ''' The second print shows what the first showed: Consal's second copy keeps the total, and the
     ''' letter after an LKH form carries nothing of it (its handler is removed); LKH prints the sum.
     ''' The invoice list shows all rows after a loop over the grid (Kosten's "zur Quelle") and keeps
@@ -282,14 +315,16 @@ Public Class DruckTests
     ''' <summary>
     ''' With an address shown, the print button prints its C4 envelope: sender, name and street as
     ''' vertical text in a narrow column 30-45 mm from the left, from 50 mm down; with the address
-    ''' closed it prints the list again, whose text runs across the page.
+    ''' closed it prints the list again, whose text runs across the page. Printed while a new address
+    ''' is typed, the list leaves the address that is saved in its place.
     ''' </summary>
     <Fact>
     Public Sub Umschlag_der_gezeigten_Adresse()
         Neuer_Datenordner()
         Kundendaten.Antragsteller_Name = "Muster" : Kundendaten.Antragsteller_Vorname = "Max" : Kundendaten.Antragsteller_Ort = "Bonn"
         Adresse(0).Name = "Dr. Zahn" : Adresse(0).Weg = "Hauptstrasse 5" : Adresse(0).Fachrichtung = "Zahnarzt"
-        maxAdressen = 0
+        Adresse(1).Name = "Dr. Zeh"
+        maxAdressen = 1
         Dim Adressen As frm_Adressen = Beihilfe.My.MyProject.Forms.frm_Adressen
         Auslösen(Hauptmenü, "btn_Adressen_Click")
         Dim Umschlag, Liste As Rectangle
@@ -300,6 +335,13 @@ Public Class DruckTests
             Adressen.btn_Adresse_schließen.PerformClick()
             Seiten_sammeln(Adressen, "btn_Drucke_Click")
             Liste = Schwarz(Sammler.Seiten.Single())
+            ' the list printed while a new address is typed leaves the shown one's place to it
+            Testumgebung.Auslösen(Adressen, "DaGr_Adressen_CellClick", Adressen.DaGr_Adressen, New DataGridViewCellEventArgs(1, 0))
+            Adressen.btn_NeuerDatensatz.PerformClick()
+            Seiten_sammeln(Adressen, "btn_Drucke_Click")
+            Adressen.tb_Adresse_Name.Text = "Dr. Ohr"
+            Meldungen_beantworten(DialogResult.Yes)
+            Adressen.btn_Adresse_speichern.PerformClick()
         Finally
             Adressen.Hide()
             Hauptmenü.Enabled = True
@@ -310,6 +352,8 @@ Public Class DruckTests
         Assert.InRange(Umschlag.Top / mm, 46, 52)
         Assert.True(Umschlag.Height > 3 * Umschlag.Width)
         Assert.True(Liste.Width > Liste.Height)
+        Assert.Equal("Dr. Zeh", Adresse(1).Name)
+        Assert.Equal("Dr. Ohr", Adresse(2).Name)
     End Sub
 
     ''' <summary>

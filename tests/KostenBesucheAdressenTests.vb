@@ -318,6 +318,11 @@ Public Class KostenBesucheAdressenTests
                 Assert.Equal(24, Adresse(0).intKM)
                 Assert.Equal(38.5, Adresse(0).dblTaxi)
                 Assert.Equal(12, Adresse(1).intKM)
+                ' geleerte Kästen gelten als 0
+                .tb_KM.Text = "" : Auslösen(Adressen_Form, "tb_KM_Leave", .tb_KM)
+                .tb_Taxikosten.Text = "" : Auslösen(Adressen_Form, "tb_Taxikosten_Leave", .tb_Taxikosten)
+                Assert.Equal(0, Adresse(1).intKM)
+                Assert.Equal(0, Adresse(1).dblTaxi)
                 Assert.Equal("Mo 8-12", File.ReadAllText(ProgVariablen.PfadDaten_allgemein & "RTB_0.txt", Text.Encoding.Default).Trim())
 
                 ' Fahrt zu Dr. Zahn mit dem PKW in die Kostenverwaltung

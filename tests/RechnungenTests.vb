@@ -190,6 +190,41 @@ Public Class RechnungenTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The shown table saved as a CSV file into the chosen folder; Cancel in the folder dialog
+    ''' writes nothing, also not into the folder chosen before.
+    ''' </summary>
+    <Fact>
+    Public Sub Tabelle_als_CSV_in_den_gewählten_Ordner()
+        Öffnen()
+        Dim Datei As String = ProgVariablen.PfadFirma & "Beihilfe Tabelle Rechnungen.csv"
+        Dim Ordnerwahl As DialogResult
+        Dim Antwort As New Timer With {.Interval = 50}
+        AddHandler Antwort.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms
+                                         If f.Visible AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then f.DialogResult = Ordnerwahl : Exit For
+                                     Next
+                                 End Sub
+        Try
+            Eingeben("Dr. Zahn", "Ehegatte", "Z-7", "300", "Z")
+            Form.btn_Rechnung_speichern.PerformClick()
+            Form.FolderBrowserDialog1.SelectedPath = ProgVariablen.PfadFirma
+            Antwort.Start()
+            Ordnerwahl = DialogResult.OK
+            Meldungen_beantworten(DialogResult.Yes)
+            Form.btn_alsCSV_speichern.PerformClick()
+            Assert.Contains("Z-7", File.ReadAllText(Datei, Text.Encoding.Default))
+            File.Delete(Datei)
+            Ordnerwahl = DialogResult.Cancel
+            Meldungen_beantworten(DialogResult.Yes)
+            Form.btn_alsCSV_speichern.PerformClick()
+            Assert.False(File.Exists(Datei))
+        Finally
+            Antwort.Stop()
+            Schließen()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Einreichung_Beihilfe_und_Versicherung_erstattet_und_gelöscht()
         Öffnen()
@@ -231,6 +266,9 @@ Public Class RechnungenTests
                 .btn_PKV_Kind1.PerformClick()
                 Assert.Equal(1, .DaGr_Einreichungen.RowCount)
                 Assert.Equal("A-55", .DaGr_Einreichungen.Item(2, 0).Value)
+                ' an emptied envelope offset keeps the value
+                .tb_Umschlag_PY.Text = "12" : .tb_Umschlag_PY.Text = ""
+                Assert.Equal(12, Einstellungen.intUmschlag_PY1)
                 .btn_Einreichungen_Schließen.PerformClick()
 
                 ' refund mode lists the submitted invoices; setting a refund saves it at once
